@@ -1,0 +1,69 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LogoPictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents RouterOsLabel As System.Windows.Forms.Label
+    Friend WithEvents SubtitleLabel As System.Windows.Forms.Label
+    Friend WithEvents HeaderPanel As System.Windows.Forms.Panel
+    Friend WithEvents ContentPanel As System.Windows.Forms.Panel
+    Friend WithEvents IconPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents SerialLabel As System.Windows.Forms.Label
+    Friend WithEvents VersionLabel As System.Windows.Forms.Label
+    Friend WithEvents FooterPanel As System.Windows.Forms.Panel
+    Friend WithEvents SidebarPanel As System.Windows.Forms.Panel
+    Friend WithEvents PreviewPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents BoardLabel As System.Windows.Forms.Label
+    Friend WithEvents DescriptionLabel3 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel As System.Windows.Forms.Label
+    Friend WithEvents SizeLabel As System.Windows.Forms.Label
+    Friend WithEvents GeneralTabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents AdvancedTabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents OptionsTabControl As System.Windows.Forms.TabControl
+    Friend WithEvents LogTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents AddressTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ModeComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents SaveButton As System.Windows.Forms.Button
+    Friend WithEvents CountLabel As System.Windows.Forms.Label
+    Friend WithEvents ModeCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents HintLabel As System.Windows.Forms.Label
+    Friend WithEvents CategoryCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents ErrorLabel As System.Windows.Forms.Label
+    Friend WithEvents LanguageComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents EnableCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents NameTextbox As Bunifu.Framework.UI.BunifuMaterialTextbox
+    Friend WithEvents NoteTextBox As Bunifu.Framework.UI.BunifuMaterialTextbox
+    Friend WithEvents ValidationLabel As System.Windows.Forms.Label
+    Friend WithEvents FilterFieldComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents EncodingComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents TimeLabel2 As System.Windows.Forms.Label
+    Friend WithEvents BaseCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents ProgressLabel As System.Windows.Forms.Label
+    Friend WithEvents TotalLabel2 As System.Windows.Forms.Label
+    Friend WithEvents ResultLabel As System.Windows.Forms.Label
+    Friend WithEvents FirstOptionCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents ErrorMessageLabel As System.Windows.Forms.Label
+    Friend WithEvents SecondOptionCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents CategoryComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents NoteLabel3 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel2 As System.Windows.Forms.Label
+    Friend WithEvents ColumnCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents SourceComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents ItemsListBox As System.Windows.Forms.ListBox
+    Friend WithEvents EnableAdvancedCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents LimitLabel As System.Windows.Forms.Label
+    Friend WithEvents OffsetLabel As System.Windows.Forms.Label
+    Friend WithEvents ReportTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents MainTabControl As System.Windows.Forms.TabControl
+    Friend WithEvents SettingsTabPage As System.Windows.Forms.TabPage
+    Friend Shadows WithEvents CancelButton As System.Windows.Forms.Button
+    Friend WithEvents OutletNameBox As System.Windows.Forms.TextBox
+    Friend WithEvents ExampleLabel As System.Windows.Forms.Label
+    Friend WithEvents HistoryTabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents ResetButton2 As System.Windows.Forms.Button
+    Friend WithEvents WarningLabel As System.Windows.Forms.Label
+    Friend WithEvents PageBreakBox As System.Windows.Forms.TextBox
+    Friend WithEvents HelpLabel As System.Windows.Forms.Label
+    Friend WithEvents FooterLabel2 As System.Windows.Forms.Label
+    Friend WithEvents DetailLabel As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,165 @@
+Imports Bunifu
+Imports Bunifu.Framework.UI
+Imports tik4net
+Imports tik4net.Objects
+Imports tik4net.Objects.System
+Imports System.Net
+
+Partial Public Class MainForm
+    Inherits Form
+
+    ''' <summary>
+    ''' Runs when the form loads. The router connection is opened first, so if Open throws, none of
+    ''' the lists, templates or log entry below are set up.
+    ''' </summary>
+    Private Sub LoadForm(sender As Object, e As EventArgs) Handles MyBase.Load
+        _tikConnection.Open(My.Forms.ConnectionInputs.HostBox.Text, CInt(My.Forms.ConnectionInputs.PortBox.Text), My.Forms.ConnectionInputs.UserNameBox.Text, My.Forms.ConnectionInputs.ConnectionPasswordBox.Text)
+        ' A one-pixel fixed tab size hides the tab headers, so pages can only be switched from
+        ' code.
+        MainTabs.ItemSize = New Drawing.Size(1, 1)
+        MainTabs.SizeMode = TabSizeMode.Fixed
+        PopulateTertiaryCombo()
+        PopulateSecondaryCombo()
+        PopulatePrimaryCombo()
+        ' Appends to log.txt beside the executable and creates the file if it is missing. The
+        ' "Connected" entry is written only after Open has returned.
+        My.Computer.FileSystem.WriteAllText(Application.StartupPath & "\log.txt", DateTime.Now & ": Connected" & vbCrLf, True)
+        FirstOptionCombo.Text = "ALL"
+        Dim allIndex = FirstOptionCombo.Items.Add("ALL")
+        Dim byWeekIndex = FirstOptionCombo.Items.Add("BY WEEK")
+        FirstOptionCombo.Items.Add("BY MONTH")
+        FirstOptionCombo.Items.Add("WEEK DAY")
+        FirstOptionCombo.Items.Add("MONTH DAY")
+        Dim sundayFirstIndex = CategoryComboBox.Items.Add("Sun-Mon-Tues-Wed-Thur-Fri-Sat")
+        Dim saturdayFirstIndex = CategoryComboBox.Items.Add("Sat-Sun-Mon-Tues-Wed-Thur-Fri")
+        Dim fridayFirstIndex = CategoryComboBox.Items.Add("Fri-Sat-Sun-Mon-Tues-Wed-Thur")
+        SecondOptionCombo.Text = "ALL"
+        Dim secondAllIndex = SecondOptionCombo.Items.Add("ALL")
+        SecondOptionCombo.Items.Add("BY WEEK")
+        Dim secondByMonthIndex = SecondOptionCombo.Items.Add("BY MONTH")
+        SecondOptionCombo.Items.Add("WEEK DAY")
+        SecondOptionCombo.Items.Add("MONTH DAY")
+        ComboBox03.Items.Add("TODAY")
+        Dim yesterdayIndex = ComboBox03.Items.Add("Yesterday")
+        Dim lastWeekIndex = ComboBox03.Items.Add("Last Week")
+        Dim lastMonthIndex = ComboBox03.Items.Add("Last Month")
+        Dim lastYearIndex = ComboBox03.Items.Add("Last Year")
+        Dim thisWeekIndex = ComboBox03.Items.Add("This Week")
+        Dim thisMonthIndex = ComboBox03.Items.Add("This Month")
+        Dim thisYearIndex = ComboBox03.Items.Add("This Year")
+        CategoryCombo.Text = "ALL"
+        Dim minutesIndex = CategoryCombo.Items.Add("MINUTES")
+        Dim hoursIndex = CategoryCombo.Items.Add("HOURS")
+        Dim daysIndex = CategoryCombo.Items.Add("DAYS")
+        Dim defaultIndex = CategoryCombo.Items.Add("DEFAULT")
+        LanguageComboBox.Text = "ALL"
+        LanguageComboBox.Items.Add("MINUTES")
+        Dim languageHoursIndex = LanguageComboBox.Items.Add("HOURS")
+        Dim languageDaysIndex = LanguageComboBox.Items.Add("DAYS")
+        ModeCombo.Text = "PHP"
+        Dim phpIndex = ModeCombo.Items.Add("PHP")
+        LoadSystemInfo()
+        AddressTextBox.Enabled = False
+        LanguageComboBox.Enabled = False
+        ActionButton3.Visible = False
+        InfoLabel.Visible = False
+        SizeLabel.Visible = False
+        Dim compex As WebClient = New WebClient()
+
+        ' The download is skipped when Windows reports no network connection.
+        If My.Computer.Network.IsAvailable Then
+            RemoteTextBox.Text = compex.DownloadString("https://data.example/remote.txt")
+        End If
+
+        ' Copies the saved print templates and voucher settings into their edit boxes so they can
+        ' be chosen when a batch is sent.
+        OutletNameBox.Text = SettingsAccessor.Settings.NamaOutlet
+        TextBoxSeventeen.Text = SettingsAccessor.Settings.PanjangVoucer
+        HeaderBox.Text = SettingsAccessor.Settings.HeaderHTML
+        RowBox.Text = SettingsAccessor.Settings.RowHTML
+        FooterBox.Text = SettingsAccessor.Settings.FooterHTML
+        PageBreakBox.Text = SettingsAccessor.Settings.PagebReakHTML
+
+
+        OnLogin2Box.Text = SettingsAccessor.Settings.Onlogin2
+        HeadQR1Box.Text = SettingsAccessor.Settings.HeadQR1
+        HeadQR2Box.Text = SettingsAccessor.Settings.HeadQR2
+        QR11Box.Text = SettingsAccessor.Settings.QR11row
+        QR12Box.Text = SettingsAccessor.Settings.QR12row
+        QR21Box.Text = SettingsAccessor.Settings.QR21row
+        QR22Box.Text = SettingsAccessor.Settings.QR22row
+
+
+        CommentBox.Text = SettingsAccessor.Settings.Comment
+        OnLogin1Box.Text = SettingsAccessor.Settings.OnLogin1
+        OldHeadBox.Text = SettingsAccessor.Settings.OLDHead
+        OldRowBox.Text = SettingsAccessor.Settings.OLDRow
+
+
+        Try
+        Catch ex As Exception
+            MsgBox(ex.Message, vbOKOnly)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Uses integer division, so values are truncated, not rounded. For example, 2,500,000,000
+    ''' gives "2 GB" and 1,500,000 gives "1 MB".
+    ''' </summary>
+    Public Function FormatBytes(bytes As ULong) As String
+        Try
+            Dim size = bytes
+            ' Cases are tested in order and the first match wins, so exactly 1,000,000,000,000 is
+            ' shown as TB. Values that match no Case, including zero, return an empty string.
+            Select Case size
+                Case Is >= 1000000000000
+                    _numericSetting = bytes \ 1000000000000UL
+                    Return FormatNumber(_numericSetting, 0) & " TB"
+                Case 1000000000 To 1000000000000
+                    _numericSetting = bytes \ 1000000000UL
+                    Return FormatNumber(_numericSetting, 0) & " GB"
+                Case 1000000 To 10000000
+                    _numericSetting = bytes \ 1000000UL
+                    Return FormatNumber(_numericSetting, 0) & " MB"
+                Case 10000 To 100000
+                    ' This branch divides by 1024, not 1000. For example, 50,000 gives 48 KB.
+                    _numericSetting = bytes \ 1024UL
+                    Return FormatNumber(_numericSetting, 0) & " KB"
+                Case 1 To 1024
+                    _numericSetting = bytes
+                    Return FormatNumber(_numericSetting, 0) & " Bytes"
+                Case Else
+                    Return ""
+            End Select
+        Catch
+            ' Any error is shown as an empty string rather than passed to the caller.
+            Return ""
+        End Try
+
+    End Function
+
+    Private Sub ExportLog(sender As Object, e As EventArgs) Handles ExportButton.Click
+        ' The batch is logged before the template is chosen, so a log entry is written even when
+        ' no template matches.
+        My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\log.txt", DateTime.Now & ": SendVoucher Reference:" & ModeComboBox.Text & " Batch:" & NoteTextBox.Text & "-" & ColumnCombo.Text & vbCrLf, True)
+        ' Picks the header template by unit. Any other value, such as the initial "ALL", leaves
+        ' TargetBox unchanged.
+        If CategoryCombo.Text = "MINUTES" Then
+            TargetBox.Text = HeadQR1Box.Text
+        ElseIf CategoryCombo.Text = "HOURS" Then
+            TargetBox.Text = HeadQR2Box.Text
+            ' Only the HOURS template has its "_DAYS_" placeholder replaced with the KeyBox text.
+            TargetBox.Text = TargetBox.Text.Replace("_DAYS_", KeyBox.Text)
+        ElseIf CategoryCombo.Text = "DAYS" Then
+            TargetBox.Text = OldHeadBox.Text
+        ElseIf CategoryCombo.Text = "DEFAULT" Then
+            TargetBox.Text = HeaderBox.Text
+        End If
+
+        LoadUserComments()
+
+        ' The timer is started only after the header and user comments are in place.
+        RefreshTimer2.Enabled = True
+    End Sub
+
+End Class

@@ -1,0 +1,129 @@
+Imports tik4net
+
+Public Class QueueForm
+    ''' <summary>
+    ''' One API connection per form instance; every method below reopens it with the sign-in details
+    ''' from ConnectionInputs.
+    ''' </summary>
+    Dim cn As ITikConnection = ConnectionFactory.CreateConnection(TikConnectionType.Api)
+
+    Private Sub QueueForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ParentQueueComboBox.Text = "Choose parent queue.."
+        ParentQueueComboBox.Enabled = False
+        RemoteAddressComboBox.Text = "Choose Interface...."
+        RemoteAddressComboBox.Items.Insert(0, "none")
+        RemoteAddressComboBox.Items.Insert(1, "dhcp")
+
+        DownComboBox.Text = "Max-Reso"
+        DownComboBox.Items.Insert(0, "none")
+        DownComboBox.Items.Insert(1, "dhcp2")
+        killedroyal()
+    End Sub
+
+    Private Sub getlistprofile()
+        Try
+            ' A non-numeric port makes CInt throw; the empty Catch then leaves the parent list
+            ' unfilled with no message.
+            cn.Open(ConnectionInputs.txtipaddress.Text, CInt(ConnectionInputs.txtport.Text), ConnectionInputs.txtusername.Text, ConnectionInputs.txtpassword.Text)
+
+            Dim cmd As ITikCommand = cn.CreateCommand("/queue/simple/print")
+            Dim wis_ As IEnumerable(Of ITikReSentence) = cmd.ExecuteList
+            For Each item As ITikReSentence In wis_
+                ' The list holds each queue's ".id" value, and the chosen text is what gets sent
+                ' as parent-queue.
+                ParentQueueComboBox.Items.Add(item.GetResponseField(".id"))
+
+            Next
+        Catch ex As Exception
+        End Try
+
+    End Sub
+
+    Private Sub killedroyal()
+        Try
+            cn.Open(ConnectionInputs.txtipaddress.Text, CInt(ConnectionInputs.txtport.Text), ConnectionInputs.txtusername.Text, ConnectionInputs.txtpassword.Text)
+
+            Dim cmd As ITikCommand = cn.CreateCommand("/interface/print")
+            Dim wis_ As IEnumerable(Of ITikReSentence) = cmd.ExecuteList
+            For Each item As ITikReSentence In wis_
+                RemoteAddressComboBox.Items.Add(item.GetResponseField(".id"))
+
+            Next
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ParentCheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles ParentCheckBox.CheckedChanged
+        ' Runs on every toggle, checked or unchecked, appending the router's queues to the
+        ' existing items each time.
+        getlistprofile()
+        If ParentCheckBox.Checked Then
+            ParentQueueComboBox.Enabled = True
+        Else
+            ParentQueueComboBox.Enabled = False
+        End If
+    End Sub
+
+    Private Sub CloseButton_Click(sender As Object, e As EventArgs) Handles CloseButton.Click
+        Close()
+    End Sub
+
+    Private Sub CreateButton_Click(sender As Object, e As EventArgs) Handles CreateButton.Click
+        Dim comparetext As String = NameTextBox.Text
+
+        ' FindItemWithText matches by prefix and also checks subitems, so a name that only starts
+        ' an existing entry is rejected too.
+        Dim findlistcomparetext As ListViewItem =
+        UserListPanel.ListView1.FindItemWithText(comparetext, True, 0)
+        If Not findlistcomparetext Is Nothing Then
+            Dim resultCombine = MessageBox.Show("Looks like this name profile already in list.")
+            Exit Sub
+        End If
+
+        Try
+            cn.Open(ConnectionInputs.txtipaddress.Text, CInt(ConnectionInputs.txtport.Text), ConnectionInputs.txtusername.Text, ConnectionInputs.txtpassword.Text)
+
+            If DownComboBox.Text = "none" Then
+                DownComboBox.Text = True
+            Else
+                DownComboBox.Text = False
+            End If
+
+            If UpComboBox.Text = "none" Then
+                UpComboBox.Text = True
+            Else
+                UpComboBox.Text = False
+            End If
+
+            ' Enabled mirrors ParentCheckBox.Checked, so this picks the command with a parent
+            ' queue.
+            If ParentQueueComboBox.Enabled = True Then
+                Dim cmd As ITikCommand = cn.CreateCommandAndParameters("/ip/hotspot/user/profile/add", New String(5) {"=name",
+                                                        NameTextBox.Text,
+                                                        "=parent-queue=",
+                                                        ParentQueueComboBox.Text,
+                                                        "=rate-limit=",
+                                                        RateUpTextBox.Text & "k/" & RateDownTextBox.Text & "k"
+                                                        })
+
+                Console.WriteLine(cmd.ExecuteScalar)
+                UserListPanel.ListView2.Items.Clear()
+            Else
+
+                Dim cmd As ITikCommand = cn.CreateCommandAndParameters("/ip/hotspot/user/profile/add", New String(3) {"=name",
+                                                        NameTextBox.Text,
+                                                        "=rate-limit=",
+                                                        RateUpTextBox.Text & "k/" & RateDownTextBox.Text & "k"
+                                                        })
+                Console.WriteLine(cmd.ExecuteScalar)
+                UserListPanel.ListView2.Items.Clear()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        ' Runs whether or not the add failed, and the form closes either way.
+        UserListPanel.getlistprofile()
+        Close()
+    End Sub
+
+End Class

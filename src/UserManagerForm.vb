@@ -1,0 +1,161 @@
+Imports tik4net
+Imports tik4net.Objects
+Imports tik4net.Objects.Ip
+
+Public Class UserManagerForm
+
+    Dim APIcon As ITikConnection = ConnectionFactory.CreateConnection(TikConnectionType.Api)
+
+    ''' <summary>
+    ''' The path ends with a backslash, so the file name is appended directly.
+    ''' </summary>
+    Dim RutaSave As String = Application.StartupPath & "\Temp\"
+
+
+    Private Sub CloseButton_Click(sender As Object, e As EventArgs) Handles CloseButton.Click
+        Me.Close()
+    End Sub
+
+    Private Sub UserManagerForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ValueComboBox.Text = "validity"
+        Dim val = ValueComboBox.Items.Add("day")
+        Dim valHour = ValueComboBox.Items.Add("hour")
+
+        UploadComboBox.Text = "rate-limit"
+        Dim Desde = UploadComboBox.Items.Add("k")
+        UploadComboBox.Items.Add("M")
+
+        DownloadComboBox.Text = "parent-queue"
+        DownloadComboBox.Items.Add("k")
+        Dim Dataup = DownloadComboBox.Items.Add("M")
+
+        Grab_parentq()
+        ' This is set after the queue names load, so the placeholder is what Create sees when
+        ' nothing is picked.
+        ParentComboBox.Text = "address-list"
+    End Sub
+
+    ''' <summary>
+    ''' A failed connection or query leaves only the names added before the error and shows nothing.
+    ''' </summary>
+    Private Sub Grab_parentq()
+        Try
+            APIcon.Open(ConnectionInputs.TBhost.Text, CInt(ConnectionInputs.TBport.Text), ConnectionInputs.TBuser.Text, ConnectionInputs.TBpass.Text)
+            Dim comList As IEnumerable(Of ITikReSentence) = APIcon.CreateCommand("/queue/simple/print").ExecuteList()
+            For Each loConn As ITikReSentence In comList
+                ParentComboBox.Items.Add(loConn.GetResponseField("name"))
+            Next
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub CreateButton_Click(sender As Object, e As EventArgs) Handles CreateButton.Click
+        ' LoginView is searched next, so it is filled first.
+        UserListPanel.sampleprof()
+
+        Dim profilename = ProfileNameTextBox.Text
+        ' The last argument makes this a prefix search over items and subitems, so a name that
+        ' begins an existing entry, such as "1h" against "1hour", is rejected too.
+        Dim profileFind As ListViewItem = UserListPanel.LoginView.FindItemWithText(profilename, True, 0, True)
+        If Not profileFind Is Nothing Then
+            MessageBox.Show("Already Exists in Mikrotik!")
+        Else
+
+            ' Any failure from here on, from the port conversion to the file write, is caught
+            ' silently. A profile already added on the router stays added, and the form still
+            ' closes.
+            Try
+
+                APIcon.Open(ConnectionInputs.TBhost.Text, CInt(ConnectionInputs.TBport.Text), ConnectionInputs.TBuser.Text, ConnectionInputs.TBpass.Text)
+
+                ' Only "k" becomes "none". Any other text, including the "rate-limit" placeholder,
+                ' becomes "M". The overwritten combo text is then joined into rate-limit, e.g.
+                ' "512" & "M" & "/" & "2" & "M" gives "512M/2M".
+                If UploadComboBox.Text = "k" = True Then
+                    UploadComboBox.Text = "none"
+                Else
+                    UploadComboBox.Text = "M"
+                End If
+
+                If DownloadComboBox.Text = "k" = True Then
+                    DownloadComboBox.Text = "none"
+                Else
+                    DownloadComboBox.Text = "M"
+                End If
+
+
+                If AutoDeleteCheckBox.Checked = True Then
+                    ' Every "/100" in the template, in any letter case, is replaced by the
+                    ' validity plus a suffix. "day" gives "k" and anything else gives "M", so "30"
+                    ' with day turns "/100" into "30k".
+                    If ValueComboBox.Text = "day" = True Then
+                        UserListPanel.reward.Text = UserListPanel.TBratedown.Text
+                        UserListPanel.reward.Text = Replace(UserListPanel.reward.Text, "/100", (ValidityTextBox.Text + "k"), 1, -1, CompareMethod.Text)
+
+                    Else
+                        UserListPanel.reward.Text = UserListPanel.TBratedown.Text
+                        UserListPanel.reward.Text = Replace(UserListPanel.reward.Text, "/100", (ValidityTextBox.Text + "M"), 1, -1, CompareMethod.Text)
+
+                    End If
+
+
+
+                    ' "address-list" is the default set on load, and it and an empty box both send
+                    ' no Address-list. Any other text is sent as Address-list with parent-queue
+                    ' none.
+                    If ParentComboBox.Text = "address-list" Then
+                        Dim AddUser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", UserListPanel.reward.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Console.WriteLine(AddUser.ExecuteScalar)
+                        UserListPanel.reward.Clear()
+                    ElseIf ParentComboBox.Text = "" Then
+                        Dim Testuser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", UserListPanel.reward.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Console.WriteLine(Testuser.ExecuteScalar)
+                        UserListPanel.reward.Clear()
+                    Else
+                        Dim AddUser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", UserListPanel.reward.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text), "Address-list", ParentComboBox.Text, "parent-queue", "none")
+                        Console.WriteLine(AddUser.ExecuteScalar)
+                        UserListPanel.reward.Clear()
+                    End If
+
+                ElseIf AutoDeleteCheckBox.Checked = False Then
+                    If ValueComboBox.Text = "day" = True Then
+                        UserListPanel.reward.Text = UserListPanel.TBscript.Text
+                        UserListPanel.reward.Text = Replace(UserListPanel.reward.Text, "/100", (ValidityTextBox.Text + "k"), 1, -1, CompareMethod.Text)
+
+                    Else
+                        UserListPanel.reward.Text = UserListPanel.TBscript.Text
+                        UserListPanel.reward.Text = Replace(UserListPanel.reward.Text, "/100", (ValidityTextBox.Text + "M"), 1, -1, CompareMethod.Text)
+
+                    End If
+
+                    If ParentComboBox.Text = "address-list" Then
+                        Dim AddUsers As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", UserListPanel.reward.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Console.WriteLine(AddUsers.ExecuteScalar)
+                        UserListPanel.reward.Clear()
+
+                    ElseIf ParentComboBox.Text = "" Then
+                        Dim Testuser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", UserListPanel.reward.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Console.WriteLine(Testuser.ExecuteScalar)
+                        UserListPanel.reward.Clear()
+                    Else
+                        Dim AddUsers As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", UserListPanel.reward.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text), "Address-list", ParentComboBox.Text, "parent-queue", "none")
+                        Console.WriteLine(AddUsers.ExecuteScalar)
+                        UserListPanel.reward.Clear()
+                    End If
+
+                End If
+                ' The file holds two lines, price then validity with its unit (for example
+                ' "30day"), and replaces any earlier file for the same name.
+                Dim profilevchr() As String = {PriceTextBox.Text, ValidityTextBox.Text & ValueComboBox.Text}
+                System.IO.File.WriteAllLines(RutaSave & ProfileNameTextBox.Text & "Profilevchr.txt", profilevchr)
+                ' The list is refilled so a later duplicate check includes this profile.
+                UserListPanel.LoginView.Items.Clear()
+                UserListPanel.sampleprof()
+            Catch ex As Exception
+            End Try
+
+            Me.Close()
+        End If
+    End Sub
+End Class
