@@ -3,13 +3,13 @@ Imports tik4net.Objects
 
 ''' <summary>
 ''' This form adds a single hotspot user through the RouterOS API with tik4net. It takes its
-''' connection settings from ConnectionInputs and refreshes UserListPanel when done.
+''' connection settings from LoginForm and refreshes MainForm when done.
 ''' </summary>
 Public Class HotspotUserForm
 
     ''' <summary>
     ''' A single connection is kept per form instance. Each method that talks to the router opens it
-    ''' again with the values currently in ConnectionInputs.
+    ''' again with the values currently in LoginForm.
     ''' </summary>
     Dim connection As ITikConnection = ConnectionFactory.CreateConnection(TikConnectionType.Api)
 
@@ -174,7 +174,7 @@ Public Class HotspotUserForm
         Try
             ' CInt throws on a port that is empty or not numeric. That error and any connection
             ' error end up in the message box, and the server list then holds only "all".
-            connection.Open(ConnectionInputs.CBip.Text, CInt(ConnectionInputs.TBport.Text), ConnectionInputs.TBusername.Text, ConnectionInputs.TBpassword.Text)
+            connection.Open(LoginForm.HostTextBox.Text, CInt(LoginForm.PortTextBox.Text), LoginForm.LoginTextBox.Text, LoginForm.PasswordTextBox.Text)
             Dim serverCommand As ITikCommand = connection.CreateCommand("/ip/hotspot/print")
             Dim servers As IEnumerable(Of ITikReSentence) = serverCommand.ExecuteList()
             For Each server As ITikReSentence In servers
@@ -187,7 +187,7 @@ Public Class HotspotUserForm
 
     Private Sub hotspotprofile()
         Try
-            connection.Open(ConnectionInputs.CBip.Text, CInt(ConnectionInputs.TBport.Text), ConnectionInputs.TBusername.Text, ConnectionInputs.TBpassword.Text)
+            connection.Open(LoginForm.HostTextBox.Text, CInt(LoginForm.PortTextBox.Text), LoginForm.LoginTextBox.Text, LoginForm.PasswordTextBox.Text)
             Dim UserProfiles As IEnumerable(Of tik4net.Objects.Ip.Hotspot.HotspotUserProfile) = connection.LoadList(Of tik4net.Objects.Ip.Hotspot.HotspotUserProfile)()
             For Each UserProfile As tik4net.Objects.Ip.Hotspot.HotspotUserProfile In UserProfiles
                 Me.ProfileComboBox.Items.Add(UserProfile.Name)
@@ -227,12 +227,12 @@ Public Class HotspotUserForm
     Private Sub SubmitButton_Click(sender As Object, e As EventArgs) Handles SubmitButton.Click
         ' The list is reloaded before the duplicate check so that the check runs against users
         ' currently on the router.
-        UserListPanel.RefreshUserList()
+        MainForm.RefreshHotspotUserList()
         Dim user As String = UserTextBox.Text
         ' FindItemWithText runs a prefix search that also looks at sub-items. Entering "guest1" is
         ' refused when "guest10" already exists, and so is any text that begins a value in another
         ' column.
-        Dim result As ListViewItem = UserListPanel.HotspotUserList.FindItemWithText(user, True, 0, True)
+        Dim result As ListViewItem = MainForm.HotspotUserListView.FindItemWithText(user, True, 0, True)
         If Not result Is Nothing Then
             MessageBox.Show("User already Exist in List.")
             Return
@@ -249,7 +249,7 @@ Public Class HotspotUserForm
         End If
 
         Try
-            connection.Open(ConnectionInputs.CBip.Text, CInt(ConnectionInputs.TBport.Text), ConnectionInputs.TBusername.Text, ConnectionInputs.TBpassword.Text)
+            connection.Open(LoginForm.HostTextBox.Text, CInt(LoginForm.PortTextBox.Text), LoginForm.LoginTextBox.Text, LoginForm.PasswordTextBox.Text)
             ' The data limit takes priority. When both boxes are checked, only shared-users is
             ' sent and the uptime choices are ignored.
             If LimitCheckBox.Checked = True Then
@@ -290,10 +290,10 @@ Public Class HotspotUserForm
 
         ' If CBusers is already checked, the list is refreshed directly. Otherwise only the
         ' checkbox is set to True, and no RefreshUserList call is made on that path.
-        If UserListPanel.CBusers.Checked Then
-            UserListPanel.RefreshUserList()
+        If MainForm.CheckBoxTwo.Checked Then
+            MainForm.RefreshHotspotUserList()
         Else
-            UserListPanel.CBusers.Checked = True
+            MainForm.CheckBoxTwo.Checked = True
         End If
 
         ' The form closes whether the add succeeded or failed.

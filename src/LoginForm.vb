@@ -10,7 +10,7 @@ Public Class LoginForm
         Dim client = New WebClient
         If My.Computer.Network.IsAvailable = True Then
             Try
-                Dim lv As String = client.DownloadString("https://app-update.example/2018/06/versi.html")
+                Dim lv As String = client.DownloadString(My.Settings.VersionUrl)
                 If Not lv = "Versi" + Application.ProductVersion Then
 
                     MsgBox("Versi Terbaru :" + lv + "Silahkan Restart Aplikasi")
@@ -37,7 +37,7 @@ Public Class LoginForm
             connection.Open(HostTextBox.Text, CInt(PortTextBox.Text), LoginTextBox.Text, PasswordTextBox.Text)
             Dim message9 = MessageBox.Show("BERHASIL")
             Me.Hide()
-            My.Forms.UserListPanel.Show()
+            My.Forms.MainForm.Show()
 
         Catch ex As Exception
             Dim message10 = MessageBox.Show("CEK SETTING MIKROTIK")

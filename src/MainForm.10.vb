@@ -32,12 +32,12 @@ Partial Class MainForm
     ''' </summary>
     Private Sub ExitProgram(sender As Object, e As EventArgs) Handles ExitButton.Click
         Close()
-        My.Forms.ConnectionInputs.Close()
+        My.Forms.LoginForm.Close()
     End Sub
 
     Private Sub QuitProgram(sender As Object, e As EventArgs) Handles ExitButton.Click
         Close()
-        My.Forms.ConnectionInputs.Close()
+        My.Forms.LoginForm.Close()
     End Sub
 
     Private Sub SetWindowState(sender As Object, e As EventArgs) Handles MinimizeButton.Click
@@ -46,15 +46,15 @@ Partial Class MainForm
         WindowState = NumericConstants.GetValue(12568)
     End Sub
 
-    Private Sub ShowHtmlTab(sender As Object, e As EventArgs)
+    Private Sub ShowHtmlTab(sender As Object, e As EventArgs) Handles MenuButton.Click
         MainTabs.SelectedTab = HtmlTab
     End Sub
 
     Private Sub SaveOutletName(sender As Object, e As EventArgs) Handles SaveOutletButton.Click
-        SettingsAccessor.Settings.NamaOutlet = OutletNameBox.Text
+        My.Settings.NamaOutlet = OutletNameBox.Text
         ' The outlet name is saved before the message box opens, so it stays saved even if the
         ' dialog is dismissed or fails.
-        SettingsAccessor.Settings.Save()
+        My.Settings.Save()
         Dim result As DialogResult = MessageBox.Show(StringConstants.GetString(14206))
     End Sub
 
@@ -225,7 +225,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub ShowPreviewForm(sender As Object, e As EventArgs) Handles OpenMenuItem.Click
-        My.Forms.ListAccessors.Show()
+        My.Forms.HotspotUserForm.Show()
     End Sub
 
     Private Sub HandleRefresh(sender As Object, e As EventArgs) Handles SaveMenuItem.Click
@@ -237,11 +237,11 @@ Partial Class MainForm
     End Sub
 
     Private Sub ShowReportOne(sender As Object, e As EventArgs) Handles ClearMenuItem.Click
-        My.Forms.ReportOneForm.Show()
+        My.Forms.RechargeForm.Show()
     End Sub
 
     Private Sub ShowReportTwo(sender As Object, e As EventArgs) Handles ReportTwoMenuItem.Click
-        My.Forms.ReportTwoForm.Show()
+        My.Forms.QueueForm.Show()
     End Sub
 
     Private Sub RefreshList(sender As Object, e As EventArgs) Handles RemoveActiveButton.Click
@@ -257,7 +257,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub ShowReportThree(sender As Object, e As EventArgs) Handles ReportThreeMenuItem.Click
-        My.Forms.ReportThreeForm.Show()
+        My.Forms.PppUserForm.Show()
     End Sub
 
     Private Sub ClearAndRefresh(sender As Object, e As EventArgs) Handles RemoveQueueButton.Click
@@ -270,7 +270,7 @@ Partial Class MainForm
     ''' running.
     ''' </summary>
     Private Sub ShowAndRefresh(sender As Object, e As EventArgs) Handles ProfileMenuItem.Click
-        My.Forms.ProfileForm.Show()
+        My.Forms.UserManagerForm.Show()
         LoadPppProfiles()
     End Sub
 
@@ -284,10 +284,10 @@ Partial Class MainForm
     ''' and page-break parts always come from the same save.
     ''' </summary>
     Private Sub SaveHtmlSettings(sender As Object, e As EventArgs) Handles SaveHtmlButton.Click
-        SettingsAccessor.Settings.HeaderHTML = HeaderBox.Text
-        SettingsAccessor.Settings.RowHTML = RowBox.Text
-        SettingsAccessor.Settings.FooterHTML = FooterBox.Text
-        SettingsAccessor.Settings.PagebReakHTML = PageBreakBox.Text
+        My.Settings.HeaderHTML = HeaderBox.Text
+        My.Settings.RowHTML = RowBox.Text
+        My.Settings.FooterHTML = FooterBox.Text
+        My.Settings.PagebReakHTML = PageBreakBox.Text
         MessageBox.Show(StringConstants.GetString(14397))
     End Sub
 End Class

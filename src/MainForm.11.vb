@@ -258,7 +258,7 @@ Partial Public Class MainForm
 #End Region
 
 #Region "ABOUT UI FUNCTION"
-    Private Sub OnReloadClicked(sender As Object, e As EventArgs) Handles ReloadButton.Click
+    Private Sub OnReloadClicked(sender As Object, e As EventArgs) Handles MenuItem01.Click
         ImportSelectedItems()
     End Sub
     Private Sub OnClearClicked(sender As Object, e As EventArgs) Handles ClearButton.Click
@@ -282,7 +282,7 @@ Partial Public Class MainForm
         ApplyRuleChangesPaired()
         LoadHotspotUsers()
     End Sub
-    Private Sub OnCancelClicked(sender As Object, e As EventArgs) Handles CancelSelectionButton.Click
+    Private Sub OnCancelClicked(sender As Object, e As EventArgs) Handles PrintMenuItem.Click
         DisableSelectedHotspotUsers()
     End Sub
 #End Region

@@ -2,7 +2,7 @@ Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents RefreshTimer2 As Timer
-    Friend WithEvents ReportDocument As Printing.PrintDocument
+    Friend WithEvents VoucherPrintDocument As Printing.PrintDocument
     Friend WithEvents ReportPreview As PrintPreviewDialog
     Friend WithEvents AnimationTimer As Timer
     Friend WithEvents ClockTimer As Timer
@@ -11,9 +11,9 @@ Partial Class MainForm
     Friend WithEvents SidebarPanel2 As Panel
     Friend WithEvents TitleLabel As Bunifu.Framework.UI.BunifuCustomLabel
     Friend WithEvents ContentPanel2 As Panel
-    Friend WithEvents ActionButton2 As Button
+    Friend WithEvents MinimizeButton As Button
     Friend WithEvents ExportButton2 As Button
-    Friend WithEvents NavigateButton As Button
+    Friend WithEvents ExitButton As Button
     Friend WithEvents FooterPanel2 As Panel
     Friend WithEvents FooterLabel As Label
     Friend WithEvents RecordsBindingSource As BindingSource

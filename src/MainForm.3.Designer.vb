@@ -55,11 +55,11 @@ Partial Class MainForm
     Friend WithEvents ReportTabPage As System.Windows.Forms.TabPage
     Friend WithEvents MainTabControl As System.Windows.Forms.TabControl
     Friend WithEvents SettingsTabPage As System.Windows.Forms.TabPage
-    Friend Shadows WithEvents CancelButton As System.Windows.Forms.Button
+    Friend WithEvents SaveOutletButton As System.Windows.Forms.Button
     Friend WithEvents OutletNameBox As System.Windows.Forms.TextBox
     Friend WithEvents ExampleLabel As System.Windows.Forms.Label
     Friend WithEvents HistoryTabPage2 As System.Windows.Forms.TabPage
-    Friend WithEvents ResetButton2 As System.Windows.Forms.Button
+    Friend WithEvents SaveHtmlButton As System.Windows.Forms.Button
     Friend WithEvents WarningLabel As System.Windows.Forms.Label
     Friend WithEvents PageBreakBox As System.Windows.Forms.TextBox
     Friend WithEvents HelpLabel As System.Windows.Forms.Label

@@ -46,16 +46,16 @@ Partial Class MainForm
     Friend WithEvents TabPageFive As TabPage
     Friend WithEvents ActiveListView As ListView
     Friend WithEvents ContextMenuStripOne As ContextMenuStrip
-    Friend WithEvents ToolStripMenuItemOne As ToolStripMenuItem
+    Friend WithEvents ReloadButton As ToolStripMenuItem
     Friend WithEvents ContextMenuStripTwo As ContextMenuStrip
     Friend WithEvents OpenMenuItem As ToolStripMenuItem
     Friend WithEvents SaveMenuItem As ToolStripMenuItem
     Friend WithEvents ExportMenuItem As ToolStripMenuItem
     Friend WithEvents ClearMenuItem As ToolStripMenuItem
     Friend WithEvents ContextMenuStripThree As ContextMenuStrip
-    Friend WithEvents ToolStripMenuItemSeven As ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItemEight As ToolStripMenuItem
+    Friend WithEvents ReportTwoMenuItem As ToolStripMenuItem
+    Friend WithEvents RemoveActiveButton As ToolStripMenuItem
     Friend WithEvents ContextMenuStripFour As ContextMenuStrip
-    Friend WithEvents ToolStripMenuItemNine As ToolStripMenuItem
+    Friend WithEvents RemovePppActiveButton As ToolStripMenuItem
     Friend WithEvents ContextMenuStripFive As ContextMenuStrip
 End Class

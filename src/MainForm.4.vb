@@ -13,7 +13,7 @@ Partial Public Class MainForm
     ''' the lists, templates or log entry below are set up.
     ''' </summary>
     Private Sub LoadForm(sender As Object, e As EventArgs) Handles MyBase.Load
-        _tikConnection.Open(My.Forms.ConnectionInputs.HostBox.Text, CInt(My.Forms.ConnectionInputs.PortBox.Text), My.Forms.ConnectionInputs.UserNameBox.Text, My.Forms.ConnectionInputs.ConnectionPasswordBox.Text)
+        _tikConnection.Open(My.Forms.LoginForm.HostTextBox.Text, CInt(My.Forms.LoginForm.PortTextBox.Text), My.Forms.LoginForm.LoginTextBox.Text, My.Forms.LoginForm.PasswordTextBox.Text)
         ' A one-pixel fixed tab size hides the tab headers, so pages can only be switched from
         ' code.
         MainTabs.ItemSize = New Drawing.Size(1, 1)
@@ -68,32 +68,32 @@ Partial Public Class MainForm
 
         ' The download is skipped when Windows reports no network connection.
         If My.Computer.Network.IsAvailable Then
-            RemoteTextBox.Text = compex.DownloadString("https://data.example/remote.txt")
+            RemoteTextBox.Text = compex.DownloadString(My.Settings.RemoteTextUrl)
         End If
 
         ' Copies the saved print templates and voucher settings into their edit boxes so they can
         ' be chosen when a batch is sent.
-        OutletNameBox.Text = SettingsAccessor.Settings.NamaOutlet
-        TextBoxSeventeen.Text = SettingsAccessor.Settings.PanjangVoucer
-        HeaderBox.Text = SettingsAccessor.Settings.HeaderHTML
-        RowBox.Text = SettingsAccessor.Settings.RowHTML
-        FooterBox.Text = SettingsAccessor.Settings.FooterHTML
-        PageBreakBox.Text = SettingsAccessor.Settings.PagebReakHTML
+        OutletNameBox.Text = My.Settings.NamaOutlet
+        TextBoxSeventeen.Text = My.Settings.PanjangVoucer
+        HeaderBox.Text = My.Settings.HeaderHTML
+        RowBox.Text = My.Settings.RowHTML
+        FooterBox.Text = My.Settings.FooterHTML
+        PageBreakBox.Text = My.Settings.PagebReakHTML
 
 
-        OnLogin2Box.Text = SettingsAccessor.Settings.Onlogin2
-        HeadQR1Box.Text = SettingsAccessor.Settings.HeadQR1
-        HeadQR2Box.Text = SettingsAccessor.Settings.HeadQR2
-        QR11Box.Text = SettingsAccessor.Settings.QR11row
-        QR12Box.Text = SettingsAccessor.Settings.QR12row
-        QR21Box.Text = SettingsAccessor.Settings.QR21row
-        QR22Box.Text = SettingsAccessor.Settings.QR22row
+        OnLogin2Box.Text = My.Settings.Onlogin2
+        HeadQR1Box.Text = My.Settings.HeadQR1
+        HeadQR2Box.Text = My.Settings.HeadQR2
+        QR11Box.Text = My.Settings.QR11row
+        QR12Box.Text = My.Settings.QR12row
+        QR21Box.Text = My.Settings.QR21row
+        QR22Box.Text = My.Settings.QR22row
 
 
-        CommentBox.Text = SettingsAccessor.Settings.Comment
-        OnLogin1Box.Text = SettingsAccessor.Settings.OnLogin1
-        OldHeadBox.Text = SettingsAccessor.Settings.OLDHead
-        OldRowBox.Text = SettingsAccessor.Settings.OLDRow
+        CommentBox.Text = My.Settings.Comment
+        OnLogin1Box.Text = My.Settings.OnLogin1
+        OldHeadBox.Text = My.Settings.OLDHead
+        OldRowBox.Text = My.Settings.OLDRow
 
 
         Try

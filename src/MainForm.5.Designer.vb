@@ -1,11 +1,11 @@
 Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents OpenMenuItem2 As ToolStripMenuItem
-    Friend WithEvents SaveMenuItem2 As ToolStripMenuItem
+    Friend WithEvents ReportThreeMenuItem As ToolStripMenuItem
+    Friend WithEvents RemoveQueueButton As ToolStripMenuItem
     Friend WithEvents RowContextMenu As ContextMenuStrip
     Friend WithEvents DeleteMenuItem As ToolStripMenuItem
-    Friend WithEvents RenameMenuItem As ToolStripMenuItem
+    Friend WithEvents RemoveScheduleButton As ToolStripMenuItem
     Friend WithEvents GeneralTabPage As TabPage
     Friend WithEvents FileListView As ListView
     Friend WithEvents NameColumnHeader As ColumnHeader
@@ -17,12 +17,12 @@ Partial Class MainForm
     Friend WithEvents FilterComboBox As Windows.Forms.ComboBox
     Friend WithEvents LogoPictureBox As Windows.Forms.PictureBox
     Friend WithEvents SubmitButton As Bunifu.Framework.UI.BunifuFlatButton
-    Friend WithEvents CancelButton2 As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents GeneralTabButton As Bunifu.Framework.UI.BunifuFlatButton
     Friend WithEvents ResetButton As Bunifu.Framework.UI.BunifuFlatButton
     Friend WithEvents PrintButton As Bunifu.Framework.UI.BunifuFlatButton
     Friend WithEvents ExportButton As Bunifu.Framework.UI.BunifuFlatButton
-    Friend WithEvents RefreshButton As Bunifu.Framework.UI.BunifuFlatButton
-    Friend WithEvents HelpButton As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents StatusTabButton As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents HelpTabButton As Bunifu.Framework.UI.BunifuFlatButton
     Friend WithEvents SettingsTabPage2 As TabPage
     Friend WithEvents FilesListView As ListView
     Friend WithEvents IdColumnHeader As ColumnHeader
@@ -33,7 +33,7 @@ Partial Class MainForm
     Friend WithEvents PathColumnHeader As ColumnHeader
     Friend WithEvents QR12Box As Windows.Forms.TextBox
     Friend WithEvents DirectoryComboBox As Windows.Forms.ComboBox
-    Friend WithEvents OkButton As Windows.Forms.Button
+    Friend WithEvents CheckInputButton As Windows.Forms.Button
     Friend WithEvents CountLabel3 As Windows.Forms.Label
     Friend WithEvents DescriptionLabel2 As Windows.Forms.Label
     Friend WithEvents NoteLabel As Windows.Forms.Label
@@ -59,4 +59,26 @@ Partial Class MainForm
     Friend WithEvents LogTabPage2 As TabPage
     Friend WithEvents MessageLabel As Windows.Forms.Label
     Friend WithEvents PppProfileCountLabel As Windows.Forms.Label
+    Friend WithEvents OptionsTabButton As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents SummaryTabButton As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents ListTabButton As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents DetailsTabButton As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents OpenSelectedFileButton As Windows.Forms.Button
+    Friend WithEvents ExportReportButton As Windows.Forms.Button
+    Friend WithEvents ProfileMenuItem As ToolStripMenuItem
+    Friend WithEvents HotspotActiveIdColumnHeader As ColumnHeader
+    Friend WithEvents HotspotProfileNameColumnHeader As ColumnHeader
+    Friend WithEvents HotspotProfileSharedColumnHeader As ColumnHeader
+    Friend WithEvents HotspotProfileRateColumnHeader As ColumnHeader
+    Friend WithEvents HotspotProfileOnLoginColumnHeader As ColumnHeader
+    Friend WithEvents HotspotProfileIdColumnHeader As ColumnHeader
+    Friend WithEvents PppSecretServiceColumnHeader As ColumnHeader
+    Friend WithEvents PppSecretNameColumnHeader As ColumnHeader
+    Friend WithEvents PppSecretPasswordColumnHeader As ColumnHeader
+    Friend WithEvents PppSecretProfileColumnHeader As ColumnHeader
+    Friend WithEvents PppSecretLocalColumnHeader As ColumnHeader
+    Friend WithEvents PppSecretRemoteColumnHeader As ColumnHeader
+    Friend WithEvents PppSecretIdColumnHeader As ColumnHeader
+    Friend WithEvents PppProfileRateColumnHeader As ColumnHeader
+    Friend WithEvents PppProfileIdColumnHeader As ColumnHeader
 End Class

@@ -19,15 +19,19 @@ Partial Public Class MainForm
         Next
     End Sub
 
+    Private Sub ShowVoucherPrintPreview(sender As Object, e As EventArgs) Handles PrintButton.Click
+        ReportPreview.ShowDialog()
+    End Sub
+
     Private Sub SaveSettings(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' My.Forms returns the default ConnectionInputs instance, creating one if none exists. In
+        ' My.Forms returns the default LoginForm instance, creating one if none exists. In
         ' that case these values would be that form's initial texts, not what the user typed.
-        My.Settings.IpMikrotik = My.Forms.ConnectionInputs.IpAddressBox.Text
-        My.Settings.UserMikrotik = My.Forms.ConnectionInputs.UserNameBox.Text
-        My.Settings.PassMikrotik = My.Forms.ConnectionInputs.ConnectionPasswordBox.Text
+        My.Settings.IpMikrotik = My.Forms.LoginForm.HostTextBox.Text
+        My.Settings.UserMikrotik = My.Forms.LoginForm.LoginTextBox.Text
+        My.Settings.PassMikrotik = My.Forms.LoginForm.PasswordTextBox.Text
         My.Settings.NamaOutlet = OutletNameBox.Text
         My.Settings.PanjangVoucer = TextBoxSeventeen.Text
-        My.Settings.Port = My.Forms.ConnectionInputs.PortBox.Text
+        My.Settings.Port = My.Forms.LoginForm.PortTextBox.Text
         My.Settings.Save()
 
         ' Append mode adds one timestamp per close and never overwrites earlier entries.
@@ -55,7 +59,7 @@ Partial Public Class MainForm
             Console.WriteLine(command.ExecuteScalar())
             ' ExecuteScalar sends the command to the router again here. The Console line above was
             ' a separate round trip.
-            FooterLabel.Text = My.Forms.ConnectionInputs.UserNameBox.Text + "@" + My.Forms.ConnectionInputs.IpAddressBox.Text + " Port: " +
+            FooterLabel.Text = My.Forms.LoginForm.LoginTextBox.Text + "@" + My.Forms.LoginForm.HostTextBox.Text + " Port: " +
                                                      command.ExecuteScalar().ToString + ""
         Catch ex As Exception
             MsgBox(ex.Message())
@@ -189,7 +193,7 @@ Partial Public Class MainForm
             For Each dr1 As ITikReSentence In command.ExecuteList
 
                 ColumnCombo.Items.Add(dr1.GetResponseField("name"))
-                My.Forms.ListAccessors.ProfileComboBox.Items.Add(dr1.GetResponseField("name"))
+                My.Forms.HotspotUserForm.ProfileComboBox.Items.Add(dr1.GetResponseField("name"))
                 ComboBox01.Items.Add(dr1.GetResponseField("name"))
             Next
         Catch ex As Exception

@@ -15,7 +15,7 @@ Public Class PppUserForm
         ServiceComboBox.Items.Add("pppoe")
         ServiceComboBox.Items.Add("pptp")
         ' CInt throws if the port field is not numeric.
-        connection.Open(My.Forms.ConnectionInputs.Radhost.Text, CInt(My.Forms.ConnectionInputs.Txport.Text), My.Forms.ConnectionInputs.Txuser.Text, My.Forms.ConnectionInputs.Txpass.Text)
+        connection.Open(My.Forms.LoginForm.HostTextBox.Text, CInt(My.Forms.LoginForm.PortTextBox.Text), My.Forms.LoginForm.LoginTextBox.Text, My.Forms.LoginForm.PasswordTextBox.Text)
         Dim profiles As IEnumerable(Of PppProfile) = connection.LoadList(Of PppProfile)()
         For Each profile As PppProfile In profiles
             ' "default" and "default-encryption" are not added to the list; "default" stays only
@@ -40,7 +40,7 @@ Public Class PppUserForm
         Dim itemText = UsernameTextBox.Text
         ' Prefix search over items and subitems, so a name like "ab" is refused when "abc" already
         ' exists.
-        Dim findItem = My.Forms.UserListPanel.ListView1.FindItemWithText(itemText, True, 0, True)
+        Dim findItem = My.Forms.MainForm.HotspotUserListView.FindItemWithText(itemText, True, 0, True)
         If Not findItem Is Nothing Then
             Dim dr = MessageBox.Show("Item found, useradd terminated!")
         Else
@@ -58,7 +58,7 @@ Public Class PppUserForm
             End Try
             ' Runs after the Try block, so the list is reloaded and the dialog closed even when
             ' the add failed.
-            My.Forms.UserListPanel.LoadListHotspotUserData()
+            My.Forms.MainForm.RefreshHotspotUserList()
             Me.Close()
         End If
     End Sub

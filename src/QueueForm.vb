@@ -3,7 +3,7 @@ Imports tik4net
 Public Class QueueForm
     ''' <summary>
     ''' One API connection per form instance; every method below reopens it with the sign-in details
-    ''' from ConnectionInputs.
+    ''' from LoginForm.
     ''' </summary>
     Dim cn As ITikConnection = ConnectionFactory.CreateConnection(TikConnectionType.Api)
 
@@ -24,7 +24,7 @@ Public Class QueueForm
         Try
             ' A non-numeric port makes CInt throw; the empty Catch then leaves the parent list
             ' unfilled with no message.
-            cn.Open(ConnectionInputs.txtipaddress.Text, CInt(ConnectionInputs.txtport.Text), ConnectionInputs.txtusername.Text, ConnectionInputs.txtpassword.Text)
+            cn.Open(LoginForm.HostTextBox.Text, CInt(LoginForm.PortTextBox.Text), LoginForm.LoginTextBox.Text, LoginForm.PasswordTextBox.Text)
 
             Dim cmd As ITikCommand = cn.CreateCommand("/queue/simple/print")
             Dim wis_ As IEnumerable(Of ITikReSentence) = cmd.ExecuteList
@@ -41,7 +41,7 @@ Public Class QueueForm
 
     Private Sub killedroyal()
         Try
-            cn.Open(ConnectionInputs.txtipaddress.Text, CInt(ConnectionInputs.txtport.Text), ConnectionInputs.txtusername.Text, ConnectionInputs.txtpassword.Text)
+            cn.Open(LoginForm.HostTextBox.Text, CInt(LoginForm.PortTextBox.Text), LoginForm.LoginTextBox.Text, LoginForm.PasswordTextBox.Text)
 
             Dim cmd As ITikCommand = cn.CreateCommand("/interface/print")
             Dim wis_ As IEnumerable(Of ITikReSentence) = cmd.ExecuteList
@@ -74,14 +74,14 @@ Public Class QueueForm
         ' FindItemWithText matches by prefix and also checks subitems, so a name that only starts
         ' an existing entry is rejected too.
         Dim findlistcomparetext As ListViewItem =
-        UserListPanel.ListView1.FindItemWithText(comparetext, True, 0)
+        MainForm.ActiveListView.FindItemWithText(comparetext, True, 0)
         If Not findlistcomparetext Is Nothing Then
             Dim resultCombine = MessageBox.Show("Looks like this name profile already in list.")
             Exit Sub
         End If
 
         Try
-            cn.Open(ConnectionInputs.txtipaddress.Text, CInt(ConnectionInputs.txtport.Text), ConnectionInputs.txtusername.Text, ConnectionInputs.txtpassword.Text)
+            cn.Open(LoginForm.HostTextBox.Text, CInt(LoginForm.PortTextBox.Text), LoginForm.LoginTextBox.Text, LoginForm.PasswordTextBox.Text)
 
             If DownComboBox.Text = "none" Then
                 DownComboBox.Text = True
@@ -107,7 +107,7 @@ Public Class QueueForm
                                                         })
 
                 Console.WriteLine(cmd.ExecuteScalar)
-                UserListPanel.ListView2.Items.Clear()
+                MainForm.ActiveListView.Items.Clear()
             Else
 
                 Dim cmd As ITikCommand = cn.CreateCommandAndParameters("/ip/hotspot/user/profile/add", New String(3) {"=name",
@@ -116,13 +116,13 @@ Public Class QueueForm
                                                         RateUpTextBox.Text & "k/" & RateDownTextBox.Text & "k"
                                                         })
                 Console.WriteLine(cmd.ExecuteScalar)
-                UserListPanel.ListView2.Items.Clear()
+                MainForm.ActiveListView.Items.Clear()
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
         ' Runs whether or not the add failed, and the form closes either way.
-        UserListPanel.getlistprofile()
+        MainForm.LoadHotspotProfiles()
         Close()
     End Sub
 

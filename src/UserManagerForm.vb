@@ -40,7 +40,7 @@ Public Class UserManagerForm
     ''' </summary>
     Private Sub Grab_parentq()
         Try
-            APIcon.Open(ConnectionInputs.TBhost.Text, CInt(ConnectionInputs.TBport.Text), ConnectionInputs.TBuser.Text, ConnectionInputs.TBpass.Text)
+            APIcon.Open(LoginForm.HostTextBox.Text, CInt(LoginForm.PortTextBox.Text), LoginForm.LoginTextBox.Text, LoginForm.PasswordTextBox.Text)
             Dim comList As IEnumerable(Of ITikReSentence) = APIcon.CreateCommand("/queue/simple/print").ExecuteList()
             For Each loConn As ITikReSentence In comList
                 ParentComboBox.Items.Add(loConn.GetResponseField("name"))
@@ -52,12 +52,12 @@ Public Class UserManagerForm
 
     Private Sub CreateButton_Click(sender As Object, e As EventArgs) Handles CreateButton.Click
         ' LoginView is searched next, so it is filled first.
-        UserListPanel.sampleprof()
+        MainForm.LoadHotspotProfiles()
 
         Dim profilename = ProfileNameTextBox.Text
         ' The last argument makes this a prefix search over items and subitems, so a name that
         ' begins an existing entry, such as "1h" against "1hour", is rejected too.
-        Dim profileFind As ListViewItem = UserListPanel.LoginView.FindItemWithText(profilename, True, 0, True)
+        Dim profileFind As ListViewItem = MainForm.ActiveListView.FindItemWithText(profilename, True, 0, True)
         If Not profileFind Is Nothing Then
             MessageBox.Show("Already Exists in Mikrotik!")
         Else
@@ -67,7 +67,7 @@ Public Class UserManagerForm
             ' closes.
             Try
 
-                APIcon.Open(ConnectionInputs.TBhost.Text, CInt(ConnectionInputs.TBport.Text), ConnectionInputs.TBuser.Text, ConnectionInputs.TBpass.Text)
+                APIcon.Open(LoginForm.HostTextBox.Text, CInt(LoginForm.PortTextBox.Text), LoginForm.LoginTextBox.Text, LoginForm.PasswordTextBox.Text)
 
                 ' Only "k" becomes "none". Any other text, including the "rate-limit" placeholder,
                 ' becomes "M". The overwritten combo text is then joined into rate-limit, e.g.
@@ -90,12 +90,12 @@ Public Class UserManagerForm
                     ' validity plus a suffix. "day" gives "k" and anything else gives "M", so "30"
                     ' with day turns "/100" into "30k".
                     If ValueComboBox.Text = "day" = True Then
-                        UserListPanel.reward.Text = UserListPanel.TBratedown.Text
-                        UserListPanel.reward.Text = Replace(UserListPanel.reward.Text, "/100", (ValidityTextBox.Text + "k"), 1, -1, CompareMethod.Text)
+                        MainForm.TextBoxTwentyTwo.Text = MainForm.OnLogin1Box.Text
+                        MainForm.TextBoxTwentyTwo.Text = Replace(MainForm.TextBoxTwentyTwo.Text, "/100", (ValidityTextBox.Text + "k"), 1, -1, CompareMethod.Text)
 
                     Else
-                        UserListPanel.reward.Text = UserListPanel.TBratedown.Text
-                        UserListPanel.reward.Text = Replace(UserListPanel.reward.Text, "/100", (ValidityTextBox.Text + "M"), 1, -1, CompareMethod.Text)
+                        MainForm.TextBoxTwentyTwo.Text = MainForm.OnLogin1Box.Text
+                        MainForm.TextBoxTwentyTwo.Text = Replace(MainForm.TextBoxTwentyTwo.Text, "/100", (ValidityTextBox.Text + "M"), 1, -1, CompareMethod.Text)
 
                     End If
 
@@ -105,43 +105,43 @@ Public Class UserManagerForm
                     ' no Address-list. Any other text is sent as Address-list with parent-queue
                     ' none.
                     If ParentComboBox.Text = "address-list" Then
-                        Dim AddUser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", UserListPanel.reward.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Dim AddUser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
                         Console.WriteLine(AddUser.ExecuteScalar)
-                        UserListPanel.reward.Clear()
+                        MainForm.TextBoxTwentyTwo.Clear()
                     ElseIf ParentComboBox.Text = "" Then
-                        Dim Testuser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", UserListPanel.reward.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Dim Testuser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
                         Console.WriteLine(Testuser.ExecuteScalar)
-                        UserListPanel.reward.Clear()
+                        MainForm.TextBoxTwentyTwo.Clear()
                     Else
-                        Dim AddUser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", UserListPanel.reward.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text), "Address-list", ParentComboBox.Text, "parent-queue", "none")
+                        Dim AddUser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text), "Address-list", ParentComboBox.Text, "parent-queue", "none")
                         Console.WriteLine(AddUser.ExecuteScalar)
-                        UserListPanel.reward.Clear()
+                        MainForm.TextBoxTwentyTwo.Clear()
                     End If
 
                 ElseIf AutoDeleteCheckBox.Checked = False Then
                     If ValueComboBox.Text = "day" = True Then
-                        UserListPanel.reward.Text = UserListPanel.TBscript.Text
-                        UserListPanel.reward.Text = Replace(UserListPanel.reward.Text, "/100", (ValidityTextBox.Text + "k"), 1, -1, CompareMethod.Text)
+                        MainForm.TextBoxTwentyTwo.Text = MainForm.OnLogin2Box.Text
+                        MainForm.TextBoxTwentyTwo.Text = Replace(MainForm.TextBoxTwentyTwo.Text, "/100", (ValidityTextBox.Text + "k"), 1, -1, CompareMethod.Text)
 
                     Else
-                        UserListPanel.reward.Text = UserListPanel.TBscript.Text
-                        UserListPanel.reward.Text = Replace(UserListPanel.reward.Text, "/100", (ValidityTextBox.Text + "M"), 1, -1, CompareMethod.Text)
+                        MainForm.TextBoxTwentyTwo.Text = MainForm.OnLogin2Box.Text
+                        MainForm.TextBoxTwentyTwo.Text = Replace(MainForm.TextBoxTwentyTwo.Text, "/100", (ValidityTextBox.Text + "M"), 1, -1, CompareMethod.Text)
 
                     End If
 
                     If ParentComboBox.Text = "address-list" Then
-                        Dim AddUsers As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", UserListPanel.reward.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Dim AddUsers As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
                         Console.WriteLine(AddUsers.ExecuteScalar)
-                        UserListPanel.reward.Clear()
+                        MainForm.TextBoxTwentyTwo.Clear()
 
                     ElseIf ParentComboBox.Text = "" Then
-                        Dim Testuser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", UserListPanel.reward.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Dim Testuser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
                         Console.WriteLine(Testuser.ExecuteScalar)
-                        UserListPanel.reward.Clear()
+                        MainForm.TextBoxTwentyTwo.Clear()
                     Else
-                        Dim AddUsers As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", UserListPanel.reward.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text), "Address-list", ParentComboBox.Text, "parent-queue", "none")
+                        Dim AddUsers As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text), "Address-list", ParentComboBox.Text, "parent-queue", "none")
                         Console.WriteLine(AddUsers.ExecuteScalar)
-                        UserListPanel.reward.Clear()
+                        MainForm.TextBoxTwentyTwo.Clear()
                     End If
 
                 End If
@@ -150,8 +150,8 @@ Public Class UserManagerForm
                 Dim profilevchr() As String = {PriceTextBox.Text, ValidityTextBox.Text & ValueComboBox.Text}
                 System.IO.File.WriteAllLines(RutaSave & ProfileNameTextBox.Text & "Profilevchr.txt", profilevchr)
                 ' The list is refilled so a later duplicate check includes this profile.
-                UserListPanel.LoginView.Items.Clear()
-                UserListPanel.sampleprof()
+                MainForm.ActiveListView.Items.Clear()
+                MainForm.LoadHotspotProfiles()
             Catch ex As Exception
             End Try
 
