@@ -70,8 +70,8 @@ Partial Public Class MainForm
             str_Code = _firstSetting + _secondSetting
         End If
 
-        ' Option Compare Text makes every string "=" in this file case-insensitive, so "serial"
-        ' and "SERIAL" also match below.
+        ' Option Compare Text makes every string "=" in this file case-insensitive, so "disabled"
+        ' and "DISABLED" also match below.
         If ModeComboBox.Text = "" Then
             ' The timer is stopped before any message box. The modal box keeps pumping messages,
             ' and without this, further ticks would stack more dialogs on top of it.
@@ -87,8 +87,8 @@ Partial Public Class MainForm
         Else
 
             ' The timer is switched off only here, on a blank field above, or on a blank
-            ' ColumnCombo. A numeric NoteTextBox keeps the timer running.
-            If NoteTextBox.Text = "Serial" Then
+            ' ColumnCombo. Any count other than "0" keeps the timer running.
+            If NoteTextBox.Text = "0" Then
                 RefreshTimer2.Enabled = False
 
                 ' The footer is appended to the accumulated text only for the "Folder Create +

@@ -13,9 +13,9 @@ Partial Public Class MainForm
             ' The list is still cleared and reloaded from the router afterwards.
             For Each item As ListViewItem In ActiveListView.SelectedItems
                 ' Parameters alternate name then value, so this sends .id = the id text from
-                ' column 1 of the row.
+                ' column 4 of the row, where LoadHotspotProfiles puts the Id.
                 _tikConnection.CreateCommandAndParameters("/ip/hotspot/user/profile/remove",
-                                                          New String() {".id", item.SubItems(1).Text}).ExecuteNonQuery()
+                                                          New String() {".id", item.SubItems(4).Text}).ExecuteNonQuery()
             Next
         Catch ex As Exception
             ' Adding 16 to OkOnly gives the Critical (error) icon.
@@ -30,8 +30,8 @@ Partial Public Class MainForm
     Private Sub RemoveQueueEntries()
         Try
             For Each item As ListViewItem In DetailsListView.SelectedItems
-                _tikConnection.CreateCommandAndParameters("/ip/hotspot/user-profile/remove",
-                                                          New String() {".id", item.SubItems(1).Text}).ExecuteNonQuery()
+                _tikConnection.CreateCommandAndParameters("/ppp/secret/remove",
+                                                          New String() {".id", item.SubItems(6).Text}).ExecuteNonQuery()
             Next
         Catch ex As Exception
             Dim answer = MsgBox(ex.Message, MsgBoxStyle.OkOnly + 16)
@@ -44,8 +44,8 @@ Partial Public Class MainForm
     Private Sub RemoveScheduleEntries()
         Try
             For Each item As ListViewItem In ItemsListView.SelectedItems
-                _tikConnection.CreateCommandAndParameters("/tool/user-manager/user-group/remove",
-                New String() {".id", item.SubItems(1).Text}).ExecuteNonQuery()
+                _tikConnection.CreateCommandAndParameters("/ppp/profile/remove",
+                New String() {"numbers", item.SubItems(0).Text}).ExecuteNonQuery()
             Next
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly + 16)
@@ -58,7 +58,7 @@ Partial Public Class MainForm
 #Region "Show"
     Private Sub LoadResponseList()
         Try
-            Dim cmd As ITikCommand = _tikConnection.CreateCommandAndParameters("/ip/hotspot/user-profile/print",
+            Dim cmd As ITikCommand = _tikConnection.CreateCommandAndParameters("/ip/hotspot/user/profile/print",
                                                                               New String() {})
             Dim result As IEnumerable(Of ITikReSentence) = cmd.ExecuteList()
             FileListView.Items.Clear()

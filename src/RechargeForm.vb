@@ -23,7 +23,7 @@ Public Class RechargeForm
                 Dim Dialog As DialogResult = MessageBox.Show("Profile Create!")
 
             ElseIf SecondOptionCheckBox.Checked = True Then
-                Dim add As ITikCommand = connection.CreateCommandAndParameters("/ppp/profile/remove", "name", RechargeTextBox.Text)
+                Dim add As ITikCommand = connection.CreateCommandAndParameters("/ppp/profile/remove", "numbers", RechargeTextBox.Text)
                 add.ExecuteNonQuery()
 
                 Dim Dialog As DialogResult = MessageBox.Show("Profile Deleted!")

@@ -74,6 +74,7 @@ Namespace tik4net
 
         ' Sends the command and reads replies up to !done; returns the words of each !re sentence.
         Private Function Execute(ByRef ret As String) As List(Of List(Of String))
+            If _commandText = "" Then Throw New InvalidOperationException("The command text is empty.")
             Dim prefix = If(_commandText.EndsWith("/print", StringComparison.Ordinal), "?", "=")
             Dim words As New List(Of String) From {_commandText}
             words.AddRange(_parameters.Select(Function(p) prefix & p.Name.Trim("="c) & "=" & p.Value))
