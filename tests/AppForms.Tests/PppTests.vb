@@ -1,0 +1,99 @@
+Imports System.Drawing
+''' <summary>The PPP page (sidebar "PPP") and its add dialog, against the router stand-in.</summary>
+Public Class PppTests
+
+    Private Shared Function PppPage(h As Harness) As App.Forms.MainForm
+        Dim main = h.LogIn()
+        Harness.Click(main.SummaryTabButton)
+        h.Messages.Clear()
+        Return main
+    End Function
+
+    <Fact>
+    Public Sub ActiveConnectionsListWithCountAndKickReloadsWithItsMessage()
+        Harness.Run(
+            Sub(h)
+                Dim main = PppPage(h)
+                Assert.Same(main.GeneralTabPage2, main.MainTabs.SelectedTab)
+                Assert.Equal({"pppuser1", "pppuser2"}, Column(main.PppActiveListView, 1))
+                Assert.Equal("2", main.DateLabel2.Text)
+                ' Kick's command path is a hidden string: the router refuses it, the user sees why, the list reloads.
+                Pick(main.PppActiveListView, 1, "pppuser2")
+                Harness.Click(main.RemovePppActiveButton)
+                Assert.Single(h.Messages)
+                Assert.Equal(2, h.Rows("/ppp/active").Count)
+                Assert.Equal({"pppuser1", "pppuser2"}, Column(main.PppActiveListView, 1))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SecretsListDisabledInRedDeleteRemovesTheSelectedAndARouterErrorIsShown()
+        Harness.Run(
+            Sub(h)
+                Dim main = PppPage(h)
+                Assert.Equal({"pppuser1", "pppuser2", "pppold"}, Column(main.DetailsListView, 1))
+                Assert.Equal({"pppold"}, main.DetailsListView.Items.Cast(Of ListViewItem).Where(Function(i) i.ForeColor = Color.Red).Select(Function(i) i.SubItems(1).Text))
+                Assert.Equal("3", main.AverageLabel2.Text)
+                ' Enable and Disable send hidden command paths: each is refused with a message and nothing changes.
+                For Each job In {main.MenuItem01, main.ClearButton}
+                    Pick(main.DetailsListView, 1, "pppold", "pppuser1")
+                    Harness.Click(job)
+                Next
+                Assert.Equal(2, h.Messages.Count)
+                Assert.Equal({"false", "false", "true"}, h.Rows("/ppp/secret").Select(Function(r) r.GetResponseField("disabled")))
+                Pick(main.DetailsListView, 1, "pppuser2", "pppold")
+                Harness.Click(main.RemoveQueueButton)
+                Assert.Equal({"pppuser1"}, h.Names("/ppp/secret"))
+                Assert.Equal({"pppuser1"}, Column(main.DetailsListView, 1))
+                Assert.Equal("1", main.AverageLabel2.Text)
+                ' Someone else removed it meanwhile: the router's refusal reaches the user and the list catches up.
+                Pick(main.DetailsListView, 1, "pppuser1")
+                ListSteps.Behind(h, "/ppp/secret/remove", "numbers", "pppuser1")
+                Harness.Click(main.RemoveQueueButton)
+                Assert.Equal("no such item", h.Messages.Last())
+                Assert.Empty(main.DetailsListView.Items)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddLoadsTheChoicesSendsTheAddAsWrittenAndReloadsTheUserList()
+        Harness.Run(
+            Sub(h)
+                ' The add checks the hotspot user list, which must be loaded: Mono's FindItemWithText throws on an empty list.
+                Dim main = h.LogIn()
+                Harness.Click(main.OptionsTabButton)
+                Harness.Click(main.CheckBoxTwo)
+                Harness.Click(main.SummaryTabButton)
+                Harness.Click(main.ReportThreeMenuItem)
+                Dim dialog = Harness.Forms.PppUserForm
+                Assert.Equal({"10mbps", "20mbps"}, dialog.ProfileComboBox.Items.Cast(Of String))
+                Assert.Equal({"any", "vpn", "async", "l2tp", "pppoe", "pptp"}, dialog.ServiceComboBox.Items.Cast(Of String))
+                dialog.UsernameTextBox.Text = "pppnew"
+                dialog.PasswordTextBox.Text = "pw"
+                dialog.ProfileComboBox.SelectedItem = "20mbps"
+                dialog.ServiceComboBox.SelectedItem = "pppoe"
+                Harness.Click(dialog.CreateButton)
+                Assert.True(dialog.IsDisposed)
+                ' As written, the add goes to the hotspot users and the hotspot user list reloads.
+                Assert.Equal({"pw", "20mbps", "pppoe"}, Fields(h, "/ip/hotspot/user", "pppnew", "password", "profile", "service"))
+                Assert.Contains("pppnew", Column(main.HotspotUserListView, 1))
+                Assert.Equal({"BERHASIL"}, h.Messages)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ProfilesListWithCountAndDeleteRemovesTheSelected()
+        Harness.Run(
+            Sub(h)
+                Dim main = PppPage(h)
+                Assert.Equal({"default", "default-encryption", "10mbps", "20mbps"}, Column(main.ItemsListView, 0))
+                Assert.Equal("4", main.PppProfileCountLabel.Text)
+                Pick(main.ItemsListView, 0, "10mbps", "20mbps")
+                Harness.Click(main.RemoveScheduleButton)
+                Assert.Empty(h.Messages)
+                Assert.Equal({"default", "default-encryption"}, h.Names("/ppp/profile"))
+                Assert.Equal({"default", "default-encryption"}, Column(main.ItemsListView, 0))
+                Assert.Equal("2", main.PppProfileCountLabel.Text)
+            End Sub)
+    End Sub
+End Class
