@@ -119,7 +119,7 @@ Public Class DashboardTests
                     Assert.IsType(Of Win32Exception)(escaped.InnerException)
                     Assert.Equal("Access denied", escaped.InnerException.Message)
                     main.MainTabs.SelectedTab = main.GeneralTab
-                    Invoke(main.ProjectLink, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(main.ProjectLink.Links(0)))
+                    Harness.Raise(main.ProjectLink, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(main.ProjectLink.Links(0)))
                     Harness.Pump(300)
                     Assert.Equal("", File.ReadAllText(log))
                 End Sub)
@@ -156,10 +156,10 @@ Public Class DashboardTests
                 Dim main = h.LogIn()
                 Dim start = main.Location
                 Cursor.Position = main.ContentPanel2.PointToScreen(New Point(600, 20))
-                Invoke(main.ContentPanel2, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 600, 20, 0))
+                Harness.Raise(main.ContentPanel2, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 600, 20, 0))
                 Cursor.Position = main.ContentPanel2.PointToScreen(New Point(640, 50))
-                Invoke(main.ContentPanel2, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 640, 50, 0))
-                Invoke(main.ContentPanel2, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 640, 50, 0))
+                Harness.Raise(main.ContentPanel2, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 640, 50, 0))
+                Harness.Raise(main.ContentPanel2, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 640, 50, 0))
                 Assert.Equal(New Point(start.X + 40, start.Y + 30), main.Location)
                 Harness.Click(main.MinimizeButton)
                 Assert.Equal(FormWindowState.Normal, main.WindowState)
@@ -172,8 +172,4 @@ Public Class DashboardTests
         main.OptionsTabControl.SelectedTab = main.SettingsTabPage2
         Return main
     End Function
-
-    Private Shared Sub Invoke(target As Control, method As String, e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
-    End Sub
 End Class

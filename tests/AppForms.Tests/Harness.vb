@@ -131,7 +131,12 @@ Public Class Harness
 
     ''' <summary>Raises a control's or menu item's Click as a user's click does.</summary>
     Public Shared Sub Click(target As Object)
-        target.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+        Raise(target, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Calls a control's protected On... method, which raises its event.</summary>
+    Public Shared Sub Raise(target As Object, method As String, e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
     End Sub
 
     ''' <summary>Lets the thread's timers and queued events run for a while.</summary>
@@ -152,10 +157,16 @@ Public Class Harness
 
     ''' <summary>Reads a router table over the API, as the program's own client does.</summary>
     Public Function Rows(menu As String) As List(Of ITikReSentence)
-        Using connection = ConnectionFactory.CreateConnection(TikConnectionType.Api)
-            connection.Open("127.0.0.1", Router.Port, "admin", Password)
+        Using connection = Connect()
             Return connection.CreateCommand(menu & "/print").ExecuteList().ToList()
         End Using
+    End Function
+
+    ''' <summary>A connection of the test's own to the router stand-in, opened as admin.</summary>
+    Public Function Connect() As ITikConnection
+        Dim connection = ConnectionFactory.CreateConnection(TikConnectionType.Api)
+        connection.Open("127.0.0.1", Router.Port, "admin", Password)
+        Return connection
     End Function
 
     Public Function Names(menu As String) As List(Of String)

@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports tik4net
 
 ''' <summary>What the hotspot and PPP tests share: picking rows as a user does, reading lists and router rows.</summary>
 Friend Module ListSteps
@@ -23,8 +22,7 @@ Friend Module ListSteps
 
     ''' <summary>Changes the router behind the program's back, as another administrator would.</summary>
     Sub Behind(h As Harness, command As String, ParamArray args As String())
-        Using connection = ConnectionFactory.CreateConnection(TikConnectionType.Api)
-            connection.Open("127.0.0.1", h.Router.Port, "admin", Harness.Password)
+        Using connection = h.Connect()
             connection.CreateCommandAndParameters(command, args).ExecuteNonQuery()
         End Using
     End Sub
