@@ -161,7 +161,7 @@ Partial Class LoginForm
         '
         Me.PasswordLabel.AutoSize = True
         Me.PasswordLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PasswordLabel.Location = New System.Drawing.Point(71, 123)
+        Me.PasswordLabel.Location = New System.Drawing.Point(71, 353)
         Me.PasswordLabel.Name = "PasswordLabel"
         Me.PasswordLabel.Size = New System.Drawing.Size(117, 17)
         Me.PasswordLabel.TabIndex = 9
@@ -246,9 +246,9 @@ Partial Class LoginForm
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Blue
-        Me.ClientSize = New System.Drawing.Size(462, 472)
-        Me.Controls.Add(Me.FooterPanel)
+        Me.ClientSize = New System.Drawing.Size(462, 523)
         Me.Controls.Add(Me.LoginPanel)
+        Me.Controls.Add(Me.FooterPanel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "LoginForm"

@@ -64,13 +64,6 @@ Partial Public Class MainForm
         ActionButton3.Visible = False
         InfoLabel.Visible = False
         SizeLabel.Visible = False
-        Dim compex As WebClient = New WebClient()
-
-        ' The download is skipped when Windows reports no network connection.
-        If My.Computer.Network.IsAvailable Then
-            RemoteTextBox.Text = compex.DownloadString(My.Settings.RemoteTextUrl)
-        End If
-
         ' Copies the saved print templates and voucher settings into their edit boxes so they can
         ' be chosen when a batch is sent.
         OutletNameBox.Text = My.Settings.NamaOutlet
@@ -96,7 +89,14 @@ Partial Public Class MainForm
         OldRowBox.Text = My.Settings.OLDRow
 
 
+        ' A failed download only shows its message; the templates and settings above are loaded.
         Try
+            Using compex As WebClient = New WebClient()
+                ' The download is skipped when Windows reports no network connection.
+                If My.Computer.Network.IsAvailable Then
+                    RemoteTextBox.Text = compex.DownloadString(My.Settings.RemoteTextUrl)
+                End If
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message, vbOKOnly)
         End Try
@@ -110,7 +110,7 @@ Partial Public Class MainForm
         Try
             Dim size = bytes
             ' Cases are tested in order and the first match wins, so exactly 1,000,000,000,000 is
-            ' shown as TB. Values that match no Case, including zero, return an empty string.
+            ' shown as TB. Zero matches no Case and returns an empty string.
             Select Case size
                 Case Is >= 1000000000000
                     _numericSetting = bytes \ 1000000000000UL
@@ -118,10 +118,10 @@ Partial Public Class MainForm
                 Case 1000000000 To 1000000000000
                     _numericSetting = bytes \ 1000000000UL
                     Return FormatNumber(_numericSetting, 0) & " GB"
-                Case 1000000 To 10000000
+                Case 1000000 To 999999999
                     _numericSetting = bytes \ 1000000UL
                     Return FormatNumber(_numericSetting, 0) & " MB"
-                Case 10000 To 100000
+                Case 1025 To 999999
                     ' This branch divides by 1024, not 1000. For example, 50,000 gives 48 KB.
                     _numericSetting = bytes \ 1024UL
                     Return FormatNumber(_numericSetting, 0) & " KB"

@@ -4,16 +4,25 @@ Imports System.Drawing.Printing
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
+    ' The first list item of the next page; 0 when a print starts.
+    Private _printIndex As Integer
+
     ''' <summary>
-    ''' Draws every list item on one page, starting at (30, 20) and stepping down by ItemHeight. For
-    ''' example, item 3 lands at y = 20 + 3 * ItemHeight. The list box's own font is used, so
-    ''' printed spacing matches the screen.
+    ''' Draws the list items from (30, 20) down, stepping by ItemHeight. For example, item 3 of
+    ''' a page lands at y = 20 + 3 * ItemHeight. The list box's own font is used, so printed
+    ''' spacing matches the screen. An item that would pass the margin starts the next page.
     ''' </summary>
     Private Sub PrintVoucherList(sender As Object, e As PrintPageEventArgs) Handles VoucherPrintDocument.PrintPage
         Dim x As Integer = 30
         Dim y As Integer = 20
-        Dim startIndex As Integer = 0
+        Dim startIndex As Integer = _printIndex
+        _printIndex = 0
         For index As Integer = startIndex To ItemsListBox.Items.Count - 1
+            If y + ItemsListBox.ItemHeight > e.MarginBounds.Bottom AndAlso index > startIndex Then
+                _printIndex = index
+                e.HasMorePages = True
+                Return
+            End If
             e.Graphics.DrawString(ItemsListBox.Items(index).ToString(), ItemsListBox.Font, Brushes.Black, x, y)
             y = y + ItemsListBox.ItemHeight
         Next
@@ -39,9 +48,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ExportTextToFile(sender As Object, e As EventArgs) Handles ExportTextBox.TextChanged
-        ' Appends the whole box text on every change, so each edit adds another full copy to
-        ' rates.txt instead of replacing it.
-        My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\rates.txt", ExportTextBox.Text, True)
+        ' Writes the whole box text over rates.txt on every change.
+        My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\rates.txt", ExportTextBox.Text, False)
     End Sub
 
     Private Sub EmptyHandler(sender As Object, e As EventArgs)
@@ -59,7 +67,7 @@ Partial Public Class MainForm
             Console.WriteLine(command.ExecuteScalar())
             ' ExecuteScalar sends the command to the router again here. The Console line above was
             ' a separate round trip.
-            FooterLabel.Text = My.Forms.LoginForm.LoginTextBox.Text + "@" + My.Forms.LoginForm.HostTextBox.Text + " Port: " +
+            FooterLabel.Text = My.Forms.LoginForm.LoginTextBox.Text + "@" + My.Forms.LoginForm.HostTextBox.Text + " Port: " + My.Forms.LoginForm.PortTextBox.Text + " " +
                                                      command.ExecuteScalar().ToString + ""
         Catch ex As Exception
             MsgBox(ex.Message())
@@ -135,11 +143,11 @@ Partial Public Class MainForm
     Private Sub LoadSerialNumber()
         Try
 
-            Dim command = _tikConnection.CreateCommandAndParameters("/interface/monitor-traffic", "once", "")
+            Dim command = _tikConnection.CreateCommandAndParameters("/system/routerboard/print")
 
             Console.WriteLine(command.ExecuteScalar())
 
-            SerialLabel.Text = command.ExecuteScalar().ToString
+            SerialLabel.Text = command.ExecuteList().First().GetResponseField("serial-number")
 
         Catch ex As Exception
 
@@ -182,9 +190,11 @@ Partial Public Class MainForm
     End Sub
 
     Public Sub RefreshUsers()
-        ' Only the list view is cleared. The three combo boxes below keep their old names and gain
-        ' duplicates on every call.
+        ' The list view and two of the combo boxes below are cleared; the dialog's combo is
+        ' cleared by its own Load.
         ActiveListView.Items.Clear()
+        ColumnCombo.Items.Clear()
+        ComboBox01.Items.Clear()
         'Cari data hotspot profile
         Try
 

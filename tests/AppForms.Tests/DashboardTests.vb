@@ -16,7 +16,7 @@ Public Class DashboardTests
                 Assert.Same(main.DetailsTab, main.MainTabs.SelectedTab)
                 ' RefreshResourceInfo runs twice and its command is a hidden string.
                 Assert.Equal({EmptyCommand, EmptyCommand}, h.Messages)
-                Assert.Equal({"no", "ether1", "ether1", "all", "12:34:56", "carol", "carol789", "default"},
+                Assert.Equal({"no", "STUB0001", "ether1", "all", "12:34:56", "carol", "carol789", "default"},
                              {main.BoardLabel.Text, main.SerialLabel.Text, main.RouterOsLabel.Text, main.GreetingLabel.Text,
                               main.IdentityLabel.Text, main.ResourceNameLabel.Text, main.MedianLabel.Text, main.CaptionLabel.Text})
                 ' Every seeded user has a comment, none equals the hidden voucher comment.

@@ -11,6 +11,10 @@ Public Class LoginTests
                 Assert.Equal(Harness.Password, Harness.Forms.LoginForm.PasswordTextBox.Text)
                 Assert.Equal(CStr(h.Router.Port), Harness.Forms.LoginForm.PortTextBox.Text)
                 Assert.Empty(h.Messages)
+                ' The header with the exit button sits above the login panel, inside the borderless window.
+                Dim login = Harness.Forms.LoginForm
+                Assert.Equal(0, login.FooterPanel.Top)
+                Assert.True(login.LoginPanel.Top >= login.FooterPanel.Bottom AndAlso login.LoginPanel.Bottom <= login.ClientSize.Height)
             End Sub)
     End Sub
 
@@ -22,9 +26,23 @@ Public Class LoginTests
                 Assert.Equal({"BERHASIL"}, h.Messages)
                 Assert.False(Harness.Forms.LoginForm.Visible)
                 Assert.True(main.Visible)
-                Assert.Equal("admin@127.0.0.1 Port: MikroTik-Stub", main.FooterLabel.Text)
+                Assert.Equal("admin@127.0.0.1 Port: " & h.Router.Port & " MikroTik-Stub", main.FooterLabel.Text)
                 Assert.Contains("Remote text", main.RemoteTextBox.Text)
                 Assert.EndsWith(": Connected", File.ReadAllLines(Path.Combine(Harness.StartupPath, "log.txt")).Last())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnUnreachableRemoteTextOnlyShowsItsErrorAndTheMainWindowLoads()
+        Harness.Run(
+            Sub(h)
+                Harness.Settings("RemoteTextUrl") = "http://127.0.0.1:" & Harness.FreePort() & "/remote.txt"
+                Harness.Settings.NamaOutlet = "Outlet C"
+                Dim main = h.LogIn()
+                Assert.Equal(2, h.Messages.Count)
+                Assert.Equal("BERHASIL", h.Messages(0))
+                Assert.True(main.Visible)
+                Assert.Equal("Outlet C", main.OutletNameBox.Text)
             End Sub)
     End Sub
 
