@@ -10,7 +10,7 @@ router=$!
 python3 -m http.server 8000 --bind 127.0.0.1 --directory stubs/web > /dev/null 2>&1 &
 web=$!
 trap 'kill $router $web 2> /dev/null' EXIT
-export PATH="$PWD/stubs:$PATH" MONO_IOMAP=all LANG=en_CA.UTF-8
+export PATH="$PWD/stubs:$PATH" MONO_IOMAP=all
 sleep 1
 if [ -n "$DISPLAY" ]; then
   mono src/bin/Debug/net48/AppForms.exe

@@ -83,7 +83,7 @@ Partial Class MainForm
     ''' decides its text.
     ''' </summary>
     Private Sub AppendSuffixFromBase(sender As Object, e As EventArgs) Handles BaseCombo.SelectedIndexChanged
-        If BaseCombo.Text Then
+        If BaseCombo.Text <> "" Then
             OutputBox.Text = BaseCombo.Text & StringConstants.GetString(5784)
         Else
             OutputBox.Clear()
@@ -91,7 +91,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub AppendSuffix(sender As Object, e As EventArgs) Handles FilterFieldComboBox.SelectedIndexChanged
-        If FilterFieldComboBox.Text Then
+        If FilterFieldComboBox.Text <> "" Then
             OutputBox.Text = FilterFieldComboBox.Text & StringConstants.GetString(6926)
         Else
             OutputBox.Clear()
@@ -99,7 +99,7 @@ Partial Class MainForm
     End Sub
 
     Private Sub AppendPrefix(sender As Object, e As EventArgs) Handles EncodingComboBox.SelectedIndexChanged
-        If EncodingComboBox.Text Then
+        If EncodingComboBox.Text <> "" Then
             OutputBox.Text = EncodingComboBox.Text & StringConstants.GetString(6318)
         Else
             OutputBox.Clear()

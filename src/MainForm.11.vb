@@ -20,11 +20,13 @@ Partial Public Class MainForm
         ' the assignment and comparisons throw. For example, "12000" gives a gauge value of 12000
         ' and a red colour without blinking.
         ProgressRing.Value = Label06.Text
+        ClockTimer.Enabled = False
         ' Thresholds are tested from highest to lowest, so the first match wins. Reordering them
         ' would let a smaller threshold catch larger values.
         If Label06.Text >= 50000 Then
             ProgressRing.ProgressColor = Color.Red
-            ' Only values of 50000 or more start ClockTimer, which makes this gauge blink.
+            ' Only values of 50000 or more start ClockTimer, which makes this gauge blink; it is
+            ' stopped above on every visit.
             ClockTimer.Enabled = True
         ElseIf Label06.Text >= 10000 Then
             ProgressRing.ProgressColor = Color.Red
@@ -38,6 +40,7 @@ Partial Public Class MainForm
         ' This gauge uses the same conversion and thresholds, but AnimationTimer drives its
         ' blinking.
         SecondaryProgress.Value = Label05.Text
+        AnimationTimer.Enabled = False
         If Label05.Text >= 50000 Then
             SecondaryProgress.ProgressColor = Color.Red
             AnimationTimer.Enabled = True
@@ -53,6 +56,7 @@ Partial Public Class MainForm
         ' This gauge uses the same conversion and thresholds, but RefreshTimer drives its
         ' blinking.
         TertiaryProgress.Value = Label04.Text
+        RefreshTimer.Enabled = False
         If Label04.Text >= 50000 Then
             TertiaryProgress.ProgressColor = Color.Red
             RefreshTimer.Enabled = True
@@ -71,11 +75,16 @@ Partial Public Class MainForm
 
 #Region "GO TO PAGES"
     Private Sub OnSubmitClicked(sender As Object, e As EventArgs) Handles SubmitButton.Click
-        ' A non-empty outlet name blocks this page. The lists are loaded only when the box is
-        ' empty.
+        ' A non-empty outlet name blocks this page until the user disconnects. The lists are
+        ' loaded only when the box is empty.
         If OutletNameBox.Text <> "" Then
             MsgBox("Please Disconnect Connection First to Server Before accessing this Page!", MsgBoxStyle.Information)
             Dim answer = MsgBox("Do you want disconnect the connection?", MsgBoxStyle.YesNo)
+            ' Yes clears the outlet name, which unblocks the page, and opens it.
+            If answer = MsgBoxResult.Yes Then
+                OutletNameBox.Clear()
+                OnSubmitClicked(sender, e)
+            End If
         Else
             MainTabs.SelectedTab = AdvancedTabPage2
             ' These combos are cleared before the loaders run, so each visit starts from empty
@@ -276,10 +285,12 @@ Partial Public Class MainForm
 #Region "CONNECT & DISCONNECT FROM SERVER"
     Private Sub OnResetClicked(sender As Object, e As EventArgs) Handles ResetButton.Click
         ApplyRuleChanges()
+        HotspotUserListView.Items.Clear()
         LoadHotspotUsers()
     End Sub
     Private Sub OnRecalculateClicked(sender As Object, e As EventArgs) Handles RecalculateButton.Click
         ApplyRuleChangesPaired()
+        HotspotUserListView.Items.Clear()
         LoadHotspotUsers()
     End Sub
     Private Sub OnCancelClicked(sender As Object, e As EventArgs) Handles PrintMenuItem.Click

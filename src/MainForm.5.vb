@@ -13,11 +13,10 @@ Partial Public Class MainForm
     Private Sub ExecuteButton_Click(sender As Object, e As EventArgs) Handles RefreshTimer2.Tick
         Dim str_Code As String = ""
         Dim str_CodePassword As String = ""
-        ' In .NET custom formats, "/" and ":" become the current culture's date and time
-        ' separators. The folder and file names built from these strings therefore follow the
-        ' machine's regional settings.
-        Dim dateNow As String = Date.Now.ToString("dd/MM/yyyy")
-        Dim timeNow As String = Date.Now.ToString("HH:mm:ss")
+        ' The separators are plain "-": "/" and ":" would become the culture's separators, which
+        ' can't stand in folder and file names.
+        Dim dateNow As String = Date.Now.ToString("dd-MM-yyyy")
+        Dim timeNow As String = Date.Now.ToString("HH-mm-ss")
 
         ' The history folder is keyed by the time of this tick. CreateDirectory also creates the
         ' "History Vouchers" parent if it is missing.
@@ -128,7 +127,7 @@ Partial Public Class MainForm
                     Dim count As Integer = 0
                     ' A cryptographic generator supplies the character indices, so codes cannot be
                     ' predicted from earlier ones.
-                    Dim rndNumber As New RNGCryptoServiceProvider()
+                    Using rndNumber As New RNGCryptoServiceProvider()
                     Dim RandPassword As String = ""
                     Dim RandCode As String = ""
                     Dim FinalCode As String = ""
@@ -164,6 +163,7 @@ Partial Public Class MainForm
                         count = count + 1
 
                     End While
+                    End Using
 
                     ' One log line is appended per voucher, holding a timestamp, prefix plus code,
                     ' the second code and the ColumnCombo value.
@@ -228,10 +228,10 @@ Partial Public Class MainForm
                                             Replace("#Customer?", "").
                                             Replace("#Date", LimitBox.Text).
                                             Replace("#Address", FilterComboBox.Text).
+                                            Replace("#PriceProfit", TextBoxFour.Text).
                                             Replace("#Price", OutletNameBox.Text).
                                             Replace("#ProfitTimeText", OutputBox.Text).
                                             Replace("#NameShop", TextBoxSix.Text).
-                                            Replace("#PriceProfit", TextBoxFour.Text).
                                             Replace("#Total", KeyBox.Text).
                                             Replace("#SMS_Design", ProfileDetailTextBox.Text) + vbCrLf
 
@@ -354,7 +354,9 @@ Partial Public Class MainForm
 
                             ' Errors from the router are reported here so the tick can still reach
                             ' the decrement and the file append below.
+                            RefreshTimer2.Enabled = False
                             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
+                            RefreshTimer2.Enabled = True
 
                         End Try
 
@@ -410,10 +412,10 @@ Partial Public Class MainForm
                                             Replace("#Customer?", NameTextbox.Text & TextBoxEighteen.Text).
                                             Replace("#Date", LimitBox.Text).
                                             Replace("#Address", FilterComboBox.Text).
+                                            Replace("#PriceProfit", TextBoxFour.Text).
                                             Replace("#Price", OutletNameBox.Text).
                                             Replace("#ProfitTimeText", OutputBox.Text).
                                             Replace("#NameShop", TextBoxSix.Text).
-                                            Replace("#PriceProfit", TextBoxFour.Text).
                                             Replace("#Total", KeyBox.Text).
                                             Replace("#SMS_Design", ProfileDetailTextBox.Text) + vbCrLf
 
@@ -525,7 +527,9 @@ Partial Public Class MainForm
 
                         Catch ex As Exception
 
+                            RefreshTimer2.Enabled = False
                             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
+                            RefreshTimer2.Enabled = True
 
                         End Try
 
@@ -581,10 +585,10 @@ Partial Public Class MainForm
                                             Replace("#Customer?", ConnectionPasswordBox.Text).
                                             Replace("#Date", LimitBox.Text).
                                             Replace("#Address", FilterComboBox.Text).
+                                            Replace("#PriceProfit", TextBoxFour.Text).
                                             Replace("#Price", OutletNameBox.Text).
                                             Replace("#ProfitTimeText", OutputBox.Text).
                                             Replace("#NameShop", TextBoxSix.Text).
-                                            Replace("#PriceProfit", TextBoxFour.Text).
                                             Replace("#Total", KeyBox.Text).
                                             Replace("#SMS_Design", ProfileDetailTextBox.Text) + vbCrLf
 
@@ -697,16 +701,21 @@ Partial Public Class MainForm
 
                         Catch ex As Exception
 
+                            RefreshTimer2.Enabled = False
                             MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
+                            RefreshTimer2.Enabled = True
 
                         End Try
 
                     End If
 
                 Catch ex As Exception
-                    ' Any failure in generation, listing or template filling ends up here. The
-                    ' decrement below still runs, so a failed voucher is counted as done.
+                    ' Any failure in generation, listing or template filling ends up here. The timer
+                    ' pauses while the box is open, so no tick runs inside it. The decrement below
+                    ' still runs, so a failed voucher is counted as done.
+                    RefreshTimer2.Enabled = False
                     MsgBox(ex.Message, MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
+                    RefreshTimer2.Enabled = True
                 End Try
 
                 ' The text is converted to a number, reduced by one and stored back as text. For
@@ -720,10 +729,10 @@ Partial Public Class MainForm
         ' This runs on every tick, including ticks that only showed a validation message.
         Try
 
-            ' The current TargetBox text is appended to Active List.txt, not written over it. Any
-            ' file error is swallowed, so the timer keeps running.
+            ' Active List.txt is written over with the current TargetBox text. Any file error is
+            ' swallowed, so the timer keeps running.
             My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\Active List.txt",
-                                                TargetBox.Text, True)
+                                                TargetBox.Text, False)
 
         Catch ex As Exception
 

@@ -18,15 +18,6 @@ Public Class VoucherTests
         Loop
     End Sub
 
-    ''' <summary>The text a file gained since it had the given length.</summary>
-    Private Shared Function Added(file As String, before As Long) As String
-        Return IO.File.ReadAllText(file).Substring(CInt(before))
-    End Function
-
-    Private Shared Function LengthOf(file As String) As Long
-        Return If(IO.File.Exists(file), New FileInfo(file).Length, 0)
-    End Function
-
     ''' <summary>Fills the generator's fields; the profile is typed, so no layout is read.</summary>
     Private Shared Sub FillGenerator(main As App.Forms.MainForm, length As String, quantity As String)
         main.NameTextbox.Text = "vc"
@@ -44,14 +35,19 @@ Public Class VoucherTests
                 Dim main = h.LogIn()
                 h.Messages.Clear()
                 main.OutletNameBox.Text = "Outlet A"
+                h.YesNoAnswer = DialogResult.No
                 Harness.Click(main.SubmitButton)
                 Assert.Equal({"Please Disconnect Connection First to Server Before accessing this Page!", "Do you want disconnect the connection?"}, h.Messages)
                 Assert.NotSame(main.AdvancedTabPage2, main.MainTabs.SelectedTab)
+                Assert.Equal("Outlet A", main.OutletNameBox.Text)
 
+                ' Yes disconnects: the outlet name is cleared and the page opens.
                 h.Messages.Clear()
-                main.OutletNameBox.Text = ""
+                h.YesNoAnswer = DialogResult.Yes
                 Harness.Click(main.SubmitButton)
+                Assert.Equal("", main.OutletNameBox.Text)
                 Assert.Same(main.AdvancedTabPage2, main.MainTabs.SelectedTab)
+                h.Messages.RemoveRange(0, 2)
                 Dim profiles = {"default", "1hour", "1day"}
                 Assert.Equal(profiles, main.ColumnCombo.Items.Cast(Of String))
                 Assert.Equal(profiles, main.ModeCombo.Items.Cast(Of String))
@@ -68,11 +64,12 @@ Public Class VoucherTests
     Public Sub GenerateBuildsSendsAndSavesOneVoucherATickUntilTheQuantityIsDone()
         Harness.Run(
             Sub(h)
+                ' A culture whose date and time separators are "/" and ":", which can't stand in file names.
+                Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
                 Dim main = h.LogIn()
                 h.Messages.Clear()
                 Dim dir = Harness.StartupPath
                 Dim rates = Path.Combine(dir, "rates.txt"), active = Path.Combine(dir, "Active List.txt")
-                Dim ratesBefore = LengthOf(rates), activeBefore = LengthOf(active)
                 Dim started = DateTime.Now.AddSeconds(-1)
                 main.HeaderBox.Text = "<h>"
                 main.QR11Box.Text = "[#Money|#Customer?]"
@@ -97,13 +94,13 @@ Public Class VoucherTests
                 Assert.All(sent, Sub(r) Assert.Equal("1hour no", r.GetResponseField("profile") & " " & r.GetResponseField("disabled")))
                 Assert.Equal("<h>[vc|]" & vbCrLf & "[vc|]" & vbCrLf & "<f>", main.TargetBox.Text)
                 Assert.Equal(2, Regex.Matches(main.ExportTextBox.Text, "\*\*\*\*\* Start vc & Usermame:  Change by server \*\*\*\*\*, New Username/Code: & 1hour").Count)
-                Assert.EndsWith(main.ExportTextBox.Text, Added(rates, ratesBefore))
-                Assert.EndsWith(main.TargetBox.Text, Added(active, activeBefore))
+                Assert.Equal(main.ExportTextBox.Text, File.ReadAllText(rates))
+                Assert.Equal(main.TargetBox.Text, File.ReadAllText(active))
                 ' The history file sits in a folder named after the time of the last tick, with the date in its name.
                 Dim history = Directory.GetFiles(Path.Combine(dir, "History Vouchers"), "*.txt", SearchOption.AllDirectories).
                     Where(Function(f) File.GetLastWriteTime(f) >= started).Single()
                 Assert.Equal("Active list [" & Date.Today.ToString("dd-MM-yyyy") & "].txt", Path.GetFileName(history))
-                Assert.Matches("^\d\d:\d\d:\d\d$", Path.GetFileName(Path.GetDirectoryName(history)))
+                Assert.Matches("^\d\d-\d\d-\d\d$", Path.GetFileName(Path.GetDirectoryName(history)))
                 Assert.Equal(main.TargetBox.Text, File.ReadAllText(history))
             End Sub)
     End Sub
@@ -151,6 +148,23 @@ Public Class VoucherTests
     End Sub
 
     <Fact>
+    Public Sub WordPadRowsFillThePriceProfitTokenBeforeThePrice()
+        Harness.Run(
+            Sub(h)
+                Dim main = h.LogIn()
+                h.YesNoAnswer = DialogResult.No
+                main.QR21Box.Text = "[#PriceProfit|#Price]"
+                main.TextBoxFour.Text = "1500"
+                main.OutletNameBox.Text = "Shop"
+                FillGenerator(main, "0", "1")
+                Harness.Click(main.ExportButton)
+                main.CategoryCombo.Text = "WordPad + Text Files"
+                PumpUntil(Function() Not main.RefreshTimer2.Enabled, 6000)
+                Assert.Contains("[1500|Shop]", main.TargetBox.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CheckBoxesEnableTheirControlsAndTheCombosComposeTheOutputBox()
         Harness.Run(
             Sub(h)
@@ -163,8 +177,14 @@ Public Class VoucherTests
                 main.AddressTextBox.Text = "batch-"
                 main.LanguageComboBox.SelectedItem = "HOURS"
                 Assert.Equal("batch-HOURS", main.OutputBox.Text)
-                ' The day, hour and minute items are hidden strings (""), which "If combo.Text Then" can't read.
-                Assert.Throws(Of InvalidCastException)(Sub() main.BaseCombo.SelectedIndex = 0)
+                ' Each of these combos writes its text and its (hidden) suffix; an empty choice clears the box.
+                For Each combo In {main.BaseCombo, main.FilterFieldComboBox, main.EncodingComboBox}
+                    combo.Items.Add("2d")
+                    combo.SelectedItem = "2d"
+                    Assert.Equal("2d", main.OutputBox.Text)
+                    combo.SelectedIndex = 0
+                    Assert.Equal("", main.OutputBox.Text)
+                Next
                 main.EnableCheckBox.Checked = False
                 Assert.False(main.AddressTextBox.Enabled OrElse main.LanguageComboBox.Enabled OrElse main.EnableAdvancedCheckBox.Enabled)
                 Assert.Equal("", main.OutputBox.Text)
@@ -202,6 +222,20 @@ Public Class VoucherTests
                     Assert.Equal({True, True, False, True, False}, Enumerable.Range(0, 5).Select(inked))
                     Assert.False(Enumerable.Range(0, 30).Any(Function(x) page.GetPixel(x, 26).GetBrightness() < 0.5))
                 End Using
+                ' Items past the page's margin go on to the next pages, as many as fit on each.
+                main.ItemsListBox.Items.AddRange(Enumerable.Range(1, 20).Select(Function(i) CObj("line " & i)).ToArray())
+                Dim pages = 0, more = True
+                Do While more AndAlso pages < 50
+                    Using page As New Bitmap(400, 200), g = Graphics.FromImage(page)
+                        Dim area As New Rectangle(0, 0, 400, 200)
+                        Dim args As New PrintPageEventArgs(g, area, area, New PageSettings())
+                        GetType(PrintDocument).GetMethod("OnPrintPage", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.VoucherPrintDocument, {args})
+                        more = args.HasMorePages
+                        pages += 1
+                    End Using
+                Loop
+                Dim perPage = (200 - 20) \ main.ItemsListBox.ItemHeight
+                Assert.Equal(CInt(Math.Ceiling(24 / perPage)), pages)
             End Sub)
     End Sub
 
