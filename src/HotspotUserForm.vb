@@ -229,10 +229,10 @@ Public Class HotspotUserForm
         ' currently on the router.
         MainForm.RefreshHotspotUserList()
         Dim user As String = UserTextBox.Text
-        ' FindItemWithText runs a prefix search that also looks at sub-items. Entering "guest1" is
-        ' refused when "guest10" already exists, and so is any text that begins a value in another
-        ' column.
-        Dim result As ListViewItem = MainForm.HotspotUserListView.FindItemWithText(user, True, 0, True)
+        ' FindItemWithText matches whole texts and also looks at sub-items. Entering "guest1" is
+        ' not refused when only "guest10" exists, but any text equal to a value in another column
+        ' is.
+        Dim result As ListViewItem = MainForm.HotspotUserListView.FindItemWithText(user, True, 0, False)
         If Not result Is Nothing Then
             MessageBox.Show("User already Exist in List.")
             Return
@@ -255,13 +255,11 @@ Public Class HotspotUserForm
             If LimitCheckBox.Checked = True Then
                 ' Choosing "all" leaves the server parameter out of the command.
                 If (ServerComboBox.Text = "all") Then
-                    ' shared-users is the limit text followed directly by the unit text. A limit
-                    ' of "2" with unit "00:30:00" gives "200:30:00", and a limit of "3" with the
-                    ' untouched unit gives "3Unlimited".
-                    Dim testCmd As ITikCommand = connection.CreateCommandAndParameters("/ip/hotspot/user/add", "comment", UserTextBox.Text, "name", UserTextBox.Text, "password", PasswordTextBox.Text, "profile", ProfileComboBox.Text, "shared-users", LimitTextBox.Text & LimitUnitComboBox.Text)
+                    ' shared-users is the limit text alone.
+                    Dim testCmd As ITikCommand = connection.CreateCommandAndParameters("/ip/hotspot/user/add", "comment", UserTextBox.Text, "name", UserTextBox.Text, "password", PasswordTextBox.Text, "profile", ProfileComboBox.Text, "shared-users", LimitTextBox.Text)
                     Console.WriteLine(testCmd.ExecuteScalar())
                 Else
-                    Dim testCmd As ITikCommand = connection.CreateCommandAndParameters("/ip/hotspot/user/add", "comment", UserTextBox.Text, "name", UserTextBox.Text, "password", PasswordTextBox.Text, "profile", ProfileComboBox.Text, "shared-users", LimitTextBox.Text & LimitUnitComboBox.Text, "server", ServerComboBox.Text)
+                    Dim testCmd As ITikCommand = connection.CreateCommandAndParameters("/ip/hotspot/user/add", "comment", UserTextBox.Text, "name", UserTextBox.Text, "password", PasswordTextBox.Text, "profile", ProfileComboBox.Text, "shared-users", LimitTextBox.Text, "server", ServerComboBox.Text)
                     Console.WriteLine(testCmd.ExecuteScalar())
                 End If
 
@@ -302,6 +300,10 @@ Public Class HotspotUserForm
 
     Private Sub CloseButton_Click(sender As Object, e As EventArgs) Handles CloseButton.Click
         Me.Close()
+    End Sub
+
+    Private Sub HotspotUserForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        connection.Dispose()
     End Sub
 
     ''' <summary>

@@ -141,6 +141,7 @@ End Sub
 
                     _tikConnection.CreateCommandAndParameters(ResourceStrings.GetString(13377), ResourceStrings.GetString(13418), item.SubItems(1).Text, ResourceStrings.GetString(13425), ResourceStrings.GetString(13352)).ExecuteNonQuery()
 
+                    HotspotUserListView.Items.Clear()
                     LoadHotspotUsers()
 
                 End If
@@ -166,6 +167,7 @@ End Sub
 
                     _tikConnection.CreateCommandAndParameters(ResourceStrings.GetString(13377), ResourceStrings.GetString(13418), item.SubItems(1).Text, ResourceStrings.GetString(13425), ResourceStrings.GetString(13359)).ExecuteNonQuery()
 
+                    HotspotUserListView.Items.Clear()
                     LoadHotspotUsers()
 
                 End If

@@ -65,10 +65,8 @@ Partial Public Class MainForm
                 item.SubItems.Add(FormatBytes(user.BytesIn))
                 item.SubItems.Add(FormatBytes(user.BytesOut))
                 item.SubItems.Add(user.Id)
-                ' This is set per row, so with no active sessions the label keeps its earlier
-                ' text.
-                DescriptionLabel2.Text = HotspotActiveListView.Items.Count & ResourceStrings.GetString(13364)
             Next user
+            DescriptionLabel2.Text = HotspotActiveListView.Items.Count & ResourceStrings.GetString(13364)
         Catch ex As Exception
             MsgBox(ex.Message, vbCritical)
         End Try
@@ -123,11 +121,11 @@ Partial Public Class MainForm
             Dim profiles = _tikConnection.LoadList(Of Ppp.PppProfile)()
             For Each profile As Ppp.PppProfile In profiles
                 ' The row is added before the name checks, so every profile appears and is
-                ' counted. Only a profile named by string 13488, and not by 13473, gets its
-                ' address, rate and id columns; all others stay name-only rows.
+                ' counted. The profiles named by strings 13473 and 13488 stay name-only rows; all
+                ' others get their address, rate and id columns.
                 Dim item As ListViewItem = ItemsListView.Items.Add(profile.Name)
                 If profile.Name = ResourceStrings.GetString(13473) Then Continue For
-                If profile.Name <> ResourceStrings.GetString(13488) Then Continue For
+                If profile.Name = ResourceStrings.GetString(13488) Then Continue For
                 item.SubItems.Add(profile.LocalAddress)
                 item.SubItems.Add(profile.RemoteAddress)
                 item.SubItems.Add(profile.RateLimit)

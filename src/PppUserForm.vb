@@ -14,21 +14,26 @@ Public Class PppUserForm
         ServiceComboBox.Items.Add("l2tp")
         ServiceComboBox.Items.Add("pppoe")
         ServiceComboBox.Items.Add("pptp")
-        ' CInt throws if the port field is not numeric.
-        connection.Open(My.Forms.LoginForm.HostTextBox.Text, CInt(My.Forms.LoginForm.PortTextBox.Text), My.Forms.LoginForm.LoginTextBox.Text, My.Forms.LoginForm.PasswordTextBox.Text)
-        Dim profiles As IEnumerable(Of PppProfile) = connection.LoadList(Of PppProfile)()
-        For Each profile As PppProfile In profiles
-            ' "default" and "default-encryption" are not added to the list; "default" stays only
-            ' as the preset text.
-            Select Case True
-                Case profile.Name = "default"
+        ' A non-numeric port (CInt) or a failed connection shows its message and leaves the
+        ' profile list empty.
+        Try
+            connection.Open(My.Forms.LoginForm.HostTextBox.Text, CInt(My.Forms.LoginForm.PortTextBox.Text), My.Forms.LoginForm.LoginTextBox.Text, My.Forms.LoginForm.PasswordTextBox.Text)
+            Dim profiles As IEnumerable(Of PppProfile) = connection.LoadList(Of PppProfile)()
+            For Each profile As PppProfile In profiles
+                ' "default" and "default-encryption" are not added to the list; "default" stays only
+                ' as the preset text.
+                Select Case True
+                    Case profile.Name = "default"
 
-                Case profile.Name = "default-encryption"
+                    Case profile.Name = "default-encryption"
 
-                Case Else
-                    Me.ProfileComboBox.Items.Add(profile.Name)
-            End Select
-        Next
+                    Case Else
+                        Me.ProfileComboBox.Items.Add(profile.Name)
+                End Select
+            Next
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Private Sub BackButton_Click(sender As Object, e As EventArgs) Handles BackButton.Click
@@ -38,14 +43,14 @@ Public Class PppUserForm
 
     Private Sub CreateButton_Click(sender As Object, e As EventArgs) Handles CreateButton.Click
         Dim itemText = UsernameTextBox.Text
-        ' Prefix search over items and subitems, so a name like "ab" is refused when "abc" already
-        ' exists.
-        Dim findItem = My.Forms.MainForm.HotspotUserListView.FindItemWithText(itemText, True, 0, True)
+        ' Whole-text search over the PPP secrets and their subitems, so "ab" is not refused when
+        ' only "abc" exists.
+        Dim findItem = My.Forms.MainForm.DetailsListView.FindItemWithText(itemText, True, 0, False)
         If Not findItem Is Nothing Then
             Dim dr = MessageBox.Show("Item found, useradd terminated!")
         Else
             Try
-                Dim command = connection.CreateCommandAndParameters("/ip/hotspot/user/add",
+                Dim command = connection.CreateCommandAndParameters("/ppp/secret/add",
                                                                     "name", UsernameTextBox.Text,
                                                                     "password", PasswordTextBox.Text,
                                                                     "profile", ProfileComboBox.Text,
@@ -58,7 +63,7 @@ Public Class PppUserForm
             End Try
             ' Runs after the Try block, so the list is reloaded and the dialog closed even when
             ' the add failed.
-            My.Forms.MainForm.RefreshHotspotUserList()
+            My.Forms.MainForm.RefreshPppSecretList()
             Me.Close()
         End If
     End Sub

@@ -3,7 +3,7 @@ Imports tik4net
 Public Class QueueForm
     ''' <summary>
     ''' One API connection per form instance; every method below reopens it with the sign-in details
-    ''' from LoginForm.
+    ''' from LoginForm, and closing the form disposes it.
     ''' </summary>
     Dim cn As ITikConnection = ConnectionFactory.CreateConnection(TikConnectionType.Api)
 
@@ -22,19 +22,21 @@ Public Class QueueForm
 
     Private Sub getlistprofile()
         Try
-            ' A non-numeric port makes CInt throw; the empty Catch then leaves the parent list
-            ' unfilled with no message.
+            ' A non-numeric port makes CInt throw; the Catch then shows why the parent list stays
+            ' empty.
+            ParentQueueComboBox.Items.Clear()
             cn.Open(LoginForm.HostTextBox.Text, CInt(LoginForm.PortTextBox.Text), LoginForm.LoginTextBox.Text, LoginForm.PasswordTextBox.Text)
 
             Dim cmd As ITikCommand = cn.CreateCommand("/queue/simple/print")
             Dim wis_ As IEnumerable(Of ITikReSentence) = cmd.ExecuteList
             For Each item As ITikReSentence In wis_
-                ' The list holds each queue's ".id" value, and the chosen text is what gets sent
-                ' as parent-queue.
-                ParentQueueComboBox.Items.Add(item.GetResponseField(".id"))
+                ' The list holds each queue's name, and the chosen text is what gets sent as
+                ' parent-queue.
+                ParentQueueComboBox.Items.Add(item.GetResponseField("name"))
 
             Next
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -50,12 +52,12 @@ Public Class QueueForm
 
             Next
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub ParentCheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles ParentCheckBox.CheckedChanged
-        ' Runs on every toggle, checked or unchecked, appending the router's queues to the
-        ' existing items each time.
+        ' Runs on every toggle, checked or unchecked, and reloads the router's queues each time.
         getlistprofile()
         If ParentCheckBox.Checked Then
             ParentQueueComboBox.Enabled = True
@@ -68,13 +70,17 @@ Public Class QueueForm
         Close()
     End Sub
 
+    Private Sub QueueForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        cn.Dispose()
+    End Sub
+
     Private Sub CreateButton_Click(sender As Object, e As EventArgs) Handles CreateButton.Click
         Dim comparetext As String = NameTextBox.Text
 
-        ' FindItemWithText matches by prefix and also checks subitems, so a name that only starts
-        ' an existing entry is rejected too.
+        ' FindItemWithText matches the whole profile name, so a name that only starts an existing
+        ' entry or equals another column is accepted.
         Dim findlistcomparetext As ListViewItem =
-        MainForm.ActiveListView.FindItemWithText(comparetext, True, 0)
+        MainForm.ActiveListView.FindItemWithText(comparetext, False, 0, False)
         If Not findlistcomparetext Is Nothing Then
             Dim resultCombine = MessageBox.Show("Looks like this name profile already in list.")
             Exit Sub
@@ -98,11 +104,11 @@ Public Class QueueForm
             ' Enabled mirrors ParentCheckBox.Checked, so this picks the command with a parent
             ' queue.
             If ParentQueueComboBox.Enabled = True Then
-                Dim cmd As ITikCommand = cn.CreateCommandAndParameters("/ip/hotspot/user/profile/add", New String(5) {"=name",
+                Dim cmd As ITikCommand = cn.CreateCommandAndParameters("/ip/hotspot/user/profile/add", New String(5) {"name",
                                                         NameTextBox.Text,
-                                                        "=parent-queue=",
+                                                        "parent-queue",
                                                         ParentQueueComboBox.Text,
-                                                        "=rate-limit=",
+                                                        "rate-limit",
                                                         RateUpTextBox.Text & "k/" & RateDownTextBox.Text & "k"
                                                         })
 
@@ -110,9 +116,9 @@ Public Class QueueForm
                 MainForm.ActiveListView.Items.Clear()
             Else
 
-                Dim cmd As ITikCommand = cn.CreateCommandAndParameters("/ip/hotspot/user/profile/add", New String(3) {"=name",
+                Dim cmd As ITikCommand = cn.CreateCommandAndParameters("/ip/hotspot/user/profile/add", New String(3) {"name",
                                                         NameTextBox.Text,
-                                                        "=rate-limit=",
+                                                        "rate-limit",
                                                         RateUpTextBox.Text & "k/" & RateDownTextBox.Text & "k"
                                                         })
                 Console.WriteLine(cmd.ExecuteScalar)
@@ -120,8 +126,10 @@ Public Class QueueForm
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            ' The form stays open with the user's input.
+            Return
         End Try
-        ' Runs whether or not the add failed, and the form closes either way.
+        ' Runs after a successful add, then the form closes.
         MainForm.LoadHotspotProfiles()
         Close()
     End Sub

@@ -55,31 +55,30 @@ Public Class UserManagerForm
         MainForm.LoadHotspotProfiles()
 
         Dim profilename = ProfileNameTextBox.Text
-        ' The last argument makes this a prefix search over items and subitems, so a name that
-        ' begins an existing entry, such as "1h" against "1hour", is rejected too.
-        Dim profileFind As ListViewItem = MainForm.ActiveListView.FindItemWithText(profilename, True, 0, True)
+        ' A whole-text search over the profile names, so a name that begins an existing entry,
+        ' such as "1h" against "1hour", is accepted.
+        Dim profileFind As ListViewItem = MainForm.ActiveListView.FindItemWithText(profilename, False, 0, False)
         If Not profileFind Is Nothing Then
             MessageBox.Show("Already Exists in Mikrotik!")
         Else
 
-            ' Any failure from here on, from the port conversion to the file write, is caught
-            ' silently. A profile already added on the router stays added, and the form still
-            ' closes.
+            ' Any failure from here on, from the port conversion to the file write, is shown and
+            ' keeps the form open. A profile already added on the router stays added.
             Try
 
                 APIcon.Open(LoginForm.HostTextBox.Text, CInt(LoginForm.PortTextBox.Text), LoginForm.LoginTextBox.Text, LoginForm.PasswordTextBox.Text)
 
-                ' Only "k" becomes "none". Any other text, including the "rate-limit" placeholder,
-                ' becomes "M". The overwritten combo text is then joined into rate-limit, e.g.
-                ' "512" & "M" & "/" & "2" & "M" gives "512M/2M".
+                ' "k" stays "k". Any other text, including the "rate-limit" placeholder, becomes
+                ' "M". The combo text is then joined into rate-limit, e.g. "512" & "M" & "/" & "2"
+                ' & "M" gives "512M/2M".
                 If UploadComboBox.Text = "k" = True Then
-                    UploadComboBox.Text = "none"
+                    UploadComboBox.Text = "k"
                 Else
                     UploadComboBox.Text = "M"
                 End If
 
                 If DownloadComboBox.Text = "k" = True Then
-                    DownloadComboBox.Text = "none"
+                    DownloadComboBox.Text = "k"
                 Else
                     DownloadComboBox.Text = "M"
                 End If
@@ -102,18 +101,17 @@ Public Class UserManagerForm
 
 
                     ' "address-list" is the default set on load, and it and an empty box both send
-                    ' no Address-list. Any other text is sent as Address-list with parent-queue
-                    ' none.
+                    ' no parent-queue. Any other text is sent as the parent-queue.
                     If ParentComboBox.Text = "address-list" Then
-                        Dim AddUser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Dim AddUser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
                         Console.WriteLine(AddUser.ExecuteScalar)
                         MainForm.TextBoxTwentyTwo.Clear()
                     ElseIf ParentComboBox.Text = "" Then
-                        Dim Testuser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Dim Testuser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
                         Console.WriteLine(Testuser.ExecuteScalar)
                         MainForm.TextBoxTwentyTwo.Clear()
                     Else
-                        Dim AddUser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text), "Address-list", ParentComboBox.Text, "parent-queue", "none")
+                        Dim AddUser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text), "parent-queue", ParentComboBox.Text)
                         Console.WriteLine(AddUser.ExecuteScalar)
                         MainForm.TextBoxTwentyTwo.Clear()
                     End If
@@ -130,16 +128,16 @@ Public Class UserManagerForm
                     End If
 
                     If ParentComboBox.Text = "address-list" Then
-                        Dim AddUsers As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Dim AddUsers As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
                         Console.WriteLine(AddUsers.ExecuteScalar)
                         MainForm.TextBoxTwentyTwo.Clear()
 
                     ElseIf ParentComboBox.Text = "" Then
-                        Dim Testuser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Dim Testuser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
                         Console.WriteLine(Testuser.ExecuteScalar)
                         MainForm.TextBoxTwentyTwo.Clear()
                     Else
-                        Dim AddUsers As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "proper-on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text), "Address-list", ParentComboBox.Text, "parent-queue", "none")
+                        Dim AddUsers As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text), "parent-queue", ParentComboBox.Text)
                         Console.WriteLine(AddUsers.ExecuteScalar)
                         MainForm.TextBoxTwentyTwo.Clear()
                     End If
@@ -153,6 +151,8 @@ Public Class UserManagerForm
                 MainForm.ActiveListView.Items.Clear()
                 MainForm.LoadHotspotProfiles()
             Catch ex As Exception
+                MsgBox(ex.Message)
+                Return
             End Try
 
             Me.Close()

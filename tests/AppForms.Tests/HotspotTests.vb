@@ -66,6 +66,8 @@ Public Class HotspotTests
                 Assert.Equal("*4", main.HotspotUserListView.Items(3).SubItems(8).Text)
                 Assert.Equal({"carol"}, main.HotspotUserListView.Items.Cast(Of ListViewItem).Where(Function(i) i.ForeColor = Color.Red).Select(Function(i) i.SubItems(1).Text))
                 Assert.Equal("4", main.ErrorLabel2.Text)
+                ' Bytes in and out of alice and bob, each size in its unit.
+                Assert.Equal({"512 KB", "4 MB", "2 MB", "16 MB"}, {1, 2}.SelectMany(Function(r) {6, 7}.Select(Function(c) main.HotspotUserListView.Items(r).SubItems(c).Text)))
                 Pick(main.HotspotUserListView, 1, "alice", "bob")
                 Assert.Equal("Selected:2 Items", main.NoteLabel.Text)
                 Harness.Click(main.CheckBoxTwo)
@@ -124,6 +126,8 @@ Public Class HotspotTests
                 Assert.True(AddUser(main, "plain", "all").IsDisposed)
                 Assert.True(main.CheckBoxTwo.Checked)
                 Assert.Contains("plain", Column(main.HotspotUserListView, 1))
+                ' A name that only begins a listed one is new.
+                Assert.True(AddUser(main, "ali", "all").IsDisposed)
                 AddUser(main, "limitall", "all", limit:=True)
                 AddUser(main, "limit1", "hotspot1", limit:=True)
                 AddUser(main, "upall", "all", uptime:=True)
@@ -131,12 +135,12 @@ Public Class HotspotTests
                 Assert.Empty(h.Messages)
                 Const U = "/ip/hotspot/user"
                 Assert.Equal({"all", "pw", "1hour", "plain", "", ""}, Fields(h, U, "plain", "server", "password", "profile", "comment", "limit-uptime", "shared-users"))
-                ' The texts are sent as the code builds them: limit then unit, and the three uptime parts with d, h, m.
-                Assert.Equal({"", "301:00:00", ""}, Fields(h, U, "limitall", "server", "shared-users", "limit-uptime"))
-                Assert.Equal({"hotspot1", "301:00:00"}, Fields(h, U, "limit1", "server", "shared-users"))
+                ' The limit alone is the shared-users count; the three uptime parts are sent as built, with d, h, m.
+                Assert.Equal({"", "3", ""}, Fields(h, U, "limitall", "server", "shared-users", "limit-uptime"))
+                Assert.Equal({"hotspot1", "3"}, Fields(h, U, "limit1", "server", "shared-users"))
                 Assert.Equal({"", "1d:00:00:00d02:00:00h0:30:00m", ""}, Fields(h, U, "upall", "server", "limit-uptime", "shared-users"))
                 Assert.Equal({"hotspot2"}, Fields(h, U, "up2", "server"))
-                Assert.Equal(9, main.HotspotUserListView.Items.Count)
+                Assert.Equal(10, main.HotspotUserListView.Items.Count)
             End Sub)
     End Sub
 
@@ -173,7 +177,7 @@ Public Class HotspotTests
                 Harness.Click(main.ResetButton)
                 Assert.Equal(5, h.Messages.Count)
                 Assert.Equal(before, h.Rows("/ip/hotspot/user").Select(Function(r) r.GetResponseField("name") & r.GetResponseField("disabled") & r.GetResponseField("uptime") & r.GetResponseField("bytes-in")))
-                Assert.Contains("bob", Column(main.HotspotUserListView, 1))
+                Assert.Equal({"admin", "alice", "bob", "carol"}, Column(main.HotspotUserListView, 1))
             End Sub)
     End Sub
 
@@ -214,9 +218,9 @@ Public Class HotspotTests
                 Dim queue = Harness.Forms.QueueForm
                 Assert.Equal({"none", "dhcp", "*1", "*2", "*3", "*4"}, queue.RemoteAddressComboBox.Items.Cast(Of String))
                 queue.ParentCheckBox.Checked = True
-                Assert.Equal({"*1", "*2"}, queue.ParentQueueComboBox.Items.Cast(Of String))
+                Assert.Equal({"queue-alice", "queue-lan"}, queue.ParentQueueComboBox.Items.Cast(Of String))
                 queue.NameTextBox.Text = "q1"
-                queue.ParentQueueComboBox.SelectedItem = "*2"
+                queue.ParentQueueComboBox.SelectedItem = "queue-lan"
                 queue.RateUpTextBox.Text = "512"
                 queue.RateDownTextBox.Text = "1024"
                 Harness.Click(queue.CreateButton)
@@ -225,7 +229,7 @@ Public Class HotspotTests
                 Harness.Forms.QueueForm.NameTextBox.Text = "q2"
                 Harness.Click(Harness.Forms.QueueForm.CreateButton)
                 Assert.Empty(h.Messages)
-                Assert.Equal({"*2", "512k/1024k"}, Fields(h, "/ip/hotspot/user/profile", "q1", "parent-queue", "rate-limit"))
+                Assert.Equal({"queue-lan", "512k/1024k"}, Fields(h, "/ip/hotspot/user/profile", "q1", "parent-queue", "rate-limit"))
                 Assert.Equal({"", "k/k"}, Fields(h, "/ip/hotspot/user/profile", "q2", "parent-queue", "rate-limit"))
                 Assert.Equal({"default", "1hour", "1day", "q1", "q2"}, Column(main.ActiveListView, 0))
                 Assert.Equal("5", main.HotspotProfileCountLabel.Text)
@@ -244,16 +248,24 @@ Public Class HotspotTests
                 manager.ProfileNameTextBox.Text = "um1"
                 manager.SharedTextBox.Text = "2"
                 manager.RateUpTextBox.Text = "1"
+                manager.UploadComboBox.SelectedItem = "k"
                 manager.RateDownTextBox.Text = "4"
+                manager.ParentComboBox.SelectedItem = "queue-lan"
                 manager.ValidityTextBox.Text = "30"
                 manager.ValueComboBox.SelectedItem = "day"
                 manager.PriceTextBox.Text = "5000"
                 Dim file = Path.Combine(Harness.StartupPath, "Temp", "um1Profilevchr.txt")
                 IO.File.Delete(file)
+                ' A failed add shows why and keeps the dialog with its input.
+                Harness.Forms.LoginForm.PortTextBox.Text = CStr(Harness.FreePort())
+                Harness.Click(manager.CreateButton)
+                Assert.Single(h.Messages)
+                Assert.False(manager.IsDisposed)
+                h.Messages.Clear()
+                Harness.Forms.LoginForm.PortTextBox.Text = CStr(h.Router.Port)
                 Harness.Click(manager.CreateButton)
                 Assert.True(manager.IsDisposed)
-                ' The script goes out under the code's own key, proper-on-login.
-                Assert.Equal({"2", "1M/4M", ":log info 30k"}, Fields(h, "/ip/hotspot/user/profile", "um1", "shared-users", "rate-limit", "proper-on-login"))
+                Assert.Equal({"2", "1k/4M", ":log info 30k", "queue-lan"}, Fields(h, "/ip/hotspot/user/profile", "um1", "shared-users", "rate-limit", "on-login", "parent-queue"))
                 Assert.Equal({"5000", "30day"}, IO.File.ReadAllLines(file))
                 IO.File.Delete(file)
                 Assert.Equal({"default", "1hour", "1day", "um1"}, Column(main.ActiveListView, 0))
@@ -288,10 +300,9 @@ Public Class HotspotTests
                 Harness.Click(main.ProfileMenuItem)
                 Harness.Forms.UserManagerForm.ProfileNameTextBox.Text = "1hour"
                 Harness.Click(Harness.Forms.UserManagerForm.CreateButton)
-                ' The PPP add checks the hotspot user list, which the hotspot add above has loaded.
                 Harness.Click(main.SummaryTabButton)
                 Harness.Click(main.ReportThreeMenuItem)
-                Harness.Forms.PppUserForm.UsernameTextBox.Text = "bob"
+                Harness.Forms.PppUserForm.UsernameTextBox.Text = "pppuser1"
                 Harness.Click(Harness.Forms.PppUserForm.CreateButton)
                 Assert.Equal({"User already Exist in List.", "Looks like this name profile already in list.", "Already Exists in Mikrotik!", "Item found, useradd terminated!"}, h.Messages)
                 Assert.Equal({"admin", "alice", "bob", "carol"}, h.Names("/ip/hotspot/user"))

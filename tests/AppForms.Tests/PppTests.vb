@@ -56,28 +56,38 @@ Public Class PppTests
     End Sub
 
     <Fact>
-    Public Sub AddLoadsTheChoicesSendsTheAddAsWrittenAndReloadsTheUserList()
+    Public Sub AddLoadsTheChoicesSendsThePppSecretAndReloadsTheSecretList()
         Harness.Run(
             Sub(h)
-                ' The add checks the hotspot user list, which must be loaded: Mono's FindItemWithText throws on an empty list.
-                Dim main = h.LogIn()
-                Harness.Click(main.OptionsTabButton)
-                Harness.Click(main.CheckBoxTwo)
-                Harness.Click(main.SummaryTabButton)
+                Dim main = PppPage(h)
                 Harness.Click(main.ReportThreeMenuItem)
                 Dim dialog = Harness.Forms.PppUserForm
                 Assert.Equal({"10mbps", "20mbps"}, dialog.ProfileComboBox.Items.Cast(Of String))
                 Assert.Equal({"any", "vpn", "async", "l2tp", "pppoe", "pptp"}, dialog.ServiceComboBox.Items.Cast(Of String))
-                dialog.UsernameTextBox.Text = "pppnew"
+                ' A name that only begins a listed secret is new.
+                dialog.UsernameTextBox.Text = "pppuser"
                 dialog.PasswordTextBox.Text = "pw"
                 dialog.ProfileComboBox.SelectedItem = "20mbps"
                 dialog.ServiceComboBox.SelectedItem = "pppoe"
                 Harness.Click(dialog.CreateButton)
                 Assert.True(dialog.IsDisposed)
-                ' As written, the add goes to the hotspot users and the hotspot user list reloads.
-                Assert.Equal({"pw", "20mbps", "pppoe"}, Fields(h, "/ip/hotspot/user", "pppnew", "password", "profile", "service"))
-                Assert.Contains("pppnew", Column(main.HotspotUserListView, 1))
-                Assert.Equal({"BERHASIL"}, h.Messages)
+                Assert.Equal({"pw", "20mbps", "pppoe"}, Fields(h, "/ppp/secret", "pppuser", "password", "profile", "service"))
+                Assert.DoesNotContain("pppuser", h.Names("/ip/hotspot/user"))
+                Assert.Contains("pppuser", Column(main.DetailsListView, 1))
+                Assert.Empty(h.Messages)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddDialogShowsAFailedConnectionAndStillOffersTheServices()
+        Harness.Run(
+            Sub(h)
+                Dim main = PppPage(h)
+                Harness.Forms.LoginForm.PortTextBox.Text = CStr(Harness.FreePort())
+                Harness.Click(main.ReportThreeMenuItem)
+                Assert.Single(h.Messages)
+                Assert.True(Harness.Forms.PppUserForm.Visible)
+                Assert.Equal(6, Harness.Forms.PppUserForm.ServiceComboBox.Items.Count)
             End Sub)
     End Sub
 
@@ -88,6 +98,7 @@ Public Class PppTests
                 Dim main = PppPage(h)
                 Assert.Equal({"default", "default-encryption", "10mbps", "20mbps"}, Column(main.ItemsListView, 0))
                 Assert.Equal("4", main.PppProfileCountLabel.Text)
+                Assert.Equal({"10mbps", "192.0.2.1", "ppp-pool", "10M/10M"}, main.ItemsListView.Items(2).SubItems.Cast(Of ListViewItem.ListViewSubItem).Take(4).Select(Function(s) s.Text))
                 Pick(main.ItemsListView, 0, "10mbps", "20mbps")
                 Harness.Click(main.RemoveScheduleButton)
                 Assert.Empty(h.Messages)
