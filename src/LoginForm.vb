@@ -19,7 +19,7 @@ Public Class LoginForm
             Catch ex As WebException
             End Try
         Else
-            Dim answer As MsgBoxResult = MsgBox("Tidak Terkoneksi Internet! Aplikasi Ini Tidak Dapat Di Gunakan Tanpa Koneksi Internet Yang Aktif!")
+            MsgBox("Tidak Terkoneksi Internet! Aplikasi Ini Tidak Dapat Di Gunakan Tanpa Koneksi Internet Yang Aktif!")
         End If
 
         HostTextBox.Text = My.Settings.IpMikrotik
@@ -35,12 +35,12 @@ Public Class LoginForm
     Private Sub ConnectButton_Click(sender As Object, e As EventArgs) Handles ConnectButton.Click
         Try
             connection.Open(HostTextBox.Text, CInt(PortTextBox.Text), LoginTextBox.Text, PasswordTextBox.Text)
-            Dim message9 = MessageBox.Show("BERHASIL")
+            MessageBox.Show("BERHASIL")
             Me.Hide()
             My.Forms.MainForm.Show()
 
         Catch ex As Exception
-            Dim message10 = MessageBox.Show("CEK SETTING MIKROTIK")
+            MessageBox.Show("CEK SETTING MIKROTIK")
         End Try
 
     End Sub

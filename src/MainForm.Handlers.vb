@@ -55,7 +55,7 @@ Partial Class MainForm
         ' The outlet name is saved before the message box opens, so it stays saved even if the
         ' dialog is dismissed or fails.
         My.Settings.Save()
-        Dim result As DialogResult = MessageBox.Show(StringConstants.GetString(14206))
+        MessageBox.Show(StringConstants.GetString(14206))
     End Sub
 
     ''' <summary>

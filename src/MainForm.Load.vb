@@ -25,39 +25,39 @@ Partial Public Class MainForm
         ' "Connected" entry is written only after Open has returned.
         My.Computer.FileSystem.WriteAllText(Application.StartupPath & "\log.txt", DateTime.Now & ": Connected" & vbCrLf, True)
         FirstOptionCombo.Text = "ALL"
-        Dim allIndex = FirstOptionCombo.Items.Add("ALL")
-        Dim byWeekIndex = FirstOptionCombo.Items.Add("BY WEEK")
+        FirstOptionCombo.Items.Add("ALL")
+        FirstOptionCombo.Items.Add("BY WEEK")
         FirstOptionCombo.Items.Add("BY MONTH")
         FirstOptionCombo.Items.Add("WEEK DAY")
         FirstOptionCombo.Items.Add("MONTH DAY")
-        Dim sundayFirstIndex = CategoryComboBox.Items.Add("Sun-Mon-Tues-Wed-Thur-Fri-Sat")
-        Dim saturdayFirstIndex = CategoryComboBox.Items.Add("Sat-Sun-Mon-Tues-Wed-Thur-Fri")
-        Dim fridayFirstIndex = CategoryComboBox.Items.Add("Fri-Sat-Sun-Mon-Tues-Wed-Thur")
+        CategoryComboBox.Items.Add("Sun-Mon-Tues-Wed-Thur-Fri-Sat")
+        CategoryComboBox.Items.Add("Sat-Sun-Mon-Tues-Wed-Thur-Fri")
+        CategoryComboBox.Items.Add("Fri-Sat-Sun-Mon-Tues-Wed-Thur")
         SecondOptionCombo.Text = "ALL"
-        Dim secondAllIndex = SecondOptionCombo.Items.Add("ALL")
+        SecondOptionCombo.Items.Add("ALL")
         SecondOptionCombo.Items.Add("BY WEEK")
-        Dim secondByMonthIndex = SecondOptionCombo.Items.Add("BY MONTH")
+        SecondOptionCombo.Items.Add("BY MONTH")
         SecondOptionCombo.Items.Add("WEEK DAY")
         SecondOptionCombo.Items.Add("MONTH DAY")
         ComboBox03.Items.Add("TODAY")
-        Dim yesterdayIndex = ComboBox03.Items.Add("Yesterday")
-        Dim lastWeekIndex = ComboBox03.Items.Add("Last Week")
-        Dim lastMonthIndex = ComboBox03.Items.Add("Last Month")
-        Dim lastYearIndex = ComboBox03.Items.Add("Last Year")
-        Dim thisWeekIndex = ComboBox03.Items.Add("This Week")
-        Dim thisMonthIndex = ComboBox03.Items.Add("This Month")
-        Dim thisYearIndex = ComboBox03.Items.Add("This Year")
+        ComboBox03.Items.Add("Yesterday")
+        ComboBox03.Items.Add("Last Week")
+        ComboBox03.Items.Add("Last Month")
+        ComboBox03.Items.Add("Last Year")
+        ComboBox03.Items.Add("This Week")
+        ComboBox03.Items.Add("This Month")
+        ComboBox03.Items.Add("This Year")
         CategoryCombo.Text = "ALL"
-        Dim minutesIndex = CategoryCombo.Items.Add("MINUTES")
-        Dim hoursIndex = CategoryCombo.Items.Add("HOURS")
-        Dim daysIndex = CategoryCombo.Items.Add("DAYS")
-        Dim defaultIndex = CategoryCombo.Items.Add("DEFAULT")
+        CategoryCombo.Items.Add("MINUTES")
+        CategoryCombo.Items.Add("HOURS")
+        CategoryCombo.Items.Add("DAYS")
+        CategoryCombo.Items.Add("DEFAULT")
         LanguageComboBox.Text = "ALL"
         LanguageComboBox.Items.Add("MINUTES")
-        Dim languageHoursIndex = LanguageComboBox.Items.Add("HOURS")
-        Dim languageDaysIndex = LanguageComboBox.Items.Add("DAYS")
+        LanguageComboBox.Items.Add("HOURS")
+        LanguageComboBox.Items.Add("DAYS")
         ModeCombo.Text = "PHP"
-        Dim phpIndex = ModeCombo.Items.Add("PHP")
+        ModeCombo.Items.Add("PHP")
         LoadSystemInfo()
         AddressTextBox.Enabled = False
         LanguageComboBox.Enabled = False
@@ -108,10 +108,9 @@ Partial Public Class MainForm
     ''' </summary>
     Public Function FormatBytes(bytes As ULong) As String
         Try
-            Dim size = bytes
             ' Cases are tested in order and the first match wins, so exactly 1,000,000,000,000 is
             ' shown as TB. Zero matches no Case and returns an empty string.
-            Select Case size
+            Select Case bytes
                 Case Is >= 1000000000000
                     _numericSetting = bytes \ 1000000000000UL
                     Return FormatNumber(_numericSetting, 0) & " TB"

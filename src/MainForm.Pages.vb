@@ -143,7 +143,7 @@ Partial Public Class MainForm
         If FilesListView.SelectedItems.Count = 0 Then Return
         ' The path is the startup folder, then the directory chosen in the combo, then the file
         ' name from the item's first column.
-        Dim openedProcess As Process = Process.Start(Application.StartupPath + "\" + DirectoryComboBox.Text + "\" + FilesListView.SelectedItems(0).SubItems(0).Text)
+        Process.Start(Application.StartupPath + "\" + DirectoryComboBox.Text + "\" + FilesListView.SelectedItems(0).SubItems(0).Text)
     End Sub
     Private Sub UpdateFirstListCount(sender As Object, e As EventArgs) Handles FilesListView.SelectedIndexChanged
         VersionLabel2.Text = "Selected:" + CStr(FilesListView.SelectedItems.Count) + " Items"
@@ -152,7 +152,7 @@ Partial Public Class MainForm
         ' In VB an empty string compares equal to Nothing, so LoadFiles runs only when the
         ' directory box is empty.
         If DirectoryComboBox.Text <> Nothing Then
-            Dim result As DialogResult = MessageBox.Show("Sorry! You cannot modify inside user template folder! Try Modifying Network/Comments")
+            MessageBox.Show("Sorry! You cannot modify inside user template folder! Try Modifying Network/Comments")
         Else
             LoadFiles()
         End If
@@ -240,12 +240,11 @@ Partial Public Class MainForm
         ' The two values are joined into one line with no separator.
         lines(1) = TextBox02.Text + ComboBox02.Text
         lines(2) = ComboBox03.Text
-        Dim content As String() = lines
 
         ' The file name is _cachedText followed by the selected name and ".txt". Any existing file
         ' with that name is overwritten.
-        File.WriteAllLines(_cachedText + ComboBox01.Text + ".txt", content)
-        Dim result As DialogResult = MessageBox.Show("Voucher UI has been successfully generated!")
+        File.WriteAllLines(_cachedText + ComboBox01.Text + ".txt", lines)
+        MessageBox.Show("Voucher UI has been successfully generated!")
     End Sub
 #End Region
 
@@ -257,7 +256,7 @@ Partial Public Class MainForm
             TextBoxSix.Text = File.ReadAllLines(_cachedText + ColumnCombo.Text + ".txt")(1)
             SourceBox.Text = File.ReadAllLines(_cachedText + ColumnCombo.Text + ".txt")(2)
         Else
-            Dim result As MsgBoxResult = MsgBox("Sorry the selected template file is missing", MsgBoxStyle.Information)
+            MsgBox("Sorry the selected template file is missing", MsgBoxStyle.Information)
             ' When the template is missing, the combo is emptied and the user is sent back to
             ' ReportTabPage.
             ColumnCombo.Items.Clear()
@@ -276,7 +275,7 @@ Partial Public Class MainForm
     Private Sub OnLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles ProjectLink.LinkClicked
         ' Any failure to start the browser is swallowed, so the click then does nothing.
         Try 'Open Link!
-            Dim linkProcess As Process = Process.Start("https://projects.example/voucher-tool/")
+            Process.Start("https://projects.example/voucher-tool/")
         Catch
         End Try
     End Sub

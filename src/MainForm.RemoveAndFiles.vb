@@ -18,8 +18,7 @@ Partial Public Class MainForm
                                                           New String() {".id", item.SubItems(4).Text}).ExecuteNonQuery()
             Next
         Catch ex As Exception
-            ' Adding 16 to OkOnly gives the Critical (error) icon.
-            Dim answer = MsgBox(ex.Message, MsgBoxStyle.OkOnly + 16)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
         ' This runs on success and on failure, so the view matches what the router now holds.
         ActiveListView.Items.Clear()
@@ -34,7 +33,7 @@ Partial Public Class MainForm
                                                           New String() {".id", item.SubItems(6).Text}).ExecuteNonQuery()
             Next
         Catch ex As Exception
-            Dim answer = MsgBox(ex.Message, MsgBoxStyle.OkOnly + 16)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
         ' As above, the list is rebuilt even when a remove failed partway through.
         DetailsListView.Items.Clear()
@@ -48,7 +47,7 @@ Partial Public Class MainForm
                 New String() {"numbers", item.SubItems(0).Text}).ExecuteNonQuery()
             Next
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly + 16)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
         ' As above, the list is rebuilt even when a remove failed partway through.
         ItemsListView.Items.Clear()
@@ -76,7 +75,7 @@ Partial Public Class MainForm
                 End If
             Next
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly + 16)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 #End Region
@@ -99,7 +98,7 @@ Partial Public Class MainForm
                 FilterComboBox.SelectedIndex = 0
             End If
         Catch ex As Exception
-            Dim answer = MsgBox(ex.Message, MsgBoxStyle.OkOnly + 16)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -120,7 +119,7 @@ Partial Public Class MainForm
                 End If
             Next
         Catch ex As Exception
-            Dim answer = MsgBox(ex.Message, MsgBoxStyle.OkOnly + 16)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -129,17 +128,15 @@ Partial Public Class MainForm
             FilesListView.Items.Clear()
             For Each filePath As String In My.Computer.FileSystem.GetFiles(Application.StartupPath & StringConstants.GetString(11454) & DirectoryComboBox.Text)
                 Dim fileName As String = My.Computer.FileSystem.GetName(filePath)
-                Dim fileSize As String = CStr(My.Computer.FileSystem.GetFileInfo(filePath).Length)
+                Dim fileSize As ULong = My.Computer.FileSystem.GetFileInfo(filePath).Length
                 Dim itm As ListViewItem = FilesListView.Items.Add(fileName)
-                ' The size goes from Length to a string and back to ULong. For example, 2048 bytes
-                ' is passed as 2048.
-                itm.SubItems.Add(FormatBytes(CULng(fileSize)))
+                itm.SubItems.Add(FormatBytes(fileSize))
                 ' The count is rewritten on every file, so it ends at the total. With no files the
                 ' label keeps its previous text.
                 FileCountLabel.Text = CStr(FilesListView.Items.Count) & StringConstants.GetString(14091)
             Next
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.OkOnly + 16)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -150,11 +147,11 @@ Partial Public Class MainForm
                     New String() {".id", item.SubItems(1).Text, StringConstants.GetString(12311), StringConstants.GetString(11591), StringConstants.GetString(12224), ""})
                 cmd.ExecuteNonQuery()
                 ' A confirmation is shown after each selected user, not once per batch.
-                Dim result = MessageBox.Show(StringConstants.GetString(14106))
+                MessageBox.Show(StringConstants.GetString(14106))
                 HotspotUserListView.Items.Clear()
             Next
         Catch ex As Exception
-            Dim answer = MsgBox(ex.Message, MsgBoxStyle.OkOnly + 16)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -173,7 +170,7 @@ Partial Public Class MainForm
                 HotspotUserListView.Items.Clear()
             Next
         Catch ex As Exception
-            Dim answer = MsgBox(ex.Message, MsgBoxStyle.OkOnly + 16)
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

@@ -63,7 +63,7 @@ Partial Public Class MainForm
     Private Sub LoadSystemInfo()
         Try
 
-            Dim command = _tikConnection.CreateCommand("/system/identity/print", CType({}, ITikCommandParameter()))
+            Dim command = _tikConnection.CreateCommand("/system/identity/print")
             Console.WriteLine(command.ExecuteScalar())
             ' ExecuteScalar sends the command to the router again here. The Console line above was
             ' a separate round trip.
@@ -77,15 +77,15 @@ Partial Public Class MainForm
     Private Sub LoadIdentity()
         Try
 
-            Dim command = _tikConnection.CreateCommand("/system/clock/print", CType({}, ITikCommandParameter()))
-            Dim name = command.AddParameter("once", "")
+            Dim command = _tikConnection.CreateCommand("/system/clock/print")
+            command.AddParameter("once", "")
             Console.WriteLine(command.ExecuteScalar())
 
             IdentityLabel.Text = command.ExecuteScalar().ToString
 
         Catch ex As Exception
 
-            Dim result = MsgBox(ex.Message())
+            MsgBox(ex.Message())
         End Try
     End Sub
 
@@ -121,7 +121,7 @@ Partial Public Class MainForm
 
         Catch ex As Exception
 
-            Dim result = MsgBox(ex.Message())
+            MsgBox(ex.Message())
         End Try
     End Sub
 
@@ -136,7 +136,7 @@ Partial Public Class MainForm
 
         Catch ex As Exception
 
-            Dim result = MsgBox(ex.Message())
+            MsgBox(ex.Message())
         End Try
     End Sub
 
@@ -151,7 +151,7 @@ Partial Public Class MainForm
 
         Catch ex As Exception
 
-            Dim result = MsgBox(ex.Message())
+            MsgBox(ex.Message())
         End Try
     End Sub
 
@@ -166,7 +166,7 @@ Partial Public Class MainForm
 
         Catch ex As Exception
 
-            Dim result = MsgBox(ex.Message())
+            MsgBox(ex.Message())
         End Try
     End Sub
 
@@ -174,7 +174,7 @@ Partial Public Class MainForm
         'List profile
         Try
 
-            Dim command = _tikConnection.CreateCommand("/ip/hotspot/user/profile/print", CType({}, ITikCommandParameter()))
+            Dim command = _tikConnection.CreateCommand("/ip/hotspot/user/profile/print")
 
             For Each dr1 As ITikReSentence In command.ExecuteList
 
@@ -198,7 +198,7 @@ Partial Public Class MainForm
         'Cari data hotspot profile
         Try
 
-            Dim command = _tikConnection.CreateCommand("/ip/hotspot/user/profile/print", CType({}, ITikCommandParameter()))
+            Dim command = _tikConnection.CreateCommand("/ip/hotspot/user/profile/print")
 
             For Each dr1 As ITikReSentence In command.ExecuteList
 
@@ -208,7 +208,7 @@ Partial Public Class MainForm
             Next
         Catch ex As Exception
 
-            Dim hasil = MsgBox(ex.Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -216,11 +216,11 @@ Partial Public Class MainForm
 
         Try
 
-            Dim command = _tikConnection.CreateCommand("/ip/hotspot/user/profile/print", CType({}, ITikCommandParameter()))
+            Dim command = _tikConnection.CreateCommand("/ip/hotspot/user/profile/print")
 
             ' The filter uses whatever text is in ColumnCombo. If no profile matches, the loop
             ' never runs and ProfileDetailTextBox keeps its previous value.
-            Dim name = command.AddParameter("name", ColumnCombo.Text)
+            command.AddParameter("name", ColumnCombo.Text)
             For Each dr2 As ITikReSentence In command.ExecuteList
 
                 ProfileDetailTextBox.Text = dr2.GetResponseField("address-pool")
@@ -228,7 +228,7 @@ Partial Public Class MainForm
             Next
         Catch ex As Exception
 
-            Dim result = MsgBox(ex.Message)
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -21,7 +21,7 @@ Partial Public Class MainForm
         ' The history folder is keyed by the time of this tick. CreateDirectory also creates the
         ' "History Vouchers" parent if it is missing.
         If Not Directory.Exists(Application.StartupPath + "\History Vouchers\" + timeNow) Then
-            Dim volame = Directory.CreateDirectory(Application.StartupPath + "\History Vouchers\" + timeNow)
+            Directory.CreateDirectory(Application.StartupPath + "\History Vouchers\" + timeNow)
         End If
 
         ' The design templates are copied only when this folder has none yet, so repeated ticks in
@@ -80,9 +80,7 @@ Partial Public Class MainForm
         ElseIf NoteTextBox.Text = "" Then
             RefreshTimer2.Enabled = False
 
-            Dim dilog_Result As DialogResult
-
-            dilog_Result = MessageBox.Show("- Repeat Until Quantity Done must not be blank !")
+            MessageBox.Show("- Repeat Until Quantity Done must not be blank !")
         Else
 
             ' The timer is switched off only here, on a blank field above, or on a blank
@@ -130,7 +128,6 @@ Partial Public Class MainForm
                     Using rndNumber As New RNGCryptoServiceProvider()
                     Dim RandPassword As String = ""
                     Dim RandCode As String = ""
-                    Dim FinalCode As String = ""
 
                     ' ModeComboBox holds the number of characters per code, converted implicitly
                     ' from text. For example, "6" runs count 0 through 5 and yields six
@@ -181,17 +178,17 @@ Partial Public Class MainForm
                     If CategoryComboBox.Text = "What is the username only" Then
 
                         'Store the values in the ListView
-                        Dim myListViewItem = ItemsListBox.Items.Add(
+                        ItemsListBox.Items.Add(
                              "Username/Code : " &
                              NameTextbox.Text & TextBoxEighteen.Text
                                                 )
 
-                        Dim myListViewItem1 = ItemsListBox.Items.Add(
+                        ItemsListBox.Items.Add(
                             "Profile : " &
                             ColumnCombo.Text
                                                 )
 
-                        Dim myListViewItem2 = ItemsListBox.Items.Add(
+                        ItemsListBox.Items.Add(
                             ""
                                                 )
 
@@ -365,24 +362,24 @@ Partial Public Class MainForm
                     ElseIf CategoryComboBox.Text = "What is the password only" Then
 
                         'Store the values in the ListView
-                        Dim myListViewItem = ItemsListBox.Items.Add(
+                        ItemsListBox.Items.Add(
                                             "Username/Code : " &
                                             NameTextbox.Text & TextBoxEighteen.Text
                                             )
 
                         ' In this mode the displayed password is the full username, matching the
                         ' password sent to the router.
-                        Dim myListViewItem0 = ItemsListBox.Items.Add(
+                        ItemsListBox.Items.Add(
                                             "Password : " &
                                             NameTextbox.Text & TextBoxEighteen.Text
                                             )
 
-                        Dim myListViewItem1 = ItemsListBox.Items.Add(
+                        ItemsListBox.Items.Add(
                                             "Profile : " &
                                             ColumnCombo.Text
                                             )
 
-                        Dim myListViewItem2 = ItemsListBox.Items.Add(
+                        ItemsListBox.Items.Add(
                                             ""
                                             )
                         If CategoryCombo.Text = "Folder Create + Text Files" Then
@@ -538,22 +535,22 @@ Partial Public Class MainForm
                     ElseIf CategoryComboBox.Text = "Username & password are the same" Then
 
                         'Store the values in the ListView
-                        Dim myListViewItem = ItemsListBox.Items.Add(
+                        ItemsListBox.Items.Add(
                                             "Username/Code : " &
                                             NameTextbox.Text & TextBoxEighteen.Text
                                             )
 
                         ' Only this mode lists the separately generated code as the password.
-                        Dim myListViewItem0 = ItemsListBox.Items.Add(
+                        ItemsListBox.Items.Add(
                                             "Password : " &
                                             ConnectionPasswordBox.Text
                                             )
-                        Dim myListViewItem1 = ItemsListBox.Items.Add(
+                        ItemsListBox.Items.Add(
                                             "Profile : " &
                                             ColumnCombo.Text
                                             )
 
-                        Dim myListViewItem2 = ItemsListBox.Items.Add(
+                        ItemsListBox.Items.Add(
                                             ""
                                             )
                         If CategoryCombo.Text = "Folder Create + Text Files" Then

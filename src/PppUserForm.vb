@@ -47,7 +47,7 @@ Public Class PppUserForm
         ' only "abc" exists.
         Dim findItem = My.Forms.MainForm.DetailsListView.FindItemWithText(itemText, True, 0, False)
         If Not findItem Is Nothing Then
-            Dim dr = MessageBox.Show("Item found, useradd terminated!")
+            MessageBox.Show("Item found, useradd terminated!")
         Else
             Try
                 Dim command = connection.CreateCommandAndParameters("/ppp/secret/add",

@@ -82,7 +82,7 @@ Public Class QueueForm
         Dim findlistcomparetext As ListViewItem =
         MainForm.ActiveListView.FindItemWithText(comparetext, False, 0, False)
         If Not findlistcomparetext Is Nothing Then
-            Dim resultCombine = MessageBox.Show("Looks like this name profile already in list.")
+            MessageBox.Show("Looks like this name profile already in list.")
             Exit Sub
         End If
 

@@ -20,15 +20,15 @@ Public Class RechargeForm
                 Dim add As ITikCommand = connection.CreateCommandAndParameters("/ppp/profile/add", "name", RechargeTextBox.Text, "local-address", "", "remote-address", "")
                 add.ExecuteNonQuery()
 
-                Dim Dialog As DialogResult = MessageBox.Show("Profile Create!")
+                MessageBox.Show("Profile Create!")
 
             ElseIf SecondOptionCheckBox.Checked = True Then
                 Dim add As ITikCommand = connection.CreateCommandAndParameters("/ppp/profile/remove", "numbers", RechargeTextBox.Text)
                 add.ExecuteNonQuery()
 
-                Dim Dialog As DialogResult = MessageBox.Show("Profile Deleted!")
+                MessageBox.Show("Profile Deleted!")
             Else
-                Dim Dialog As DialogResult = MessageBox.Show("Please Select a pick Option")
+                MessageBox.Show("Please Select a pick Option")
             End If
 
         End Using

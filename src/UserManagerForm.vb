@@ -18,16 +18,16 @@ Public Class UserManagerForm
 
     Private Sub UserManagerForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ValueComboBox.Text = "validity"
-        Dim val = ValueComboBox.Items.Add("day")
-        Dim valHour = ValueComboBox.Items.Add("hour")
+        ValueComboBox.Items.Add("day")
+        ValueComboBox.Items.Add("hour")
 
         UploadComboBox.Text = "rate-limit"
-        Dim Desde = UploadComboBox.Items.Add("k")
+        UploadComboBox.Items.Add("k")
         UploadComboBox.Items.Add("M")
 
         DownloadComboBox.Text = "parent-queue"
         DownloadComboBox.Items.Add("k")
-        Dim Dataup = DownloadComboBox.Items.Add("M")
+        DownloadComboBox.Items.Add("M")
 
         Grab_parentq()
         ' This is set after the queue names load, so the placeholder is what Create sees when
