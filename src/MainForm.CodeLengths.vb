@@ -32,8 +32,8 @@ Partial Class MainForm
     Friend WithEvents ComboBox01 As System.Windows.Forms.ComboBox
     Friend WithEvents ComboBox02 As System.Windows.Forms.ComboBox
     Friend WithEvents LimitBox As System.Windows.Forms.TextBox
-    Friend WithEvents MenuItem01 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ClearButton As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnablePppSecretMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DisablePppSecretMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ColumnHeader04 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader05 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader06 As System.Windows.Forms.ColumnHeader
@@ -44,7 +44,6 @@ Partial Class MainForm
     Friend WithEvents RemoteTextBox As System.Windows.Forms.TextBox
     Friend WithEvents ProjectLink As System.Windows.Forms.LinkLabel
     Friend WithEvents MenuItem03 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RecalculateButton As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ColumnHeader18 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader19 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader20 As System.Windows.Forms.ColumnHeader

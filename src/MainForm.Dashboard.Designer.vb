@@ -17,11 +17,11 @@ Partial Class MainForm
     Friend WithEvents FooterPanel2 As Panel
     Friend WithEvents FooterLabel As Label
     Friend WithEvents RecordsBindingSource As BindingSource
-    Friend WithEvents MenuButton As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents TemplatesTabButton As Bunifu.Framework.UI.BunifuFlatButton
     Friend WithEvents ActionButton3 As Button
     Friend WithEvents MainTabs As TabControl
-    Friend WithEvents GeneralTab As TabPage
-    Friend WithEvents DetailsTab As TabPage
+    Friend WithEvents InfoTab As TabPage
+    Friend WithEvents DashboardTab As TabPage
     Friend WithEvents TotalLabel3 As Label
     Friend WithEvents CountLabel2 As Label
     Friend WithEvents CompletionProgress As Bunifu.Framework.UI.BunifuCircleProgressbar

@@ -223,7 +223,7 @@ Partial Class MainForm
     Friend WithEvents ColumnHeader32 As Windows.Forms.ColumnHeader
     Friend WithEvents Label87 As Windows.Forms.Label
     Friend WithEvents CmsOldVoucher As Windows.Forms.ContextMenuStrip
-    Friend WithEvents PrintMenuItem As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DisableUserMenuItem As Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label91 As Windows.Forms.Label
     Friend WithEvents ColumnHeader27 As Windows.Forms.ColumnHeader
     Friend WithEvents TbRowQr12 As Windows.Forms.TextBox
@@ -326,10 +326,10 @@ Partial Class MainForm
     Private Sub InitializeComponent()
         Me._components = New System.ComponentModel.Container()
         Me.MainTabs = New System.Windows.Forms.TabControl()
-        Me.GeneralTab = New System.Windows.Forms.TabPage()
+        Me.InfoTab = New System.Windows.Forms.TabPage()
         Me.RemoteTextBox = New System.Windows.Forms.TextBox()
         Me.ProjectLink = New System.Windows.Forms.LinkLabel()
-        Me.DetailsTab = New System.Windows.Forms.TabPage()
+        Me.DashboardTab = New System.Windows.Forms.TabPage()
         Me.CountLabel2 = New System.Windows.Forms.Label()
         Me.BoardLabel = New System.Windows.Forms.Label()
         Me.AverageLabel = New System.Windows.Forms.Label()
@@ -374,7 +374,7 @@ Partial Class MainForm
         Me.HintLabel2 = New System.Windows.Forms.Label()
         Me.Label05 = New System.Windows.Forms.Label()
         Me.InfoLabel = New System.Windows.Forms.Label()
-        Me.AdvancedTabPage2 = New System.Windows.Forms.TabPage()
+        Me.VoucherTab = New System.Windows.Forms.TabPage()
         Me.OptionsTabControl = New System.Windows.Forms.TabControl()
         Me.LogTabPage = New System.Windows.Forms.TabPage()
         Me.CountLabel = New System.Windows.Forms.Label()
@@ -410,7 +410,7 @@ Partial Class MainForm
         Me.StatusLabel2 = New System.Windows.Forms.Label()
         Me.EncodingComboBox = New System.Windows.Forms.ComboBox()
         Me.ItemsListBox = New System.Windows.Forms.ListBox()
-        Me.ExportButton = New Bunifu.Framework.UI.BunifuFlatButton()
+        Me.GenerateButton = New Bunifu.Framework.UI.BunifuFlatButton()
         Me.PrintButton = New Bunifu.Framework.UI.BunifuFlatButton()
         Me.SettingsTabPage2 = New System.Windows.Forms.TabPage()
         Me.Label09 = New System.Windows.Forms.Label()
@@ -422,7 +422,7 @@ Partial Class MainForm
         Me.PathColumnHeader = New System.Windows.Forms.ColumnHeader()
         Me.FileCountLabel = New System.Windows.Forms.Label()
         Me.VersionLabel2 = New System.Windows.Forms.Label()
-        Me.TabPageTwo = New System.Windows.Forms.TabPage()
+        Me.HotspotTab = New System.Windows.Forms.TabPage()
         Me.TabControlOne = New System.Windows.Forms.TabControl()
         Me.TabPageThree = New System.Windows.Forms.TabPage()
         Me.HotspotActiveListView = New System.Windows.Forms.ListView()
@@ -464,7 +464,7 @@ Partial Class MainForm
         Me.HotspotProfileIdColumnHeader = New System.Windows.Forms.ColumnHeader()
         Me.HotspotProfileCountLabel = New System.Windows.Forms.Label()
         Me.PathLabel = New System.Windows.Forms.Label()
-        Me.GeneralTabPage2 = New System.Windows.Forms.TabPage()
+        Me.PppTab = New System.Windows.Forms.TabPage()
         Me.MainTabControl2 = New System.Windows.Forms.TabControl()
         Me.AdvancedTabPage = New System.Windows.Forms.TabPage()
         Me.PppActiveListView = New System.Windows.Forms.ListView()
@@ -496,7 +496,7 @@ Partial Class MainForm
         Me.PppProfileIdColumnHeader = New System.Windows.Forms.ColumnHeader()
         Me.PppProfileCountLabel = New System.Windows.Forms.Label()
         Me.MessageLabel = New System.Windows.Forms.Label()
-        Me.ReportTabPage = New System.Windows.Forms.TabPage()
+        Me.VoucherLayoutTab = New System.Windows.Forms.TabPage()
         Me.Label01 = New System.Windows.Forms.Label()
         Me.Label02 = New System.Windows.Forms.Label()
         Me.Label03 = New System.Windows.Forms.Label()
@@ -524,12 +524,12 @@ Partial Class MainForm
         Me.PageBreakBox = New System.Windows.Forms.TextBox()
         Me.SaveHtmlButton = New System.Windows.Forms.Button()
         Me.ExportReportButton = New System.Windows.Forms.Button()
-        Me.GeneralTabPage = New System.Windows.Forms.TabPage()
+        Me.ProfileListTab = New System.Windows.Forms.TabPage()
         Me.FileListView = New System.Windows.Forms.ListView()
         Me.NameColumnHeader = New System.Windows.Forms.ColumnHeader()
         Me.SizeColumnHeader = New System.Windows.Forms.ColumnHeader()
         Me.DateColumnHeader = New System.Windows.Forms.ColumnHeader()
-        Me.HtmlTab = New System.Windows.Forms.TabPage()
+        Me.TemplatesTab = New System.Windows.Forms.TabPage()
         Me.LabelOne = New System.Windows.Forms.Label()
         Me.HeadQR1Box = New System.Windows.Forms.TextBox()
         Me.HeadQR2Box = New System.Windows.Forms.TextBox()
@@ -562,14 +562,14 @@ Partial Class MainForm
         Me.TargetBox = New System.Windows.Forms.TextBox()
         Me.SidebarPanel2 = New System.Windows.Forms.Panel()
         Me.HeaderLabel = New System.Windows.Forms.Label()
-        Me.StatusTabButton = New Bunifu.Framework.UI.BunifuFlatButton()
-        Me.SubmitButton = New Bunifu.Framework.UI.BunifuFlatButton()
-        Me.OptionsTabButton = New Bunifu.Framework.UI.BunifuFlatButton()
-        Me.SummaryTabButton = New Bunifu.Framework.UI.BunifuFlatButton()
-        Me.ListTabButton = New Bunifu.Framework.UI.BunifuFlatButton()
-        Me.DetailsTabButton = New Bunifu.Framework.UI.BunifuFlatButton()
-        Me.MenuButton = New Bunifu.Framework.UI.BunifuFlatButton()
-        Me.GeneralTabButton = New Bunifu.Framework.UI.BunifuFlatButton()
+        Me.DashboardTabButton = New Bunifu.Framework.UI.BunifuFlatButton()
+        Me.VoucherTabButton = New Bunifu.Framework.UI.BunifuFlatButton()
+        Me.HotspotTabButton = New Bunifu.Framework.UI.BunifuFlatButton()
+        Me.PppTabButton = New Bunifu.Framework.UI.BunifuFlatButton()
+        Me.VoucherLayoutTabButton = New Bunifu.Framework.UI.BunifuFlatButton()
+        Me.ProfileListTabButton = New Bunifu.Framework.UI.BunifuFlatButton()
+        Me.TemplatesTabButton = New Bunifu.Framework.UI.BunifuFlatButton()
+        Me.InfoTabButton = New Bunifu.Framework.UI.BunifuFlatButton()
         Me.HelpTabButton = New Bunifu.Framework.UI.BunifuFlatButton()
         Me.FooterPanel2 = New System.Windows.Forms.Panel()
         Me.FooterLabel = New System.Windows.Forms.Label()
@@ -579,27 +579,27 @@ Partial Class MainForm
         Me.MinimizeButton = New System.Windows.Forms.Button()
         Me.ExitButton = New System.Windows.Forms.Button()
         Me.ContextMenuStripOne = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.ReloadButton = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KickHotspotMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ContextMenuStripTwo = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.OpenMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SaveMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExportMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PrintMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ClearMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RecalculateButton = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AddUserMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeleteUserMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EnableUserMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DisableUserMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RechargeMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ResetCounterMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ContextMenuStripThree = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.ReportTwoMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RemoveActiveButton = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ProfileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CreateProfileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeleteProfileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CreatePricedProfileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ContextMenuStripFour = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.RemovePppActiveButton = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KickPppMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ContextMenuStripFive = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.ReportThreeMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RemoveQueueButton = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MenuItem01 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ClearButton = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AddPppSecretMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeletePppSecretMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.EnablePppSecretMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DisablePppSecretMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RowContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
-        Me.RemoveScheduleButton = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeletePppProfileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RefreshTimer2 = New System.Windows.Forms.Timer(Me._components)
         Me.AnimationTimer = New System.Windows.Forms.Timer(Me._components)
         Me.ClockTimer = New System.Windows.Forms.Timer(Me._components)
@@ -608,28 +608,28 @@ Partial Class MainForm
         Me.ReportPreview = New System.Windows.Forms.PrintPreviewDialog()
         Me.DragController = New Bunifu.Framework.UI.BunifuDragControl(Me._components)
         Me.MainTabs.SuspendLayout()
-        Me.GeneralTab.SuspendLayout()
-        Me.DetailsTab.SuspendLayout()
-        Me.AdvancedTabPage2.SuspendLayout()
+        Me.InfoTab.SuspendLayout()
+        Me.DashboardTab.SuspendLayout()
+        Me.VoucherTab.SuspendLayout()
         Me.OptionsTabControl.SuspendLayout()
         Me.LogTabPage.SuspendLayout()
         Me.SettingsTabPage2.SuspendLayout()
-        Me.TabPageTwo.SuspendLayout()
+        Me.HotspotTab.SuspendLayout()
         Me.TabControlOne.SuspendLayout()
         Me.TabPageThree.SuspendLayout()
         Me.TabPageFour.SuspendLayout()
         Me.TabPageFive.SuspendLayout()
-        Me.GeneralTabPage2.SuspendLayout()
+        Me.PppTab.SuspendLayout()
         Me.MainTabControl2.SuspendLayout()
         Me.AdvancedTabPage.SuspendLayout()
         Me.HistoryTabPage.SuspendLayout()
         Me.LogTabPage2.SuspendLayout()
-        Me.ReportTabPage.SuspendLayout()
+        Me.VoucherLayoutTab.SuspendLayout()
         Me.MainTabControl.SuspendLayout()
         Me.SettingsTabPage.SuspendLayout()
         Me.HistoryTabPage2.SuspendLayout()
-        Me.GeneralTabPage.SuspendLayout()
-        Me.HtmlTab.SuspendLayout()
+        Me.ProfileListTab.SuspendLayout()
+        Me.TemplatesTab.SuspendLayout()
         Me.SidebarPanel2.SuspendLayout()
         Me.FooterPanel2.SuspendLayout()
         Me.ContentPanel2.SuspendLayout()
@@ -643,14 +643,14 @@ Partial Class MainForm
         '
         'MainTabs
         '
-        Me.MainTabs.Controls.Add(Me.GeneralTab)
-        Me.MainTabs.Controls.Add(Me.DetailsTab)
-        Me.MainTabs.Controls.Add(Me.AdvancedTabPage2)
-        Me.MainTabs.Controls.Add(Me.TabPageTwo)
-        Me.MainTabs.Controls.Add(Me.GeneralTabPage2)
-        Me.MainTabs.Controls.Add(Me.ReportTabPage)
-        Me.MainTabs.Controls.Add(Me.GeneralTabPage)
-        Me.MainTabs.Controls.Add(Me.HtmlTab)
+        Me.MainTabs.Controls.Add(Me.InfoTab)
+        Me.MainTabs.Controls.Add(Me.DashboardTab)
+        Me.MainTabs.Controls.Add(Me.VoucherTab)
+        Me.MainTabs.Controls.Add(Me.HotspotTab)
+        Me.MainTabs.Controls.Add(Me.PppTab)
+        Me.MainTabs.Controls.Add(Me.VoucherLayoutTab)
+        Me.MainTabs.Controls.Add(Me.ProfileListTab)
+        Me.MainTabs.Controls.Add(Me.TemplatesTab)
         Me.MainTabs.Dock = System.Windows.Forms.DockStyle.Fill
         Me.MainTabs.Location = New System.Drawing.Point(180, 40)
         Me.MainTabs.Name = "MainTabs"
@@ -658,17 +658,17 @@ Partial Class MainForm
         Me.MainTabs.Size = New System.Drawing.Size(820, 582)
         Me.MainTabs.TabIndex = 0
         '
-        'GeneralTab
+        'InfoTab
         '
-        Me.GeneralTab.BackColor = System.Drawing.Color.White
-        Me.GeneralTab.Controls.Add(Me.RemoteTextBox)
-        Me.GeneralTab.Controls.Add(Me.ProjectLink)
-        Me.GeneralTab.Location = New System.Drawing.Point(4, 22)
-        Me.GeneralTab.Name = "GeneralTab"
-        Me.GeneralTab.Padding = New System.Windows.Forms.Padding(3)
-        Me.GeneralTab.Size = New System.Drawing.Size(812, 556)
-        Me.GeneralTab.TabIndex = 0
-        Me.GeneralTab.Text = "Info"
+        Me.InfoTab.BackColor = System.Drawing.Color.White
+        Me.InfoTab.Controls.Add(Me.RemoteTextBox)
+        Me.InfoTab.Controls.Add(Me.ProjectLink)
+        Me.InfoTab.Location = New System.Drawing.Point(4, 22)
+        Me.InfoTab.Name = "InfoTab"
+        Me.InfoTab.Padding = New System.Windows.Forms.Padding(3)
+        Me.InfoTab.Size = New System.Drawing.Size(812, 556)
+        Me.InfoTab.TabIndex = 0
+        Me.InfoTab.Text = "Info"
         '
         'RemoteTextBox
         '
@@ -693,59 +693,59 @@ Partial Class MainForm
         Me.ProjectLink.TabStop = True
         Me.ProjectLink.Text = "Project page"
         '
-        'DetailsTab
+        'DashboardTab
         '
-        Me.DetailsTab.BackColor = System.Drawing.Color.White
-        Me.DetailsTab.Controls.Add(Me.CountLabel2)
-        Me.DetailsTab.Controls.Add(Me.BoardLabel)
-        Me.DetailsTab.Controls.Add(Me.AverageLabel)
-        Me.DetailsTab.Controls.Add(Me.GreetingLabel)
-        Me.DetailsTab.Controls.Add(Me.MinimumLabel)
-        Me.DetailsTab.Controls.Add(Me.SerialLabel)
-        Me.DetailsTab.Controls.Add(Me.MaximumLabel)
-        Me.DetailsTab.Controls.Add(Me.RouterOsLabel)
-        Me.DetailsTab.Controls.Add(Me.RangeLabel)
-        Me.DetailsTab.Controls.Add(Me.IdentityLabel)
-        Me.DetailsTab.Controls.Add(Me.DeviationLabel)
-        Me.DetailsTab.Controls.Add(Me.ReferenceLabel)
-        Me.DetailsTab.Controls.Add(Me.SumLabel)
-        Me.DetailsTab.Controls.Add(Me.DateLabel)
-        Me.DetailsTab.Controls.Add(Me.ItemsLabel)
-        Me.DetailsTab.Controls.Add(Me.SubtitleLabel2)
-        Me.DetailsTab.Controls.Add(Me.ErrorLabel3)
-        Me.DetailsTab.Controls.Add(Me.UnitLabel)
-        Me.DetailsTab.Controls.Add(Me.ValueLabel)
-        Me.DetailsTab.Controls.Add(Me.StatusLabel)
-        Me.DetailsTab.Controls.Add(Me.NoteLabel2)
-        Me.DetailsTab.Controls.Add(Me.TotalLabel3)
-        Me.DetailsTab.Controls.Add(Me.TimeLabel)
-        Me.DetailsTab.Controls.Add(Me.ProfileLabel)
-        Me.DetailsTab.Controls.Add(Me.PercentLabel)
-        Me.DetailsTab.Controls.Add(Me.ResourceNameLabel)
-        Me.DetailsTab.Controls.Add(Me.LegendLabel)
-        Me.DetailsTab.Controls.Add(Me.MedianLabel)
-        Me.DetailsTab.Controls.Add(Me.BadgeLabel)
-        Me.DetailsTab.Controls.Add(Me.CaptionLabel)
-        Me.DetailsTab.Controls.Add(Me.CopyrightLabel)
-        Me.DetailsTab.Controls.Add(Me.ProgressRing)
-        Me.DetailsTab.Controls.Add(Me.Label14)
-        Me.DetailsTab.Controls.Add(Me.Label06)
-        Me.DetailsTab.Controls.Add(Me.WelcomeLabel)
-        Me.DetailsTab.Controls.Add(Me.TertiaryProgress)
-        Me.DetailsTab.Controls.Add(Me.NameLabel)
-        Me.DetailsTab.Controls.Add(Me.Label04)
-        Me.DetailsTab.Controls.Add(Me.SizeLabel)
-        Me.DetailsTab.Controls.Add(Me.DescriptionLabel)
-        Me.DetailsTab.Controls.Add(Me.SecondaryProgress)
-        Me.DetailsTab.Controls.Add(Me.HintLabel2)
-        Me.DetailsTab.Controls.Add(Me.Label05)
-        Me.DetailsTab.Controls.Add(Me.InfoLabel)
-        Me.DetailsTab.Location = New System.Drawing.Point(4, 22)
-        Me.DetailsTab.Name = "DetailsTab"
-        Me.DetailsTab.Padding = New System.Windows.Forms.Padding(3)
-        Me.DetailsTab.Size = New System.Drawing.Size(812, 556)
-        Me.DetailsTab.TabIndex = 1
-        Me.DetailsTab.Text = "Dashboard"
+        Me.DashboardTab.BackColor = System.Drawing.Color.White
+        Me.DashboardTab.Controls.Add(Me.CountLabel2)
+        Me.DashboardTab.Controls.Add(Me.BoardLabel)
+        Me.DashboardTab.Controls.Add(Me.AverageLabel)
+        Me.DashboardTab.Controls.Add(Me.GreetingLabel)
+        Me.DashboardTab.Controls.Add(Me.MinimumLabel)
+        Me.DashboardTab.Controls.Add(Me.SerialLabel)
+        Me.DashboardTab.Controls.Add(Me.MaximumLabel)
+        Me.DashboardTab.Controls.Add(Me.RouterOsLabel)
+        Me.DashboardTab.Controls.Add(Me.RangeLabel)
+        Me.DashboardTab.Controls.Add(Me.IdentityLabel)
+        Me.DashboardTab.Controls.Add(Me.DeviationLabel)
+        Me.DashboardTab.Controls.Add(Me.ReferenceLabel)
+        Me.DashboardTab.Controls.Add(Me.SumLabel)
+        Me.DashboardTab.Controls.Add(Me.DateLabel)
+        Me.DashboardTab.Controls.Add(Me.ItemsLabel)
+        Me.DashboardTab.Controls.Add(Me.SubtitleLabel2)
+        Me.DashboardTab.Controls.Add(Me.ErrorLabel3)
+        Me.DashboardTab.Controls.Add(Me.UnitLabel)
+        Me.DashboardTab.Controls.Add(Me.ValueLabel)
+        Me.DashboardTab.Controls.Add(Me.StatusLabel)
+        Me.DashboardTab.Controls.Add(Me.NoteLabel2)
+        Me.DashboardTab.Controls.Add(Me.TotalLabel3)
+        Me.DashboardTab.Controls.Add(Me.TimeLabel)
+        Me.DashboardTab.Controls.Add(Me.ProfileLabel)
+        Me.DashboardTab.Controls.Add(Me.PercentLabel)
+        Me.DashboardTab.Controls.Add(Me.ResourceNameLabel)
+        Me.DashboardTab.Controls.Add(Me.LegendLabel)
+        Me.DashboardTab.Controls.Add(Me.MedianLabel)
+        Me.DashboardTab.Controls.Add(Me.BadgeLabel)
+        Me.DashboardTab.Controls.Add(Me.CaptionLabel)
+        Me.DashboardTab.Controls.Add(Me.CopyrightLabel)
+        Me.DashboardTab.Controls.Add(Me.ProgressRing)
+        Me.DashboardTab.Controls.Add(Me.Label14)
+        Me.DashboardTab.Controls.Add(Me.Label06)
+        Me.DashboardTab.Controls.Add(Me.WelcomeLabel)
+        Me.DashboardTab.Controls.Add(Me.TertiaryProgress)
+        Me.DashboardTab.Controls.Add(Me.NameLabel)
+        Me.DashboardTab.Controls.Add(Me.Label04)
+        Me.DashboardTab.Controls.Add(Me.SizeLabel)
+        Me.DashboardTab.Controls.Add(Me.DescriptionLabel)
+        Me.DashboardTab.Controls.Add(Me.SecondaryProgress)
+        Me.DashboardTab.Controls.Add(Me.HintLabel2)
+        Me.DashboardTab.Controls.Add(Me.Label05)
+        Me.DashboardTab.Controls.Add(Me.InfoLabel)
+        Me.DashboardTab.Location = New System.Drawing.Point(4, 22)
+        Me.DashboardTab.Name = "DashboardTab"
+        Me.DashboardTab.Padding = New System.Windows.Forms.Padding(3)
+        Me.DashboardTab.Size = New System.Drawing.Size(812, 556)
+        Me.DashboardTab.TabIndex = 1
+        Me.DashboardTab.Text = "Dashboard"
         '
         'CountLabel2
         '
@@ -1206,16 +1206,16 @@ Partial Class MainForm
         Me.InfoLabel.Text = "0"
         Me.InfoLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'AdvancedTabPage2
+        'VoucherTab
         '
-        Me.AdvancedTabPage2.BackColor = System.Drawing.Color.White
-        Me.AdvancedTabPage2.Controls.Add(Me.OptionsTabControl)
-        Me.AdvancedTabPage2.Location = New System.Drawing.Point(4, 22)
-        Me.AdvancedTabPage2.Name = "AdvancedTabPage2"
-        Me.AdvancedTabPage2.Padding = New System.Windows.Forms.Padding(3)
-        Me.AdvancedTabPage2.Size = New System.Drawing.Size(812, 556)
-        Me.AdvancedTabPage2.TabIndex = 2
-        Me.AdvancedTabPage2.Text = "Voucher"
+        Me.VoucherTab.BackColor = System.Drawing.Color.White
+        Me.VoucherTab.Controls.Add(Me.OptionsTabControl)
+        Me.VoucherTab.Location = New System.Drawing.Point(4, 22)
+        Me.VoucherTab.Name = "VoucherTab"
+        Me.VoucherTab.Padding = New System.Windows.Forms.Padding(3)
+        Me.VoucherTab.Size = New System.Drawing.Size(812, 556)
+        Me.VoucherTab.TabIndex = 2
+        Me.VoucherTab.Text = "Voucher"
         '
         'OptionsTabControl
         '
@@ -1264,7 +1264,7 @@ Partial Class MainForm
         Me.LogTabPage.Controls.Add(Me.StatusLabel2)
         Me.LogTabPage.Controls.Add(Me.EncodingComboBox)
         Me.LogTabPage.Controls.Add(Me.ItemsListBox)
-        Me.LogTabPage.Controls.Add(Me.ExportButton)
+        Me.LogTabPage.Controls.Add(Me.GenerateButton)
         Me.LogTabPage.Controls.Add(Me.PrintButton)
         Me.LogTabPage.Location = New System.Drawing.Point(4, 22)
         Me.LogTabPage.Name = "LogTabPage"
@@ -1579,22 +1579,22 @@ Partial Class MainForm
         Me.ItemsListBox.Size = New System.Drawing.Size(186, 444)
         Me.ItemsListBox.TabIndex = 32
         '
-        'ExportButton
+        'GenerateButton
         '
-        Me.ExportButton.Activecolor = System.Drawing.Color.RoyalBlue
-        Me.ExportButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.ExportButton.BackColor = System.Drawing.Color.Navy
-        Me.ExportButton.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ExportButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExportButton.Location = New System.Drawing.Point(600, 468)
-        Me.ExportButton.Name = "ExportButton"
-        Me.ExportButton.Normalcolor = System.Drawing.Color.Navy
-        Me.ExportButton.OnHovercolor = System.Drawing.Color.Blue
-        Me.ExportButton.Size = New System.Drawing.Size(90, 40)
-        Me.ExportButton.TabIndex = 33
-        Me.ExportButton.Text = "Generate"
-        Me.ExportButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExportButton.Textcolor = System.Drawing.Color.White
+        Me.GenerateButton.Activecolor = System.Drawing.Color.RoyalBlue
+        Me.GenerateButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.GenerateButton.BackColor = System.Drawing.Color.Navy
+        Me.GenerateButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.GenerateButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GenerateButton.Location = New System.Drawing.Point(600, 468)
+        Me.GenerateButton.Name = "GenerateButton"
+        Me.GenerateButton.Normalcolor = System.Drawing.Color.Navy
+        Me.GenerateButton.OnHovercolor = System.Drawing.Color.Blue
+        Me.GenerateButton.Size = New System.Drawing.Size(90, 40)
+        Me.GenerateButton.TabIndex = 33
+        Me.GenerateButton.Text = "Generate"
+        Me.GenerateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.GenerateButton.Textcolor = System.Drawing.Color.White
         '
         'PrintButton
         '
@@ -1710,16 +1710,16 @@ Partial Class MainForm
         Me.VersionLabel2.TabIndex = 6
         Me.VersionLabel2.Text = "Selected:0 Items"
         '
-        'TabPageTwo
+        'HotspotTab
         '
-        Me.TabPageTwo.BackColor = System.Drawing.Color.White
-        Me.TabPageTwo.Controls.Add(Me.TabControlOne)
-        Me.TabPageTwo.Location = New System.Drawing.Point(4, 22)
-        Me.TabPageTwo.Name = "TabPageTwo"
-        Me.TabPageTwo.Padding = New System.Windows.Forms.Padding(3)
-        Me.TabPageTwo.Size = New System.Drawing.Size(812, 556)
-        Me.TabPageTwo.TabIndex = 3
-        Me.TabPageTwo.Text = "Hotspot"
+        Me.HotspotTab.BackColor = System.Drawing.Color.White
+        Me.HotspotTab.Controls.Add(Me.TabControlOne)
+        Me.HotspotTab.Location = New System.Drawing.Point(4, 22)
+        Me.HotspotTab.Name = "HotspotTab"
+        Me.HotspotTab.Padding = New System.Windows.Forms.Padding(3)
+        Me.HotspotTab.Size = New System.Drawing.Size(812, 556)
+        Me.HotspotTab.TabIndex = 3
+        Me.HotspotTab.Text = "Hotspot"
         '
         'TabControlOne
         '
@@ -2042,16 +2042,16 @@ Partial Class MainForm
         Me.PathLabel.TabIndex = 2
         Me.PathLabel.Text = "Selected:0 Items"
         '
-        'GeneralTabPage2
+        'PppTab
         '
-        Me.GeneralTabPage2.BackColor = System.Drawing.Color.White
-        Me.GeneralTabPage2.Controls.Add(Me.MainTabControl2)
-        Me.GeneralTabPage2.Location = New System.Drawing.Point(4, 22)
-        Me.GeneralTabPage2.Name = "GeneralTabPage2"
-        Me.GeneralTabPage2.Padding = New System.Windows.Forms.Padding(3)
-        Me.GeneralTabPage2.Size = New System.Drawing.Size(812, 556)
-        Me.GeneralTabPage2.TabIndex = 4
-        Me.GeneralTabPage2.Text = "PPP"
+        Me.PppTab.BackColor = System.Drawing.Color.White
+        Me.PppTab.Controls.Add(Me.MainTabControl2)
+        Me.PppTab.Location = New System.Drawing.Point(4, 22)
+        Me.PppTab.Name = "PppTab"
+        Me.PppTab.Padding = New System.Windows.Forms.Padding(3)
+        Me.PppTab.Size = New System.Drawing.Size(812, 556)
+        Me.PppTab.TabIndex = 4
+        Me.PppTab.Text = "PPP"
         '
         'MainTabControl2
         '
@@ -2293,27 +2293,27 @@ Partial Class MainForm
         Me.MessageLabel.TabIndex = 2
         Me.MessageLabel.Text = "Selected:0 Items"
         '
-        'ReportTabPage
+        'VoucherLayoutTab
         '
-        Me.ReportTabPage.BackColor = System.Drawing.Color.White
-        Me.ReportTabPage.Controls.Add(Me.Label01)
-        Me.ReportTabPage.Controls.Add(Me.Label02)
-        Me.ReportTabPage.Controls.Add(Me.Label03)
-        Me.ReportTabPage.Controls.Add(Me.Label07)
-        Me.ReportTabPage.Controls.Add(Me.Label08)
-        Me.ReportTabPage.Controls.Add(Me.ComboBox01)
-        Me.ReportTabPage.Controls.Add(Me.TextBox01)
-        Me.ReportTabPage.Controls.Add(Me.TextBox02)
-        Me.ReportTabPage.Controls.Add(Me.ComboBox02)
-        Me.ReportTabPage.Controls.Add(Me.ComboBox03)
-        Me.ReportTabPage.Controls.Add(Me.SaveButton)
-        Me.ReportTabPage.Controls.Add(Me.MainTabControl)
-        Me.ReportTabPage.Location = New System.Drawing.Point(4, 22)
-        Me.ReportTabPage.Name = "ReportTabPage"
-        Me.ReportTabPage.Padding = New System.Windows.Forms.Padding(3)
-        Me.ReportTabPage.Size = New System.Drawing.Size(812, 556)
-        Me.ReportTabPage.TabIndex = 5
-        Me.ReportTabPage.Text = "Voucher layout"
+        Me.VoucherLayoutTab.BackColor = System.Drawing.Color.White
+        Me.VoucherLayoutTab.Controls.Add(Me.Label01)
+        Me.VoucherLayoutTab.Controls.Add(Me.Label02)
+        Me.VoucherLayoutTab.Controls.Add(Me.Label03)
+        Me.VoucherLayoutTab.Controls.Add(Me.Label07)
+        Me.VoucherLayoutTab.Controls.Add(Me.Label08)
+        Me.VoucherLayoutTab.Controls.Add(Me.ComboBox01)
+        Me.VoucherLayoutTab.Controls.Add(Me.TextBox01)
+        Me.VoucherLayoutTab.Controls.Add(Me.TextBox02)
+        Me.VoucherLayoutTab.Controls.Add(Me.ComboBox02)
+        Me.VoucherLayoutTab.Controls.Add(Me.ComboBox03)
+        Me.VoucherLayoutTab.Controls.Add(Me.SaveButton)
+        Me.VoucherLayoutTab.Controls.Add(Me.MainTabControl)
+        Me.VoucherLayoutTab.Location = New System.Drawing.Point(4, 22)
+        Me.VoucherLayoutTab.Name = "VoucherLayoutTab"
+        Me.VoucherLayoutTab.Padding = New System.Windows.Forms.Padding(3)
+        Me.VoucherLayoutTab.Size = New System.Drawing.Size(812, 556)
+        Me.VoucherLayoutTab.TabIndex = 5
+        Me.VoucherLayoutTab.Text = "Voucher layout"
         '
         'Label01
         '
@@ -2566,16 +2566,16 @@ Partial Class MainForm
         Me.ExportReportButton.Text = "Export to file"
         Me.ExportReportButton.UseVisualStyleBackColor = True
         '
-        'GeneralTabPage
+        'ProfileListTab
         '
-        Me.GeneralTabPage.BackColor = System.Drawing.Color.White
-        Me.GeneralTabPage.Controls.Add(Me.FileListView)
-        Me.GeneralTabPage.Location = New System.Drawing.Point(4, 22)
-        Me.GeneralTabPage.Name = "GeneralTabPage"
-        Me.GeneralTabPage.Padding = New System.Windows.Forms.Padding(3)
-        Me.GeneralTabPage.Size = New System.Drawing.Size(812, 556)
-        Me.GeneralTabPage.TabIndex = 6
-        Me.GeneralTabPage.Text = "Profile list"
+        Me.ProfileListTab.BackColor = System.Drawing.Color.White
+        Me.ProfileListTab.Controls.Add(Me.FileListView)
+        Me.ProfileListTab.Location = New System.Drawing.Point(4, 22)
+        Me.ProfileListTab.Name = "ProfileListTab"
+        Me.ProfileListTab.Padding = New System.Windows.Forms.Padding(3)
+        Me.ProfileListTab.Size = New System.Drawing.Size(812, 556)
+        Me.ProfileListTab.TabIndex = 6
+        Me.ProfileListTab.Text = "Profile list"
         '
         'FileListView
         '
@@ -2607,46 +2607,46 @@ Partial Class MainForm
         Me.DateColumnHeader.Text = "Name"
         Me.DateColumnHeader.Width = 250
         '
-        'HtmlTab
+        'TemplatesTab
         '
-        Me.HtmlTab.AutoScroll = True
-        Me.HtmlTab.BackColor = System.Drawing.Color.White
-        Me.HtmlTab.Controls.Add(Me.LabelOne)
-        Me.HtmlTab.Controls.Add(Me.HeadQR1Box)
-        Me.HtmlTab.Controls.Add(Me.HeadQR2Box)
-        Me.HtmlTab.Controls.Add(Me.OldHeadBox)
-        Me.HtmlTab.Controls.Add(Me.OldRowBox)
-        Me.HtmlTab.Controls.Add(Me.LabelTwo)
-        Me.HtmlTab.Controls.Add(Me.QR11Box)
-        Me.HtmlTab.Controls.Add(Me.QR12Box)
-        Me.HtmlTab.Controls.Add(Me.QR21Box)
-        Me.HtmlTab.Controls.Add(Me.QR22Box)
-        Me.HtmlTab.Controls.Add(Me.UserLabel)
-        Me.HtmlTab.Controls.Add(Me.OnLogin1Box)
-        Me.HtmlTab.Controls.Add(Me.OnLogin2Box)
-        Me.HtmlTab.Controls.Add(Me.CommentBox)
-        Me.HtmlTab.Controls.Add(Me.ProfileDetailTextBox)
-        Me.HtmlTab.Controls.Add(Me.SubtitleLabel)
-        Me.HtmlTab.Controls.Add(Me.TextBoxEighteen)
-        Me.HtmlTab.Controls.Add(Me.ConnectionPasswordBox)
-        Me.HtmlTab.Controls.Add(Me.TextBoxSeventeen)
-        Me.HtmlTab.Controls.Add(Me.ExportTextBox)
-        Me.HtmlTab.Controls.Add(Me.VersionLabel)
-        Me.HtmlTab.Controls.Add(Me.OutputBox)
-        Me.HtmlTab.Controls.Add(Me.SourceBox)
-        Me.HtmlTab.Controls.Add(Me.KeyBox)
-        Me.HtmlTab.Controls.Add(Me.TextBoxFour)
-        Me.HtmlTab.Controls.Add(Me.DescriptionLabel3)
-        Me.HtmlTab.Controls.Add(Me.TextBoxSix)
-        Me.HtmlTab.Controls.Add(Me.LimitBox)
-        Me.HtmlTab.Controls.Add(Me.TextBoxTwentyTwo)
-        Me.HtmlTab.Controls.Add(Me.TargetBox)
-        Me.HtmlTab.Location = New System.Drawing.Point(4, 22)
-        Me.HtmlTab.Name = "HtmlTab"
-        Me.HtmlTab.Padding = New System.Windows.Forms.Padding(3)
-        Me.HtmlTab.Size = New System.Drawing.Size(812, 556)
-        Me.HtmlTab.TabIndex = 7
-        Me.HtmlTab.Text = "Work templates"
+        Me.TemplatesTab.AutoScroll = True
+        Me.TemplatesTab.BackColor = System.Drawing.Color.White
+        Me.TemplatesTab.Controls.Add(Me.LabelOne)
+        Me.TemplatesTab.Controls.Add(Me.HeadQR1Box)
+        Me.TemplatesTab.Controls.Add(Me.HeadQR2Box)
+        Me.TemplatesTab.Controls.Add(Me.OldHeadBox)
+        Me.TemplatesTab.Controls.Add(Me.OldRowBox)
+        Me.TemplatesTab.Controls.Add(Me.LabelTwo)
+        Me.TemplatesTab.Controls.Add(Me.QR11Box)
+        Me.TemplatesTab.Controls.Add(Me.QR12Box)
+        Me.TemplatesTab.Controls.Add(Me.QR21Box)
+        Me.TemplatesTab.Controls.Add(Me.QR22Box)
+        Me.TemplatesTab.Controls.Add(Me.UserLabel)
+        Me.TemplatesTab.Controls.Add(Me.OnLogin1Box)
+        Me.TemplatesTab.Controls.Add(Me.OnLogin2Box)
+        Me.TemplatesTab.Controls.Add(Me.CommentBox)
+        Me.TemplatesTab.Controls.Add(Me.ProfileDetailTextBox)
+        Me.TemplatesTab.Controls.Add(Me.SubtitleLabel)
+        Me.TemplatesTab.Controls.Add(Me.TextBoxEighteen)
+        Me.TemplatesTab.Controls.Add(Me.ConnectionPasswordBox)
+        Me.TemplatesTab.Controls.Add(Me.TextBoxSeventeen)
+        Me.TemplatesTab.Controls.Add(Me.ExportTextBox)
+        Me.TemplatesTab.Controls.Add(Me.VersionLabel)
+        Me.TemplatesTab.Controls.Add(Me.OutputBox)
+        Me.TemplatesTab.Controls.Add(Me.SourceBox)
+        Me.TemplatesTab.Controls.Add(Me.KeyBox)
+        Me.TemplatesTab.Controls.Add(Me.TextBoxFour)
+        Me.TemplatesTab.Controls.Add(Me.DescriptionLabel3)
+        Me.TemplatesTab.Controls.Add(Me.TextBoxSix)
+        Me.TemplatesTab.Controls.Add(Me.LimitBox)
+        Me.TemplatesTab.Controls.Add(Me.TextBoxTwentyTwo)
+        Me.TemplatesTab.Controls.Add(Me.TargetBox)
+        Me.TemplatesTab.Location = New System.Drawing.Point(4, 22)
+        Me.TemplatesTab.Name = "TemplatesTab"
+        Me.TemplatesTab.Padding = New System.Windows.Forms.Padding(3)
+        Me.TemplatesTab.Size = New System.Drawing.Size(812, 556)
+        Me.TemplatesTab.TabIndex = 7
+        Me.TemplatesTab.Text = "Work templates"
         '
         'LabelOne
         '
@@ -2916,14 +2916,14 @@ Partial Class MainForm
         '
         Me.SidebarPanel2.BackColor = System.Drawing.Color.Navy
         Me.SidebarPanel2.Controls.Add(Me.HeaderLabel)
-        Me.SidebarPanel2.Controls.Add(Me.StatusTabButton)
-        Me.SidebarPanel2.Controls.Add(Me.SubmitButton)
-        Me.SidebarPanel2.Controls.Add(Me.OptionsTabButton)
-        Me.SidebarPanel2.Controls.Add(Me.SummaryTabButton)
-        Me.SidebarPanel2.Controls.Add(Me.ListTabButton)
-        Me.SidebarPanel2.Controls.Add(Me.DetailsTabButton)
-        Me.SidebarPanel2.Controls.Add(Me.MenuButton)
-        Me.SidebarPanel2.Controls.Add(Me.GeneralTabButton)
+        Me.SidebarPanel2.Controls.Add(Me.DashboardTabButton)
+        Me.SidebarPanel2.Controls.Add(Me.VoucherTabButton)
+        Me.SidebarPanel2.Controls.Add(Me.HotspotTabButton)
+        Me.SidebarPanel2.Controls.Add(Me.PppTabButton)
+        Me.SidebarPanel2.Controls.Add(Me.VoucherLayoutTabButton)
+        Me.SidebarPanel2.Controls.Add(Me.ProfileListTabButton)
+        Me.SidebarPanel2.Controls.Add(Me.TemplatesTabButton)
+        Me.SidebarPanel2.Controls.Add(Me.InfoTabButton)
         Me.SidebarPanel2.Controls.Add(Me.HelpTabButton)
         Me.SidebarPanel2.Dock = System.Windows.Forms.DockStyle.Left
         Me.SidebarPanel2.Location = New System.Drawing.Point(0, 40)
@@ -2942,133 +2942,133 @@ Partial Class MainForm
         Me.HeaderLabel.TabIndex = 0
         Me.HeaderLabel.Text = "MENU"
         '
-        'StatusTabButton
+        'DashboardTabButton
         '
-        Me.StatusTabButton.Activecolor = System.Drawing.Color.RoyalBlue
-        Me.StatusTabButton.BackColor = System.Drawing.Color.Navy
-        Me.StatusTabButton.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.StatusTabButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.StatusTabButton.Location = New System.Drawing.Point(5, 40)
-        Me.StatusTabButton.Name = "StatusTabButton"
-        Me.StatusTabButton.Normalcolor = System.Drawing.Color.Navy
-        Me.StatusTabButton.OnHovercolor = System.Drawing.Color.Blue
-        Me.StatusTabButton.Size = New System.Drawing.Size(170, 40)
-        Me.StatusTabButton.TabIndex = 1
-        Me.StatusTabButton.Text = "Dashboard"
-        Me.StatusTabButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.StatusTabButton.Textcolor = System.Drawing.Color.White
+        Me.DashboardTabButton.Activecolor = System.Drawing.Color.RoyalBlue
+        Me.DashboardTabButton.BackColor = System.Drawing.Color.Navy
+        Me.DashboardTabButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.DashboardTabButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DashboardTabButton.Location = New System.Drawing.Point(5, 40)
+        Me.DashboardTabButton.Name = "DashboardTabButton"
+        Me.DashboardTabButton.Normalcolor = System.Drawing.Color.Navy
+        Me.DashboardTabButton.OnHovercolor = System.Drawing.Color.Blue
+        Me.DashboardTabButton.Size = New System.Drawing.Size(170, 40)
+        Me.DashboardTabButton.TabIndex = 1
+        Me.DashboardTabButton.Text = "Dashboard"
+        Me.DashboardTabButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.DashboardTabButton.Textcolor = System.Drawing.Color.White
         '
-        'SubmitButton
+        'VoucherTabButton
         '
-        Me.SubmitButton.Activecolor = System.Drawing.Color.RoyalBlue
-        Me.SubmitButton.BackColor = System.Drawing.Color.Navy
-        Me.SubmitButton.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.SubmitButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SubmitButton.Location = New System.Drawing.Point(5, 84)
-        Me.SubmitButton.Name = "SubmitButton"
-        Me.SubmitButton.Normalcolor = System.Drawing.Color.Navy
-        Me.SubmitButton.OnHovercolor = System.Drawing.Color.Blue
-        Me.SubmitButton.Size = New System.Drawing.Size(170, 40)
-        Me.SubmitButton.TabIndex = 2
-        Me.SubmitButton.Text = "Voucher"
-        Me.SubmitButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.SubmitButton.Textcolor = System.Drawing.Color.White
+        Me.VoucherTabButton.Activecolor = System.Drawing.Color.RoyalBlue
+        Me.VoucherTabButton.BackColor = System.Drawing.Color.Navy
+        Me.VoucherTabButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.VoucherTabButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.VoucherTabButton.Location = New System.Drawing.Point(5, 84)
+        Me.VoucherTabButton.Name = "VoucherTabButton"
+        Me.VoucherTabButton.Normalcolor = System.Drawing.Color.Navy
+        Me.VoucherTabButton.OnHovercolor = System.Drawing.Color.Blue
+        Me.VoucherTabButton.Size = New System.Drawing.Size(170, 40)
+        Me.VoucherTabButton.TabIndex = 2
+        Me.VoucherTabButton.Text = "Voucher"
+        Me.VoucherTabButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.VoucherTabButton.Textcolor = System.Drawing.Color.White
         '
-        'OptionsTabButton
+        'HotspotTabButton
         '
-        Me.OptionsTabButton.Activecolor = System.Drawing.Color.RoyalBlue
-        Me.OptionsTabButton.BackColor = System.Drawing.Color.Navy
-        Me.OptionsTabButton.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.OptionsTabButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OptionsTabButton.Location = New System.Drawing.Point(5, 128)
-        Me.OptionsTabButton.Name = "OptionsTabButton"
-        Me.OptionsTabButton.Normalcolor = System.Drawing.Color.Navy
-        Me.OptionsTabButton.OnHovercolor = System.Drawing.Color.Blue
-        Me.OptionsTabButton.Size = New System.Drawing.Size(170, 40)
-        Me.OptionsTabButton.TabIndex = 3
-        Me.OptionsTabButton.Text = "Hotspot"
-        Me.OptionsTabButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.OptionsTabButton.Textcolor = System.Drawing.Color.White
+        Me.HotspotTabButton.Activecolor = System.Drawing.Color.RoyalBlue
+        Me.HotspotTabButton.BackColor = System.Drawing.Color.Navy
+        Me.HotspotTabButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.HotspotTabButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HotspotTabButton.Location = New System.Drawing.Point(5, 128)
+        Me.HotspotTabButton.Name = "HotspotTabButton"
+        Me.HotspotTabButton.Normalcolor = System.Drawing.Color.Navy
+        Me.HotspotTabButton.OnHovercolor = System.Drawing.Color.Blue
+        Me.HotspotTabButton.Size = New System.Drawing.Size(170, 40)
+        Me.HotspotTabButton.TabIndex = 3
+        Me.HotspotTabButton.Text = "Hotspot"
+        Me.HotspotTabButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.HotspotTabButton.Textcolor = System.Drawing.Color.White
         '
-        'SummaryTabButton
+        'PppTabButton
         '
-        Me.SummaryTabButton.Activecolor = System.Drawing.Color.RoyalBlue
-        Me.SummaryTabButton.BackColor = System.Drawing.Color.Navy
-        Me.SummaryTabButton.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.SummaryTabButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SummaryTabButton.Location = New System.Drawing.Point(5, 172)
-        Me.SummaryTabButton.Name = "SummaryTabButton"
-        Me.SummaryTabButton.Normalcolor = System.Drawing.Color.Navy
-        Me.SummaryTabButton.OnHovercolor = System.Drawing.Color.Blue
-        Me.SummaryTabButton.Size = New System.Drawing.Size(170, 40)
-        Me.SummaryTabButton.TabIndex = 4
-        Me.SummaryTabButton.Text = "PPP"
-        Me.SummaryTabButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.SummaryTabButton.Textcolor = System.Drawing.Color.White
+        Me.PppTabButton.Activecolor = System.Drawing.Color.RoyalBlue
+        Me.PppTabButton.BackColor = System.Drawing.Color.Navy
+        Me.PppTabButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PppTabButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PppTabButton.Location = New System.Drawing.Point(5, 172)
+        Me.PppTabButton.Name = "PppTabButton"
+        Me.PppTabButton.Normalcolor = System.Drawing.Color.Navy
+        Me.PppTabButton.OnHovercolor = System.Drawing.Color.Blue
+        Me.PppTabButton.Size = New System.Drawing.Size(170, 40)
+        Me.PppTabButton.TabIndex = 4
+        Me.PppTabButton.Text = "PPP"
+        Me.PppTabButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.PppTabButton.Textcolor = System.Drawing.Color.White
         '
-        'ListTabButton
+        'VoucherLayoutTabButton
         '
-        Me.ListTabButton.Activecolor = System.Drawing.Color.RoyalBlue
-        Me.ListTabButton.BackColor = System.Drawing.Color.Navy
-        Me.ListTabButton.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ListTabButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ListTabButton.Location = New System.Drawing.Point(5, 216)
-        Me.ListTabButton.Name = "ListTabButton"
-        Me.ListTabButton.Normalcolor = System.Drawing.Color.Navy
-        Me.ListTabButton.OnHovercolor = System.Drawing.Color.Blue
-        Me.ListTabButton.Size = New System.Drawing.Size(170, 40)
-        Me.ListTabButton.TabIndex = 5
-        Me.ListTabButton.Text = "Voucher layout"
-        Me.ListTabButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.ListTabButton.Textcolor = System.Drawing.Color.White
+        Me.VoucherLayoutTabButton.Activecolor = System.Drawing.Color.RoyalBlue
+        Me.VoucherLayoutTabButton.BackColor = System.Drawing.Color.Navy
+        Me.VoucherLayoutTabButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.VoucherLayoutTabButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.VoucherLayoutTabButton.Location = New System.Drawing.Point(5, 216)
+        Me.VoucherLayoutTabButton.Name = "VoucherLayoutTabButton"
+        Me.VoucherLayoutTabButton.Normalcolor = System.Drawing.Color.Navy
+        Me.VoucherLayoutTabButton.OnHovercolor = System.Drawing.Color.Blue
+        Me.VoucherLayoutTabButton.Size = New System.Drawing.Size(170, 40)
+        Me.VoucherLayoutTabButton.TabIndex = 5
+        Me.VoucherLayoutTabButton.Text = "Voucher layout"
+        Me.VoucherLayoutTabButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.VoucherLayoutTabButton.Textcolor = System.Drawing.Color.White
         '
-        'DetailsTabButton
+        'ProfileListTabButton
         '
-        Me.DetailsTabButton.Activecolor = System.Drawing.Color.RoyalBlue
-        Me.DetailsTabButton.BackColor = System.Drawing.Color.Navy
-        Me.DetailsTabButton.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.DetailsTabButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DetailsTabButton.Location = New System.Drawing.Point(5, 260)
-        Me.DetailsTabButton.Name = "DetailsTabButton"
-        Me.DetailsTabButton.Normalcolor = System.Drawing.Color.Navy
-        Me.DetailsTabButton.OnHovercolor = System.Drawing.Color.Blue
-        Me.DetailsTabButton.Size = New System.Drawing.Size(170, 40)
-        Me.DetailsTabButton.TabIndex = 6
-        Me.DetailsTabButton.Text = "Profile list"
-        Me.DetailsTabButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.DetailsTabButton.Textcolor = System.Drawing.Color.White
+        Me.ProfileListTabButton.Activecolor = System.Drawing.Color.RoyalBlue
+        Me.ProfileListTabButton.BackColor = System.Drawing.Color.Navy
+        Me.ProfileListTabButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ProfileListTabButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ProfileListTabButton.Location = New System.Drawing.Point(5, 260)
+        Me.ProfileListTabButton.Name = "ProfileListTabButton"
+        Me.ProfileListTabButton.Normalcolor = System.Drawing.Color.Navy
+        Me.ProfileListTabButton.OnHovercolor = System.Drawing.Color.Blue
+        Me.ProfileListTabButton.Size = New System.Drawing.Size(170, 40)
+        Me.ProfileListTabButton.TabIndex = 6
+        Me.ProfileListTabButton.Text = "Profile list"
+        Me.ProfileListTabButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.ProfileListTabButton.Textcolor = System.Drawing.Color.White
         '
-        'MenuButton
+        'TemplatesTabButton
         '
-        Me.MenuButton.Activecolor = System.Drawing.Color.RoyalBlue
-        Me.MenuButton.BackColor = System.Drawing.Color.Navy
-        Me.MenuButton.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.MenuButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MenuButton.Location = New System.Drawing.Point(5, 304)
-        Me.MenuButton.Name = "MenuButton"
-        Me.MenuButton.Normalcolor = System.Drawing.Color.Navy
-        Me.MenuButton.OnHovercolor = System.Drawing.Color.Blue
-        Me.MenuButton.Size = New System.Drawing.Size(170, 40)
-        Me.MenuButton.TabIndex = 7
-        Me.MenuButton.Text = "Work templates"
-        Me.MenuButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.MenuButton.Textcolor = System.Drawing.Color.White
+        Me.TemplatesTabButton.Activecolor = System.Drawing.Color.RoyalBlue
+        Me.TemplatesTabButton.BackColor = System.Drawing.Color.Navy
+        Me.TemplatesTabButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.TemplatesTabButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TemplatesTabButton.Location = New System.Drawing.Point(5, 304)
+        Me.TemplatesTabButton.Name = "TemplatesTabButton"
+        Me.TemplatesTabButton.Normalcolor = System.Drawing.Color.Navy
+        Me.TemplatesTabButton.OnHovercolor = System.Drawing.Color.Blue
+        Me.TemplatesTabButton.Size = New System.Drawing.Size(170, 40)
+        Me.TemplatesTabButton.TabIndex = 7
+        Me.TemplatesTabButton.Text = "Work templates"
+        Me.TemplatesTabButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.TemplatesTabButton.Textcolor = System.Drawing.Color.White
         '
-        'GeneralTabButton
+        'InfoTabButton
         '
-        Me.GeneralTabButton.Activecolor = System.Drawing.Color.RoyalBlue
-        Me.GeneralTabButton.BackColor = System.Drawing.Color.Navy
-        Me.GeneralTabButton.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.GeneralTabButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GeneralTabButton.Location = New System.Drawing.Point(5, 348)
-        Me.GeneralTabButton.Name = "GeneralTabButton"
-        Me.GeneralTabButton.Normalcolor = System.Drawing.Color.Navy
-        Me.GeneralTabButton.OnHovercolor = System.Drawing.Color.Blue
-        Me.GeneralTabButton.Size = New System.Drawing.Size(170, 40)
-        Me.GeneralTabButton.TabIndex = 8
-        Me.GeneralTabButton.Text = "Info"
-        Me.GeneralTabButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.GeneralTabButton.Textcolor = System.Drawing.Color.White
+        Me.InfoTabButton.Activecolor = System.Drawing.Color.RoyalBlue
+        Me.InfoTabButton.BackColor = System.Drawing.Color.Navy
+        Me.InfoTabButton.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.InfoTabButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.InfoTabButton.Location = New System.Drawing.Point(5, 348)
+        Me.InfoTabButton.Name = "InfoTabButton"
+        Me.InfoTabButton.Normalcolor = System.Drawing.Color.Navy
+        Me.InfoTabButton.OnHovercolor = System.Drawing.Color.Blue
+        Me.InfoTabButton.Size = New System.Drawing.Size(170, 40)
+        Me.InfoTabButton.TabIndex = 8
+        Me.InfoTabButton.Text = "Info"
+        Me.InfoTabButton.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.InfoTabButton.Textcolor = System.Drawing.Color.White
         '
         'HelpTabButton
         '
@@ -3168,135 +3168,135 @@ Partial Class MainForm
         '
         'ContextMenuStripOne
         '
-        Me.ContextMenuStripOne.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReloadButton})
+        Me.ContextMenuStripOne.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KickHotspotMenuItem})
         Me.ContextMenuStripOne.Name = "ContextMenuStripOne"
         Me.ContextMenuStripOne.Size = New System.Drawing.Size(88, 26)
         '
-        'ReloadButton
+        'KickHotspotMenuItem
         '
-        Me.ReloadButton.Name = "ReloadButton"
-        Me.ReloadButton.Size = New System.Drawing.Size(87, 22)
-        Me.ReloadButton.Text = "Kick"
+        Me.KickHotspotMenuItem.Name = "KickHotspotMenuItem"
+        Me.KickHotspotMenuItem.Size = New System.Drawing.Size(87, 22)
+        Me.KickHotspotMenuItem.Text = "Kick"
         '
         'ContextMenuStripTwo
         '
-        Me.ContextMenuStripTwo.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenMenuItem, Me.SaveMenuItem, Me.ExportMenuItem, Me.PrintMenuItem, Me.ClearMenuItem, Me.RecalculateButton})
+        Me.ContextMenuStripTwo.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddUserMenuItem, Me.DeleteUserMenuItem, Me.EnableUserMenuItem, Me.DisableUserMenuItem, Me.RechargeMenuItem, Me.ResetCounterMenuItem})
         Me.ContextMenuStripTwo.Name = "ContextMenuStripTwo"
         Me.ContextMenuStripTwo.Size = New System.Drawing.Size(158, 136)
         '
-        'OpenMenuItem
+        'AddUserMenuItem
         '
-        Me.OpenMenuItem.Name = "OpenMenuItem"
-        Me.OpenMenuItem.Size = New System.Drawing.Size(157, 22)
-        Me.OpenMenuItem.Text = "Add user"
+        Me.AddUserMenuItem.Name = "AddUserMenuItem"
+        Me.AddUserMenuItem.Size = New System.Drawing.Size(157, 22)
+        Me.AddUserMenuItem.Text = "Add user"
         '
-        'SaveMenuItem
+        'DeleteUserMenuItem
         '
-        Me.SaveMenuItem.Name = "SaveMenuItem"
-        Me.SaveMenuItem.Size = New System.Drawing.Size(157, 22)
-        Me.SaveMenuItem.Text = "Delete"
+        Me.DeleteUserMenuItem.Name = "DeleteUserMenuItem"
+        Me.DeleteUserMenuItem.Size = New System.Drawing.Size(157, 22)
+        Me.DeleteUserMenuItem.Text = "Delete"
         '
-        'ExportMenuItem
+        'EnableUserMenuItem
         '
-        Me.ExportMenuItem.Name = "ExportMenuItem"
-        Me.ExportMenuItem.Size = New System.Drawing.Size(157, 22)
-        Me.ExportMenuItem.Text = "Enable"
+        Me.EnableUserMenuItem.Name = "EnableUserMenuItem"
+        Me.EnableUserMenuItem.Size = New System.Drawing.Size(157, 22)
+        Me.EnableUserMenuItem.Text = "Enable"
         '
-        'PrintMenuItem
+        'DisableUserMenuItem
         '
-        Me.PrintMenuItem.Name = "PrintMenuItem"
-        Me.PrintMenuItem.Size = New System.Drawing.Size(157, 22)
-        Me.PrintMenuItem.Text = "Disable"
+        Me.DisableUserMenuItem.Name = "DisableUserMenuItem"
+        Me.DisableUserMenuItem.Size = New System.Drawing.Size(157, 22)
+        Me.DisableUserMenuItem.Text = "Disable"
         '
-        'ClearMenuItem
+        'RechargeMenuItem
         '
-        Me.ClearMenuItem.Name = "ClearMenuItem"
-        Me.ClearMenuItem.Size = New System.Drawing.Size(157, 22)
-        Me.ClearMenuItem.Text = "Recharge"
+        Me.RechargeMenuItem.Name = "RechargeMenuItem"
+        Me.RechargeMenuItem.Size = New System.Drawing.Size(157, 22)
+        Me.RechargeMenuItem.Text = "Recharge"
         '
-        'RecalculateButton
+        'ResetCounterMenuItem
         '
-        Me.RecalculateButton.Name = "RecalculateButton"
-        Me.RecalculateButton.Size = New System.Drawing.Size(157, 22)
-        Me.RecalculateButton.Text = "Reset counters"
+        Me.ResetCounterMenuItem.Name = "ResetCounterMenuItem"
+        Me.ResetCounterMenuItem.Size = New System.Drawing.Size(157, 22)
+        Me.ResetCounterMenuItem.Text = "Reset counters"
         '
         'ContextMenuStripThree
         '
-        Me.ContextMenuStripThree.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReportTwoMenuItem, Me.RemoveActiveButton, Me.ProfileMenuItem})
+        Me.ContextMenuStripThree.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CreateProfileMenuItem, Me.DeleteProfileMenuItem, Me.CreatePricedProfileMenuItem})
         Me.ContextMenuStripThree.Name = "ContextMenuStripThree"
         Me.ContextMenuStripThree.Size = New System.Drawing.Size(235, 70)
         '
-        'ReportTwoMenuItem
+        'CreateProfileMenuItem
         '
-        Me.ReportTwoMenuItem.Name = "ReportTwoMenuItem"
-        Me.ReportTwoMenuItem.Size = New System.Drawing.Size(234, 22)
-        Me.ReportTwoMenuItem.Text = "Create profile"
+        Me.CreateProfileMenuItem.Name = "CreateProfileMenuItem"
+        Me.CreateProfileMenuItem.Size = New System.Drawing.Size(234, 22)
+        Me.CreateProfileMenuItem.Text = "Create profile"
         '
-        'RemoveActiveButton
+        'DeleteProfileMenuItem
         '
-        Me.RemoveActiveButton.Name = "RemoveActiveButton"
-        Me.RemoveActiveButton.Size = New System.Drawing.Size(234, 22)
-        Me.RemoveActiveButton.Text = "Delete profile"
+        Me.DeleteProfileMenuItem.Name = "DeleteProfileMenuItem"
+        Me.DeleteProfileMenuItem.Size = New System.Drawing.Size(234, 22)
+        Me.DeleteProfileMenuItem.Text = "Delete profile"
         '
-        'ProfileMenuItem
+        'CreatePricedProfileMenuItem
         '
-        Me.ProfileMenuItem.Name = "ProfileMenuItem"
-        Me.ProfileMenuItem.Size = New System.Drawing.Size(234, 22)
-        Me.ProfileMenuItem.Text = "Create profile with price"
+        Me.CreatePricedProfileMenuItem.Name = "CreatePricedProfileMenuItem"
+        Me.CreatePricedProfileMenuItem.Size = New System.Drawing.Size(234, 22)
+        Me.CreatePricedProfileMenuItem.Text = "Create profile with price"
         '
         'ContextMenuStripFour
         '
-        Me.ContextMenuStripFour.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RemovePppActiveButton})
+        Me.ContextMenuStripFour.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KickPppMenuItem})
         Me.ContextMenuStripFour.Name = "ContextMenuStripFour"
         Me.ContextMenuStripFour.Size = New System.Drawing.Size(88, 26)
         '
-        'RemovePppActiveButton
+        'KickPppMenuItem
         '
-        Me.RemovePppActiveButton.Name = "RemovePppActiveButton"
-        Me.RemovePppActiveButton.Size = New System.Drawing.Size(87, 22)
-        Me.RemovePppActiveButton.Text = "Kick"
+        Me.KickPppMenuItem.Name = "KickPppMenuItem"
+        Me.KickPppMenuItem.Size = New System.Drawing.Size(87, 22)
+        Me.KickPppMenuItem.Text = "Kick"
         '
         'ContextMenuStripFive
         '
-        Me.ContextMenuStripFive.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReportThreeMenuItem, Me.RemoveQueueButton, Me.MenuItem01, Me.ClearButton})
+        Me.ContextMenuStripFive.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddPppSecretMenuItem, Me.DeletePppSecretMenuItem, Me.EnablePppSecretMenuItem, Me.DisablePppSecretMenuItem})
         Me.ContextMenuStripFive.Name = "ContextMenuStripFive"
         Me.ContextMenuStripFive.Size = New System.Drawing.Size(109, 92)
         '
-        'ReportThreeMenuItem
+        'AddPppSecretMenuItem
         '
-        Me.ReportThreeMenuItem.Name = "ReportThreeMenuItem"
-        Me.ReportThreeMenuItem.Size = New System.Drawing.Size(108, 22)
-        Me.ReportThreeMenuItem.Text = "Add"
+        Me.AddPppSecretMenuItem.Name = "AddPppSecretMenuItem"
+        Me.AddPppSecretMenuItem.Size = New System.Drawing.Size(108, 22)
+        Me.AddPppSecretMenuItem.Text = "Add"
         '
-        'RemoveQueueButton
+        'DeletePppSecretMenuItem
         '
-        Me.RemoveQueueButton.Name = "RemoveQueueButton"
-        Me.RemoveQueueButton.Size = New System.Drawing.Size(108, 22)
-        Me.RemoveQueueButton.Text = "Delete"
+        Me.DeletePppSecretMenuItem.Name = "DeletePppSecretMenuItem"
+        Me.DeletePppSecretMenuItem.Size = New System.Drawing.Size(108, 22)
+        Me.DeletePppSecretMenuItem.Text = "Delete"
         '
-        'MenuItem01
+        'EnablePppSecretMenuItem
         '
-        Me.MenuItem01.Name = "MenuItem01"
-        Me.MenuItem01.Size = New System.Drawing.Size(108, 22)
-        Me.MenuItem01.Text = "Enable"
+        Me.EnablePppSecretMenuItem.Name = "EnablePppSecretMenuItem"
+        Me.EnablePppSecretMenuItem.Size = New System.Drawing.Size(108, 22)
+        Me.EnablePppSecretMenuItem.Text = "Enable"
         '
-        'ClearButton
+        'DisablePppSecretMenuItem
         '
-        Me.ClearButton.Name = "ClearButton"
-        Me.ClearButton.Size = New System.Drawing.Size(108, 22)
-        Me.ClearButton.Text = "Disable"
+        Me.DisablePppSecretMenuItem.Name = "DisablePppSecretMenuItem"
+        Me.DisablePppSecretMenuItem.Size = New System.Drawing.Size(108, 22)
+        Me.DisablePppSecretMenuItem.Text = "Disable"
         '
         'RowContextMenu
         '
-        Me.RowContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RemoveScheduleButton})
+        Me.RowContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DeletePppProfileMenuItem})
         Me.RowContextMenu.Name = "RowContextMenu"
         Me.RowContextMenu.Size = New System.Drawing.Size(102, 26)
         '
-        'RemoveScheduleButton
+        'DeletePppProfileMenuItem
         '
-        Me.RemoveScheduleButton.Name = "RemoveScheduleButton"
-        Me.RemoveScheduleButton.Size = New System.Drawing.Size(101, 22)
-        Me.RemoveScheduleButton.Text = "Delete"
+        Me.DeletePppProfileMenuItem.Name = "DeletePppProfileMenuItem"
+        Me.DeletePppProfileMenuItem.Size = New System.Drawing.Size(101, 22)
+        Me.DeletePppProfileMenuItem.Text = "Delete"
         '
         'RefreshTimer2
         '
@@ -3351,17 +3351,17 @@ Partial Class MainForm
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Mikrotik Hotspot Voucher"
         Me.MainTabs.ResumeLayout(False)
-        Me.GeneralTab.ResumeLayout(False)
-        Me.GeneralTab.PerformLayout()
-        Me.DetailsTab.ResumeLayout(False)
-        Me.DetailsTab.PerformLayout()
-        Me.AdvancedTabPage2.ResumeLayout(False)
+        Me.InfoTab.ResumeLayout(False)
+        Me.InfoTab.PerformLayout()
+        Me.DashboardTab.ResumeLayout(False)
+        Me.DashboardTab.PerformLayout()
+        Me.VoucherTab.ResumeLayout(False)
         Me.OptionsTabControl.ResumeLayout(False)
         Me.LogTabPage.ResumeLayout(False)
         Me.LogTabPage.PerformLayout()
         Me.SettingsTabPage2.ResumeLayout(False)
         Me.SettingsTabPage2.PerformLayout()
-        Me.TabPageTwo.ResumeLayout(False)
+        Me.HotspotTab.ResumeLayout(False)
         Me.TabControlOne.ResumeLayout(False)
         Me.TabPageThree.ResumeLayout(False)
         Me.TabPageThree.PerformLayout()
@@ -3369,7 +3369,7 @@ Partial Class MainForm
         Me.TabPageFour.PerformLayout()
         Me.TabPageFive.ResumeLayout(False)
         Me.TabPageFive.PerformLayout()
-        Me.GeneralTabPage2.ResumeLayout(False)
+        Me.PppTab.ResumeLayout(False)
         Me.MainTabControl2.ResumeLayout(False)
         Me.AdvancedTabPage.ResumeLayout(False)
         Me.AdvancedTabPage.PerformLayout()
@@ -3377,16 +3377,16 @@ Partial Class MainForm
         Me.HistoryTabPage.PerformLayout()
         Me.LogTabPage2.ResumeLayout(False)
         Me.LogTabPage2.PerformLayout()
-        Me.ReportTabPage.ResumeLayout(False)
-        Me.ReportTabPage.PerformLayout()
+        Me.VoucherLayoutTab.ResumeLayout(False)
+        Me.VoucherLayoutTab.PerformLayout()
         Me.MainTabControl.ResumeLayout(False)
         Me.SettingsTabPage.ResumeLayout(False)
         Me.SettingsTabPage.PerformLayout()
         Me.HistoryTabPage2.ResumeLayout(False)
         Me.HistoryTabPage2.PerformLayout()
-        Me.GeneralTabPage.ResumeLayout(False)
-        Me.HtmlTab.ResumeLayout(False)
-        Me.HtmlTab.PerformLayout()
+        Me.ProfileListTab.ResumeLayout(False)
+        Me.TemplatesTab.ResumeLayout(False)
+        Me.TemplatesTab.PerformLayout()
         Me.SidebarPanel2.ResumeLayout(False)
         Me.SidebarPanel2.PerformLayout()
         Me.FooterPanel2.ResumeLayout(False)

@@ -16,8 +16,8 @@ Partial Class MainForm
     Friend WithEvents DescriptionLabel3 As System.Windows.Forms.Label
     Friend WithEvents InfoLabel As System.Windows.Forms.Label
     Friend WithEvents SizeLabel As System.Windows.Forms.Label
-    Friend WithEvents GeneralTabPage2 As System.Windows.Forms.TabPage
-    Friend WithEvents AdvancedTabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents PppTab As System.Windows.Forms.TabPage
+    Friend WithEvents VoucherTab As System.Windows.Forms.TabPage
     Friend WithEvents OptionsTabControl As System.Windows.Forms.TabControl
     Friend WithEvents LogTabPage As System.Windows.Forms.TabPage
     Friend WithEvents AddressTextBox As System.Windows.Forms.TextBox
@@ -52,7 +52,7 @@ Partial Class MainForm
     Friend WithEvents EnableAdvancedCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents LimitLabel As System.Windows.Forms.Label
     Friend WithEvents OffsetLabel As System.Windows.Forms.Label
-    Friend WithEvents ReportTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents VoucherLayoutTab As System.Windows.Forms.TabPage
     Friend WithEvents MainTabControl As System.Windows.Forms.TabControl
     Friend WithEvents SettingsTabPage As System.Windows.Forms.TabPage
     Friend WithEvents SaveOutletButton As System.Windows.Forms.Button

@@ -21,8 +21,8 @@ Partial Class MainForm
         End If
     End Sub
 
-    Private Sub ShowGeneralTab(sender As Object, e As EventArgs) Handles GeneralTabButton.Click
-        MainTabs.SelectedTab = GeneralTab
+    Private Sub ShowInfoTab(sender As Object, e As EventArgs) Handles InfoTabButton.Click
+        MainTabs.SelectedTab = InfoTab
     End Sub
 
     ''' <summary>
@@ -46,8 +46,8 @@ Partial Class MainForm
         WindowState = NumericConstants.GetValue(12568)
     End Sub
 
-    Private Sub ShowHtmlTab(sender As Object, e As EventArgs) Handles MenuButton.Click
-        MainTabs.SelectedTab = HtmlTab
+    Private Sub ShowTemplatesTab(sender As Object, e As EventArgs) Handles TemplatesTabButton.Click
+        MainTabs.SelectedTab = TemplatesTab
     End Sub
 
     Private Sub SaveOutletName(sender As Object, e As EventArgs) Handles SaveOutletButton.Click
@@ -131,19 +131,19 @@ Partial Class MainForm
         If CheckBoxOne.Checked Then
             LoadHotspotUsers()
             CheckBoxTwo.Enabled = NumericConstants.GetValue(12628) <> 0
-            OpenMenuItem.Visible = NumericConstants.GetValue(12632) <> 0
-            SaveMenuItem.Visible = NumericConstants.GetValue(12636) <> 0
-            ExportMenuItem.Visible = NumericConstants.GetValue(12640) <> 0
-            PrintMenuItem.Visible = NumericConstants.GetValue(12644) <> 0
-            ClearMenuItem.Visible = NumericConstants.GetValue(12648) <> 0
+            AddUserMenuItem.Visible = NumericConstants.GetValue(12632) <> 0
+            DeleteUserMenuItem.Visible = NumericConstants.GetValue(12636) <> 0
+            EnableUserMenuItem.Visible = NumericConstants.GetValue(12640) <> 0
+            DisableUserMenuItem.Visible = NumericConstants.GetValue(12644) <> 0
+            RechargeMenuItem.Visible = NumericConstants.GetValue(12648) <> 0
         Else
             HotspotUserListView.Items.Clear()
             CheckBoxTwo.Enabled = NumericConstants.GetValue(12652) <> 0
-            OpenMenuItem.Visible = NumericConstants.GetValue(12656) <> 0
-            SaveMenuItem.Visible = NumericConstants.GetValue(12660) <> 0
-            ExportMenuItem.Visible = NumericConstants.GetValue(12664) <> 0
-            PrintMenuItem.Visible = NumericConstants.GetValue(12668) <> 0
-            ClearMenuItem.Visible = NumericConstants.GetValue(12672) <> 0
+            AddUserMenuItem.Visible = NumericConstants.GetValue(12656) <> 0
+            DeleteUserMenuItem.Visible = NumericConstants.GetValue(12660) <> 0
+            EnableUserMenuItem.Visible = NumericConstants.GetValue(12664) <> 0
+            DisableUserMenuItem.Visible = NumericConstants.GetValue(12668) <> 0
+            RechargeMenuItem.Visible = NumericConstants.GetValue(12672) <> 0
             ErrorLabel2.Text = StringConstants.GetString(3833)
         End If
     End Sub
@@ -219,49 +219,49 @@ Partial Class MainForm
     ''' Selected sessions are removed before the reload, so the refreshed list shows the state after
     ''' removal.
     ''' </summary>
-    Private Sub ReloadAll(sender As Object, e As EventArgs) Handles ReloadButton.Click
+    Private Sub KickHotspotSessions(sender As Object, e As EventArgs) Handles KickHotspotMenuItem.Click
         RemoveSelectedActiveSessions()
         LoadHotspotActiveUsers()
     End Sub
 
-    Private Sub ShowPreviewForm(sender As Object, e As EventArgs) Handles OpenMenuItem.Click
+    Private Sub ShowHotspotUserForm(sender As Object, e As EventArgs) Handles AddUserMenuItem.Click
         My.Forms.HotspotUserForm.Show()
     End Sub
 
-    Private Sub HandleRefresh(sender As Object, e As EventArgs) Handles SaveMenuItem.Click
+    Private Sub DeleteUsers(sender As Object, e As EventArgs) Handles DeleteUserMenuItem.Click
         RunSelectedUserCommand()
     End Sub
 
-    Private Sub PerformPostAction(sender As Object, e As EventArgs) Handles ExportMenuItem.Click
+    Private Sub EnableUsers(sender As Object, e As EventArgs) Handles EnableUserMenuItem.Click
         EnableSelectedHotspotUsers()
     End Sub
 
-    Private Sub ShowReportOne(sender As Object, e As EventArgs) Handles ClearMenuItem.Click
+    Private Sub ShowRechargeForm(sender As Object, e As EventArgs) Handles RechargeMenuItem.Click
         My.Forms.RechargeForm.Show()
     End Sub
 
-    Private Sub ShowReportTwo(sender As Object, e As EventArgs) Handles ReportTwoMenuItem.Click
+    Private Sub ShowQueueForm(sender As Object, e As EventArgs) Handles CreateProfileMenuItem.Click
         My.Forms.QueueForm.Show()
     End Sub
 
-    Private Sub RefreshList(sender As Object, e As EventArgs) Handles RemoveActiveButton.Click
-        RemoveActiveEntries()
+    Private Sub DeleteProfiles(sender As Object, e As EventArgs) Handles DeleteProfileMenuItem.Click
+        RemoveSelectedHotspotProfiles()
     End Sub
 
     ''' <summary>
     ''' The list is removed from first and then reloaded, so the view does not keep removed rows.
     ''' </summary>
-    Private Sub ResetAndReload(sender As Object, e As EventArgs) Handles RemovePppActiveButton.Click
+    Private Sub KickPppSessions(sender As Object, e As EventArgs) Handles KickPppMenuItem.Click
         RemoveSelectedPppActive()
         LoadPppActive()
     End Sub
 
-    Private Sub ShowReportThree(sender As Object, e As EventArgs) Handles ReportThreeMenuItem.Click
+    Private Sub ShowPppUserForm(sender As Object, e As EventArgs) Handles AddPppSecretMenuItem.Click
         My.Forms.PppUserForm.Show()
     End Sub
 
-    Private Sub ClearAndRefresh(sender As Object, e As EventArgs) Handles RemoveQueueButton.Click
-        RemoveQueueEntries()
+    Private Sub DeletePppSecrets(sender As Object, e As EventArgs) Handles DeletePppSecretMenuItem.Click
+        RemoveSelectedPppSecrets()
         RefreshPppSecretList()
     End Sub
 
@@ -269,13 +269,13 @@ Partial Class MainForm
     ''' The profile form is shown before the profiles load, so it opens while the load is still
     ''' running.
     ''' </summary>
-    Private Sub ShowAndRefresh(sender As Object, e As EventArgs) Handles ProfileMenuItem.Click
+    Private Sub ShowUserManagerForm(sender As Object, e As EventArgs) Handles CreatePricedProfileMenuItem.Click
         My.Forms.UserManagerForm.Show()
         LoadPppProfiles()
     End Sub
 
-    Private Sub ResetOptions(sender As Object, e As EventArgs) Handles RemoveScheduleButton.Click
-        RemoveScheduleEntries()
+    Private Sub DeletePppProfiles(sender As Object, e As EventArgs) Handles DeletePppProfileMenuItem.Click
+        RemoveSelectedPppProfiles()
         LoadPppProfiles()
     End Sub
 

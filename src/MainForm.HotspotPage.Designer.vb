@@ -4,7 +4,7 @@ Partial Class MainForm
     Friend WithEvents FooterBox As TextBox
     Friend WithEvents RowBox As TextBox
     Friend WithEvents HeaderBox As TextBox
-    Friend WithEvents HtmlTab As TabPage
+    Friend WithEvents TemplatesTab As TabPage
     Friend WithEvents TextBoxFour As TextBox
     Friend WithEvents KeyBox As TextBox
     Friend WithEvents TextBoxSix As TextBox
@@ -26,7 +26,7 @@ Partial Class MainForm
     Friend WithEvents TextBoxTwentyTwo As TextBox
     Friend WithEvents LabelOne As Label
     Friend WithEvents LabelTwo As Label
-    Friend WithEvents TabPageTwo As TabPage
+    Friend WithEvents HotspotTab As TabPage
     Friend WithEvents TabControlOne As TabControl
     Friend WithEvents TabPageThree As TabPage
     Friend WithEvents HotspotActiveListView As ListView
@@ -46,16 +46,13 @@ Partial Class MainForm
     Friend WithEvents TabPageFive As TabPage
     Friend WithEvents ActiveListView As ListView
     Friend WithEvents ContextMenuStripOne As ContextMenuStrip
-    Friend WithEvents ReloadButton As ToolStripMenuItem
+    Friend WithEvents KickHotspotMenuItem As ToolStripMenuItem
     Friend WithEvents ContextMenuStripTwo As ContextMenuStrip
-    Friend WithEvents OpenMenuItem As ToolStripMenuItem
-    Friend WithEvents SaveMenuItem As ToolStripMenuItem
-    Friend WithEvents ExportMenuItem As ToolStripMenuItem
-    Friend WithEvents ClearMenuItem As ToolStripMenuItem
+    Friend WithEvents AddUserMenuItem As ToolStripMenuItem
+    Friend WithEvents EnableUserMenuItem As ToolStripMenuItem
     Friend WithEvents ContextMenuStripThree As ContextMenuStrip
-    Friend WithEvents ReportTwoMenuItem As ToolStripMenuItem
-    Friend WithEvents RemoveActiveButton As ToolStripMenuItem
+    Friend WithEvents DeleteProfileMenuItem As ToolStripMenuItem
     Friend WithEvents ContextMenuStripFour As ContextMenuStrip
-    Friend WithEvents RemovePppActiveButton As ToolStripMenuItem
+    Friend WithEvents KickPppMenuItem As ToolStripMenuItem
     Friend WithEvents ContextMenuStripFive As ContextMenuStrip
 End Class

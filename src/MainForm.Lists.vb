@@ -4,7 +4,7 @@ Imports tik4net.Objects.Ip.Hotspot
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub ImportSelectedItems()
+    Private Sub EnableSelectedPppSecrets()
         Try
             For Each i As ListViewItem In DetailsListView.SelectedItems
                 ' The command runs once per selected entry, using its second column as the value.

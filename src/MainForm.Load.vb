@@ -137,7 +137,7 @@ Partial Public Class MainForm
 
     End Function
 
-    Private Sub ExportLog(sender As Object, e As EventArgs) Handles ExportButton.Click
+    Private Sub StartGenerating(sender As Object, e As EventArgs) Handles GenerateButton.Click
         ' The batch is logged before the template is chosen, so a log entry is written even when
         ' no template matches.
         My.Computer.FileSystem.WriteAllText(Application.StartupPath + "\log.txt", DateTime.Now & ": SendVoucher Reference:" & ModeComboBox.Text & " Batch:" & NoteTextBox.Text & "-" & ColumnCombo.Text & vbCrLf, True)
@@ -155,7 +155,7 @@ Partial Public Class MainForm
             TargetBox.Text = HeaderBox.Text
         End If
 
-        LoadUserComments()
+        LoadProfileAddressPool()
 
         ' The timer is started only after the header and user comments are in place.
         RefreshTimer2.Enabled = True

@@ -4,18 +4,18 @@ Partial Public Class MainForm
     Inherits Form
 
 #Region "START UP FUNCTION"
-    Private Sub OnStatusTabShown(sender As Object, e As EventArgs) Handles StatusTabButton.Click
-        MainTabs.SelectedTab = DetailsTab
+    Private Sub OnDashboardTabShown(sender As Object, e As EventArgs) Handles DashboardTabButton.Click
+        MainTabs.SelectedTab = DashboardTab
         RefreshResourceInfo()
-        LoadModelName()
+        LoadAccounting()
         LoadSerialNumber()
-        LoadHostName()
+        LoadEthernetMonitor()
         LoadBoardName()
         RefreshResourceInfo()
-        LoadResources()
-        LoadIdentity()
+        LoadLastHotspotUser()
+        LoadClock()
         CountHotspotUsers()
-        LoadIdentity()
+        LoadClock()
         ' The label text is converted to a number implicitly, so it must hold a numeric value or
         ' the assignment and comparisons throw. For example, "12000" gives a gauge value of 12000
         ' and a red colour without blinking.
@@ -74,7 +74,7 @@ Partial Public Class MainForm
 #End Region
 
 #Region "GO TO PAGES"
-    Private Sub OnSubmitClicked(sender As Object, e As EventArgs) Handles SubmitButton.Click
+    Private Sub OnVoucherTabShown(sender As Object, e As EventArgs) Handles VoucherTabButton.Click
         ' A non-empty outlet name blocks this page until the user disconnects. The lists are
         ' loaded only when the box is empty.
         If OutletNameBox.Text <> "" Then
@@ -83,17 +83,17 @@ Partial Public Class MainForm
             ' Yes clears the outlet name, which unblocks the page, and opens it.
             If answer = MsgBoxResult.Yes Then
                 OutletNameBox.Clear()
-                OnSubmitClicked(sender, e)
+                OnVoucherTabShown(sender, e)
             End If
         Else
-            MainTabs.SelectedTab = AdvancedTabPage2
+            MainTabs.SelectedTab = VoucherTab
             ' These combos are cleared before the loaders run, so each visit starts from empty
             ' lists.
             ColumnCombo.Items.Clear()
             ModeCombo.Items.Clear()
             ModeComboBox.Items.Clear()
             LoadProfiles()
-            RefreshUsers()
+            LoadProfileNames()
             AddListItems()
             LoadSourceItems()
             LoadDirectories()
@@ -101,29 +101,29 @@ Partial Public Class MainForm
             SecondOptionCombo.Enabled = True
         End If
     End Sub
-    Private Sub OnOptionsTabShown(sender As Object, e As EventArgs) Handles OptionsTabButton.Click
-        MainTabs.SelectedTab = TabPageTwo
+    Private Sub OnHotspotTabShown(sender As Object, e As EventArgs) Handles HotspotTabButton.Click
+        MainTabs.SelectedTab = HotspotTab
         LoadHotspotActiveUsers()
         LoadHotspotProfiles()
-        ClearMenuItem.Visible = False
+        RechargeMenuItem.Visible = False
     End Sub
-    Private Sub OnSummaryTabShown(sender As Object, e As EventArgs) Handles SummaryTabButton.Click
-        MainTabs.SelectedTab = GeneralTabPage2
+    Private Sub OnPppTabShown(sender As Object, e As EventArgs) Handles PppTabButton.Click
+        MainTabs.SelectedTab = PppTab
         LoadPppActive()
         RefreshPppSecretList()
         LoadPppProfiles()
     End Sub
-    Private Sub OnListTabShown(sender As Object, e As EventArgs) Handles ListTabButton.Click
-        MainTabs.SelectedTab = ReportTabPage
+    Private Sub OnVoucherLayoutTabShown(sender As Object, e As EventArgs) Handles VoucherLayoutTabButton.Click
+        MainTabs.SelectedTab = VoucherLayoutTab
         ComboBox01.Items.Clear()
-        RefreshUsers()
+        LoadProfileNames()
     End Sub
-    Private Sub OnDetailsTabShown(sender As Object, e As EventArgs) Handles DetailsTabButton.Click
-        MainTabs.SelectedTab = GeneralTabPage
-        LoadResponseList()
+    Private Sub OnProfileListTabShown(sender As Object, e As EventArgs) Handles ProfileListTabButton.Click
+        MainTabs.SelectedTab = ProfileListTab
+        LoadProfileList()
     End Sub
     Private Sub OnHelpTabShown(sender As Object, e As EventArgs) Handles HelpTabButton.Click
-        MainTabs.SelectedTab = GeneralTab
+        MainTabs.SelectedTab = InfoTab
     End Sub
 #End Region
 
@@ -258,19 +258,19 @@ Partial Public Class MainForm
         Else
             MsgBox("Sorry the selected template file is missing", MsgBoxStyle.Information)
             ' When the template is missing, the combo is emptied and the user is sent back to
-            ' ReportTabPage.
+            ' VoucherLayoutTab.
             ColumnCombo.Items.Clear()
-            MainTabs.SelectedTab = ReportTabPage
+            MainTabs.SelectedTab = VoucherLayoutTab
         End If
     End Sub
 #End Region
 
 #Region "ABOUT UI FUNCTION"
-    Private Sub OnReloadClicked(sender As Object, e As EventArgs) Handles MenuItem01.Click
-        ImportSelectedItems()
+    Private Sub OnEnablePppSecretsClicked(sender As Object, e As EventArgs) Handles EnablePppSecretMenuItem.Click
+        EnableSelectedPppSecrets()
     End Sub
-    Private Sub OnClearClicked(sender As Object, e As EventArgs) Handles ClearButton.Click
-        RemoveSelectedPppSecrets()
+    Private Sub OnDisablePppSecretsClicked(sender As Object, e As EventArgs) Handles DisablePppSecretMenuItem.Click
+        DisableSelectedPppSecrets()
     End Sub
     Private Sub OnLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles ProjectLink.LinkClicked
         ' Any failure to start the browser is swallowed, so the click then does nothing.
@@ -287,12 +287,12 @@ Partial Public Class MainForm
         HotspotUserListView.Items.Clear()
         LoadHotspotUsers()
     End Sub
-    Private Sub OnRecalculateClicked(sender As Object, e As EventArgs) Handles RecalculateButton.Click
+    Private Sub OnResetCountersClicked(sender As Object, e As EventArgs) Handles ResetCounterMenuItem.Click
         ApplyRuleChangesPaired()
         HotspotUserListView.Items.Clear()
         LoadHotspotUsers()
     End Sub
-    Private Sub OnCancelClicked(sender As Object, e As EventArgs) Handles PrintMenuItem.Click
+    Private Sub OnDisableUsersClicked(sender As Object, e As EventArgs) Handles DisableUserMenuItem.Click
         DisableSelectedHotspotUsers()
     End Sub
 #End Region

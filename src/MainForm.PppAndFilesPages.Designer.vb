@@ -1,12 +1,11 @@
 Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents ReportThreeMenuItem As ToolStripMenuItem
-    Friend WithEvents RemoveQueueButton As ToolStripMenuItem
+    Friend WithEvents AddPppSecretMenuItem As ToolStripMenuItem
+    Friend WithEvents DeletePppSecretMenuItem As ToolStripMenuItem
     Friend WithEvents RowContextMenu As ContextMenuStrip
     Friend WithEvents DeleteMenuItem As ToolStripMenuItem
-    Friend WithEvents RemoveScheduleButton As ToolStripMenuItem
-    Friend WithEvents GeneralTabPage As TabPage
+    Friend WithEvents ProfileListTab As TabPage
     Friend WithEvents FileListView As ListView
     Friend WithEvents NameColumnHeader As ColumnHeader
     Friend WithEvents SizeColumnHeader As ColumnHeader
@@ -16,12 +15,12 @@ Partial Class MainForm
     Friend WithEvents StatusLabel2 As Windows.Forms.Label
     Friend WithEvents FilterComboBox As Windows.Forms.ComboBox
     Friend WithEvents LogoPictureBox As Windows.Forms.PictureBox
-    Friend WithEvents SubmitButton As Bunifu.Framework.UI.BunifuFlatButton
-    Friend WithEvents GeneralTabButton As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents VoucherTabButton As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents InfoTabButton As Bunifu.Framework.UI.BunifuFlatButton
     Friend WithEvents ResetButton As Bunifu.Framework.UI.BunifuFlatButton
     Friend WithEvents PrintButton As Bunifu.Framework.UI.BunifuFlatButton
-    Friend WithEvents ExportButton As Bunifu.Framework.UI.BunifuFlatButton
-    Friend WithEvents StatusTabButton As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents GenerateButton As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents DashboardTabButton As Bunifu.Framework.UI.BunifuFlatButton
     Friend WithEvents HelpTabButton As Bunifu.Framework.UI.BunifuFlatButton
     Friend WithEvents SettingsTabPage2 As TabPage
     Friend WithEvents FilesListView As ListView
@@ -59,13 +58,13 @@ Partial Class MainForm
     Friend WithEvents LogTabPage2 As TabPage
     Friend WithEvents MessageLabel As Windows.Forms.Label
     Friend WithEvents PppProfileCountLabel As Windows.Forms.Label
-    Friend WithEvents OptionsTabButton As Bunifu.Framework.UI.BunifuFlatButton
-    Friend WithEvents SummaryTabButton As Bunifu.Framework.UI.BunifuFlatButton
-    Friend WithEvents ListTabButton As Bunifu.Framework.UI.BunifuFlatButton
-    Friend WithEvents DetailsTabButton As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents HotspotTabButton As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents PppTabButton As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents VoucherLayoutTabButton As Bunifu.Framework.UI.BunifuFlatButton
+    Friend WithEvents ProfileListTabButton As Bunifu.Framework.UI.BunifuFlatButton
     Friend WithEvents OpenSelectedFileButton As Windows.Forms.Button
     Friend WithEvents ExportReportButton As Windows.Forms.Button
-    Friend WithEvents ProfileMenuItem As ToolStripMenuItem
+    Friend WithEvents CreatePricedProfileMenuItem As ToolStripMenuItem
     Friend WithEvents HotspotActiveIdColumnHeader As ColumnHeader
     Friend WithEvents HotspotProfileNameColumnHeader As ColumnHeader
     Friend WithEvents HotspotProfileSharedColumnHeader As ColumnHeader

@@ -7,7 +7,7 @@ Partial Public Class MainForm
 #Region "Declaration"
 #End Region
 #Region "Delete Profile"
-    Private Sub RemoveActiveEntries()
+    Private Sub RemoveSelectedHotspotProfiles()
         Try
             ' Removal stops at the first command that throws, so later selected rows are not sent.
             ' The list is still cleared and reloaded from the router afterwards.
@@ -26,7 +26,7 @@ Partial Public Class MainForm
     End Sub
 #End Region
 
-    Private Sub RemoveQueueEntries()
+    Private Sub RemoveSelectedPppSecrets()
         Try
             For Each item As ListViewItem In DetailsListView.SelectedItems
                 _tikConnection.CreateCommandAndParameters("/ppp/secret/remove",
@@ -40,7 +40,7 @@ Partial Public Class MainForm
         RefreshPppSecretList()
     End Sub
 
-    Private Sub RemoveScheduleEntries()
+    Private Sub RemoveSelectedPppProfiles()
         Try
             For Each item As ListViewItem In ItemsListView.SelectedItems
                 _tikConnection.CreateCommandAndParameters("/ppp/profile/remove",
@@ -55,7 +55,7 @@ Partial Public Class MainForm
     End Sub
 #Region "User Profile"
 #Region "Show"
-    Private Sub LoadResponseList()
+    Private Sub LoadProfileList()
         Try
             Dim cmd As ITikCommand = _tikConnection.CreateCommandAndParameters("/ip/hotspot/user/profile/print",
                                                                               New String() {})

@@ -74,7 +74,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub LoadIdentity()
+    Private Sub LoadClock()
         Try
 
             Dim command = _tikConnection.CreateCommand("/system/clock/print")
@@ -89,7 +89,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub LoadResources()
+    Private Sub LoadLastHotspotUser()
         'Print Data Voucher
         Try
 
@@ -125,7 +125,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub LoadHostName()
+    Private Sub LoadEthernetMonitor()
         Try
 
             Dim command = _tikConnection.CreateCommandAndParameters("/interface/ethernet/monitor", "once", "")
@@ -155,7 +155,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub LoadModelName()
+    Private Sub LoadAccounting()
         Try
 
             Dim command = _tikConnection.CreateCommandAndParameters("/ip/accounting/print", "once", "")
@@ -189,7 +189,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Public Sub RefreshUsers()
+    Public Sub LoadProfileNames()
         ' The list view and two of the combo boxes below are cleared; the dialog's combo is
         ' cleared by its own Load.
         ActiveListView.Items.Clear()
@@ -212,7 +212,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub LoadUserComments()
+    Private Sub LoadProfileAddressPool()
 
         Try
 

@@ -209,7 +209,7 @@ End Sub
         AverageLabel2.Text = DetailsListView.Items.Count & ResourceStrings.GetString(13364)
 
     End Sub
-    Private Sub RemoveSelectedPppSecrets()
+    Private Sub DisableSelectedPppSecrets()
         Try
             For Each item As ListViewItem In DetailsListView.SelectedItems
 

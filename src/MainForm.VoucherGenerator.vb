@@ -10,7 +10,7 @@ Partial Public Class MainForm
     ''' Runs on every tick of RefreshTimer2, not on a button click. Each tick builds and submits one
     ''' voucher, then lowers the count in NoteTextBox by one.
     ''' </summary>
-    Private Sub ExecuteButton_Click(sender As Object, e As EventArgs) Handles RefreshTimer2.Tick
+    Private Sub GenerateNextVoucher(sender As Object, e As EventArgs) Handles RefreshTimer2.Tick
         Dim str_Code As String = ""
         Dim str_CodePassword As String = ""
         ' The separators are plain "-": "/" and ":" would become the culture's separators, which

@@ -12,8 +12,8 @@ Public Class DashboardTests
             Sub(h)
                 Dim main = h.LogIn()
                 h.Messages.Clear()
-                Harness.Click(main.StatusTabButton)
-                Assert.Same(main.DetailsTab, main.MainTabs.SelectedTab)
+                Harness.Click(main.DashboardTabButton)
+                Assert.Same(main.DashboardTab, main.MainTabs.SelectedTab)
                 ' RefreshResourceInfo runs twice and its command is a hidden string.
                 Assert.Equal({EmptyCommand, EmptyCommand}, h.Messages)
                 Assert.Equal({"no", "STUB0001", "ether1", "all", "12:34:56", "carol", "carol789", "default"},
@@ -32,7 +32,7 @@ Public Class DashboardTests
             Sub(h)
                 Dim main = h.LogIn()
                 main.Label06.Text = "50000" : main.Label05.Text = "10000" : main.Label04.Text = "5000"
-                Harness.Click(main.StatusTabButton)
+                Harness.Click(main.DashboardTabButton)
                 Assert.Equal({Color.Red, Color.Red, Color.Yellow}, {main.ProgressRing.ProgressColor, main.SecondaryProgress.ProgressColor, main.TertiaryProgress.ProgressColor})
                 Assert.Equal({True, False, False}, {main.ClockTimer.Enabled, main.AnimationTimer.Enabled, main.RefreshTimer.Enabled})
                 Dim until = DateTime.Now.AddSeconds(3)
@@ -44,7 +44,7 @@ Public Class DashboardTests
                 Assert.Equal(Color.Red, main.SecondaryProgress.ProgressColor)
 
                 main.Label06.Text = "999" : main.Label05.Text = "1000" : main.Label04.Text = "0"
-                Harness.Click(main.StatusTabButton)
+                Harness.Click(main.DashboardTabButton)
                 Assert.Equal({Color.Lime, Color.Blue, Color.Lime}, {main.ProgressRing.ProgressColor, main.SecondaryProgress.ProgressColor, main.TertiaryProgress.ProgressColor})
                 Assert.Equal(999, main.ProgressRing.Value)
             End Sub)
@@ -56,8 +56,8 @@ Public Class DashboardTests
             Sub(h)
                 Dim main = h.LogIn()
                 h.Messages.Clear()
-                Harness.Click(main.DetailsTabButton)
-                Assert.Same(main.GeneralTabPage, main.MainTabs.SelectedTab)
+                Harness.Click(main.ProfileListTabButton)
+                Assert.Same(main.ProfileListTab, main.MainTabs.SelectedTab)
                 Assert.Empty(h.Messages)
                 ' The default profile (*FFFFFFFE) is left out.
                 Assert.Equal({"*1,*1,1hour", "*2,*2,1day"}, main.FileListView.Items.Cast(Of ListViewItem).Select(Function(i) String.Join(",", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))))
@@ -118,7 +118,7 @@ Public Class DashboardTests
                     Dim escaped = Assert.Throws(Of TargetInvocationException)(Sub() Harness.Click(main.OpenSelectedFileButton))
                     Assert.IsType(Of Win32Exception)(escaped.InnerException)
                     Assert.Equal("Access denied", escaped.InnerException.Message)
-                    main.MainTabs.SelectedTab = main.GeneralTab
+                    main.MainTabs.SelectedTab = main.InfoTab
                     Harness.Raise(main.ProjectLink, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(main.ProjectLink.Links(0)))
                     Harness.Pump(300)
                     Assert.Equal("", File.ReadAllText(log))
@@ -135,11 +135,11 @@ Public Class DashboardTests
             Sub(h)
                 Dim main = h.LogIn()
                 Dim pages As New List(Of Tuple(Of Control, TabPage)) From {
-                    Tuple.Create(Of Control, TabPage)(main.StatusTabButton, main.DetailsTab), Tuple.Create(Of Control, TabPage)(main.HelpTabButton, main.GeneralTab),
-                    Tuple.Create(Of Control, TabPage)(main.SubmitButton, main.AdvancedTabPage2), Tuple.Create(Of Control, TabPage)(main.GeneralTabButton, main.GeneralTab),
-                    Tuple.Create(Of Control, TabPage)(main.OptionsTabButton, main.TabPageTwo), Tuple.Create(Of Control, TabPage)(main.SummaryTabButton, main.GeneralTabPage2),
-                    Tuple.Create(Of Control, TabPage)(main.ListTabButton, main.ReportTabPage), Tuple.Create(Of Control, TabPage)(main.DetailsTabButton, main.GeneralTabPage),
-                    Tuple.Create(Of Control, TabPage)(main.MenuButton, main.HtmlTab)}
+                    Tuple.Create(Of Control, TabPage)(main.DashboardTabButton, main.DashboardTab), Tuple.Create(Of Control, TabPage)(main.HelpTabButton, main.InfoTab),
+                    Tuple.Create(Of Control, TabPage)(main.VoucherTabButton, main.VoucherTab), Tuple.Create(Of Control, TabPage)(main.InfoTabButton, main.InfoTab),
+                    Tuple.Create(Of Control, TabPage)(main.HotspotTabButton, main.HotspotTab), Tuple.Create(Of Control, TabPage)(main.PppTabButton, main.PppTab),
+                    Tuple.Create(Of Control, TabPage)(main.VoucherLayoutTabButton, main.VoucherLayoutTab), Tuple.Create(Of Control, TabPage)(main.ProfileListTabButton, main.ProfileListTab),
+                    Tuple.Create(Of Control, TabPage)(main.TemplatesTabButton, main.TemplatesTab)}
                 For Each page In pages
                     Assert.Same(main.SidebarPanel2, page.Item1.Parent)
                     Harness.Click(page.Item1)
@@ -168,7 +168,7 @@ Public Class DashboardTests
 
     Private Shared Function OpenOldVouchers(h As Harness) As App.Forms.MainForm
         Dim main = h.LogIn()
-        Harness.Click(main.SubmitButton)
+        Harness.Click(main.VoucherTabButton)
         main.OptionsTabControl.SelectedTab = main.SettingsTabPage2
         Return main
     End Function

@@ -29,7 +29,7 @@ Friend Module ListSteps
 
     Function HotspotPage(h As Harness) As App.Forms.MainForm
         Dim main = h.LogIn()
-        Harness.Click(main.OptionsTabButton)
+        Harness.Click(main.HotspotTabButton)
         h.Messages.Clear()
         Return main
     End Function
@@ -43,12 +43,12 @@ Public Class HotspotTests
         Harness.Run(
             Sub(h)
                 Dim main = HotspotPage(h)
-                Assert.Same(main.TabPageTwo, main.MainTabs.SelectedTab)
+                Assert.Same(main.HotspotTab, main.MainTabs.SelectedTab)
                 Assert.Equal({"alice", "bob"}, Column(main.HotspotActiveListView, 1))
                 Assert.Equal("2", main.DescriptionLabel2.Text)
                 ' Kick's command path is a hidden string: the router refuses it, the user sees why, the list reloads.
                 Pick(main.HotspotActiveListView, 1, "alice")
-                Harness.Click(main.ReloadButton)
+                Harness.Click(main.KickHotspotMenuItem)
                 Assert.Single(h.Messages)
                 Assert.Equal(2, h.Rows("/ip/hotspot/active").Count)
                 Assert.Equal({"alice", "bob"}, Column(main.HotspotActiveListView, 1))
@@ -92,7 +92,7 @@ Public Class HotspotTests
 
     ''' <summary>Opens the add dialog from the user menu, fills it and presses Create.</summary>
     Private Shared Function AddUser(main As App.Forms.MainForm, name As String, server As String, Optional limit As Boolean = False, Optional uptime As Boolean = False) As App.Forms.HotspotUserForm
-        Harness.Click(main.OpenMenuItem)
+        Harness.Click(main.AddUserMenuItem)
         Dim dialog = Harness.Forms.HotspotUserForm
         dialog.UserTextBox.Text = name
         dialog.PasswordTextBox.Text = "pw"
@@ -118,7 +118,7 @@ Public Class HotspotTests
         Harness.Run(
             Sub(h)
                 Dim main = HotspotPage(h)
-                Harness.Click(main.OpenMenuItem)
+                Harness.Click(main.AddUserMenuItem)
                 Dim first = Harness.Forms.HotspotUserForm
                 Assert.Equal({"default", "1hour", "1day"}, first.ProfileComboBox.Items.Cast(Of String))
                 Assert.Equal({"all", "hotspot1", "hotspot2"}, first.ServerComboBox.Items.Cast(Of String))
@@ -149,7 +149,7 @@ Public Class HotspotTests
         Harness.Run(
             Sub(h)
                 Dim main = HotspotPage(h)
-                Harness.Click(main.OpenMenuItem)
+                Harness.Click(main.AddUserMenuItem)
                 Dim dialog = Harness.Forms.HotspotUserForm
                 dialog.UserTextBox.Text = "lost"
                 Harness.Forms.LoginForm.PortTextBox.Text = CStr(Harness.FreePort())
@@ -169,7 +169,7 @@ Public Class HotspotTests
                 Dim main = HotspotPage(h)
                 Harness.Click(main.CheckBoxTwo)
                 Dim before = h.Rows("/ip/hotspot/user").Select(Function(r) r.GetResponseField("name") & r.GetResponseField("disabled") & r.GetResponseField("uptime") & r.GetResponseField("bytes-in")).ToList()
-                For Each job In {main.SaveMenuItem, main.ExportMenuItem, main.PrintMenuItem, main.RecalculateButton}
+                For Each job In {main.DeleteUserMenuItem, main.EnableUserMenuItem, main.DisableUserMenuItem, main.ResetCounterMenuItem}
                     Pick(main.HotspotUserListView, 1, "alice")
                     Harness.Click(job)
                 Next
@@ -188,7 +188,7 @@ Public Class HotspotTests
                 Dim main = HotspotPage(h)
                 Harness.Click(main.CheckBoxTwo)
                 Pick(main.HotspotUserListView, 1, "bob")
-                Harness.Click(main.ClearMenuItem)
+                Harness.Click(main.RechargeMenuItem)
                 Dim dialog = Harness.Forms.RechargeForm
                 Assert.Equal("bob", dialog.RechargeTextBox.Text)
                 Harness.Click(dialog.SubmitButton)
@@ -214,7 +214,7 @@ Public Class HotspotTests
                 Dim main = HotspotPage(h)
                 Assert.Equal({"default", "1hour", "1day"}, Column(main.ActiveListView, 0))
                 Assert.Equal("3", main.HotspotProfileCountLabel.Text)
-                Harness.Click(main.ReportTwoMenuItem)
+                Harness.Click(main.CreateProfileMenuItem)
                 Dim queue = Harness.Forms.QueueForm
                 Assert.Equal({"none", "dhcp", "*1", "*2", "*3", "*4"}, queue.RemoteAddressComboBox.Items.Cast(Of String))
                 queue.ParentCheckBox.Checked = True
@@ -225,7 +225,7 @@ Public Class HotspotTests
                 queue.RateDownTextBox.Text = "1024"
                 Harness.Click(queue.CreateButton)
                 Assert.True(queue.IsDisposed)
-                Harness.Click(main.ReportTwoMenuItem)
+                Harness.Click(main.CreateProfileMenuItem)
                 Harness.Forms.QueueForm.NameTextBox.Text = "q2"
                 Harness.Click(Harness.Forms.QueueForm.CreateButton)
                 Assert.Empty(h.Messages)
@@ -241,7 +241,7 @@ Public Class HotspotTests
         Harness.Run(
             Sub(h)
                 Dim main = HotspotPage(h)
-                Harness.Click(main.ProfileMenuItem)
+                Harness.Click(main.CreatePricedProfileMenuItem)
                 Dim manager = Harness.Forms.UserManagerForm
                 Assert.Equal({"queue-alice", "queue-lan"}, manager.ParentComboBox.Items.Cast(Of String))
                 main.OnLogin2Box.Text = ":log info /100"
@@ -279,7 +279,7 @@ Public Class HotspotTests
             Sub(h)
                 Dim main = HotspotPage(h)
                 Pick(main.ActiveListView, 0, "1hour", "1day")
-                Harness.Click(main.RemoveActiveButton)
+                Harness.Click(main.DeleteProfileMenuItem)
                 Assert.Empty(h.Messages)
                 Assert.Equal({"default"}, h.Names("/ip/hotspot/user/profile"))
                 Assert.Equal({"default"}, Column(main.ActiveListView, 0))
@@ -294,14 +294,14 @@ Public Class HotspotTests
                 Dim main = HotspotPage(h)
                 Dim hotspotUser = AddUser(main, "alice", "hotspot1")
                 Assert.False(hotspotUser.IsDisposed)
-                Harness.Click(main.ReportTwoMenuItem)
+                Harness.Click(main.CreateProfileMenuItem)
                 Harness.Forms.QueueForm.NameTextBox.Text = "1day"
                 Harness.Click(Harness.Forms.QueueForm.CreateButton)
-                Harness.Click(main.ProfileMenuItem)
+                Harness.Click(main.CreatePricedProfileMenuItem)
                 Harness.Forms.UserManagerForm.ProfileNameTextBox.Text = "1hour"
                 Harness.Click(Harness.Forms.UserManagerForm.CreateButton)
-                Harness.Click(main.SummaryTabButton)
-                Harness.Click(main.ReportThreeMenuItem)
+                Harness.Click(main.PppTabButton)
+                Harness.Click(main.AddPppSecretMenuItem)
                 Harness.Forms.PppUserForm.UsernameTextBox.Text = "pppuser1"
                 Harness.Click(Harness.Forms.PppUserForm.CreateButton)
                 Assert.Equal({"User already Exist in List.", "Looks like this name profile already in list.", "Already Exists in Mikrotik!", "Item found, useradd terminated!"}, h.Messages)

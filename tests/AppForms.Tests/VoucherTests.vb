@@ -36,17 +36,17 @@ Public Class VoucherTests
                 h.Messages.Clear()
                 main.OutletNameBox.Text = "Outlet A"
                 h.YesNoAnswer = DialogResult.No
-                Harness.Click(main.SubmitButton)
+                Harness.Click(main.VoucherTabButton)
                 Assert.Equal({"Please Disconnect Connection First to Server Before accessing this Page!", "Do you want disconnect the connection?"}, h.Messages)
-                Assert.NotSame(main.AdvancedTabPage2, main.MainTabs.SelectedTab)
+                Assert.NotSame(main.VoucherTab, main.MainTabs.SelectedTab)
                 Assert.Equal("Outlet A", main.OutletNameBox.Text)
 
                 ' Yes disconnects: the outlet name is cleared and the page opens.
                 h.Messages.Clear()
                 h.YesNoAnswer = DialogResult.Yes
-                Harness.Click(main.SubmitButton)
+                Harness.Click(main.VoucherTabButton)
                 Assert.Equal("", main.OutletNameBox.Text)
-                Assert.Same(main.AdvancedTabPage2, main.MainTabs.SelectedTab)
+                Assert.Same(main.VoucherTab, main.MainTabs.SelectedTab)
                 h.Messages.RemoveRange(0, 2)
                 Dim profiles = {"default", "1hour", "1day"}
                 Assert.Equal(profiles, main.ColumnCombo.Items.Cast(Of String))
@@ -78,7 +78,7 @@ Public Class VoucherTests
                 FillGenerator(main, "0", "2")
                 main.CategoryCombo.Text = "DEFAULT"
                 h.YesNoAnswer = DialogResult.No
-                Harness.Click(main.ExportButton)
+                Harness.Click(main.GenerateButton)
                 Assert.EndsWith(": SendVoucher Reference:0 Batch:2-1hour", File.ReadAllLines(Path.Combine(dir, "log.txt")).Last())
                 Assert.Equal("<h>", main.TargetBox.Text)
                 Assert.Equal("hs-pool", main.ProfileDetailTextBox.Text)
@@ -118,7 +118,7 @@ Public Class VoucherTests
                     h.Messages.Clear()
                     FillGenerator(main, "6", "3")
                     blank.Key.Text = ""
-                    Harness.Click(main.ExportButton)
+                    Harness.Click(main.GenerateButton)
                     PumpUntil(Function() h.Messages.Count > 0, 3000)
                     Harness.Pump(1200)
                     Assert.Equal({blank.Value}, h.Messages)
@@ -136,7 +136,7 @@ Public Class VoucherTests
                 h.Messages.Clear()
                 Dim users = h.Rows("/ip/hotspot/user").Count
                 FillGenerator(main, "6", "1")
-                Harness.Click(main.ExportButton)
+                Harness.Click(main.GenerateButton)
                 ' Answered Yes, the end opens Active List.txt, which Mono 6.8 refuses for any document.
                 Dim thrown = Assert.Throws(Of Win32Exception)(Sub() PumpUntil(Function() Not main.RefreshTimer2.Enabled, 6000))
                 Assert.Equal("Access denied", thrown.Message)
@@ -157,7 +157,7 @@ Public Class VoucherTests
                 main.TextBoxFour.Text = "1500"
                 main.OutletNameBox.Text = "Shop"
                 FillGenerator(main, "0", "1")
-                Harness.Click(main.ExportButton)
+                Harness.Click(main.GenerateButton)
                 main.CategoryCombo.Text = "WordPad + Text Files"
                 PumpUntil(Function() Not main.RefreshTimer2.Enabled, 6000)
                 Assert.Contains("[1500|Shop]", main.TargetBox.Text)
@@ -246,7 +246,7 @@ Public Class VoucherTests
                 File.Delete(Harness.StartupPath & "1hour.txt")
                 Dim main = h.LogIn()
                 h.Messages.Clear()
-                Harness.Click(main.ListTabButton)
+                Harness.Click(main.VoucherLayoutTabButton)
                 main.ComboBox01.SelectedItem = "1hour"
                 main.TextBox01.Text = "Hotspot A"
                 main.TextBox02.Text = "10.5."
@@ -257,13 +257,13 @@ Public Class VoucherTests
                 ' The folder part of the name is a hidden string, so the file lands beside the program's folder.
                 Assert.Equal({"Hotspot A", "10.5.50.1", "TODAY"}, File.ReadAllLines(Harness.StartupPath & "1hour.txt"))
 
-                Harness.Click(main.SubmitButton)
+                Harness.Click(main.VoucherTabButton)
                 main.ColumnCombo.SelectedItem = "1hour"
                 Assert.Equal("Hotspot A", main.LimitBox.Text)
                 Assert.Equal("10.5.50.1", main.TextBoxSix.Text)
                 ' SourceBox's own handler compares it with hidden strings and blanks it.
                 Assert.Equal("", main.SourceBox.Text)
-                Assert.Same(main.AdvancedTabPage2, main.MainTabs.SelectedTab)
+                Assert.Same(main.VoucherTab, main.MainTabs.SelectedTab)
             End Sub)
     End Sub
 
@@ -273,12 +273,12 @@ Public Class VoucherTests
             Sub(h)
                 File.Delete(Harness.StartupPath & "1day.txt")
                 Dim main = h.LogIn()
-                Harness.Click(main.SubmitButton)
+                Harness.Click(main.VoucherTabButton)
                 h.Messages.Clear()
                 main.ColumnCombo.SelectedItem = "1day"
                 Assert.Equal({"Sorry the selected template file is missing"}, h.Messages)
                 Assert.Empty(main.ColumnCombo.Items)
-                Assert.Same(main.ReportTabPage, main.MainTabs.SelectedTab)
+                Assert.Same(main.VoucherLayoutTab, main.MainTabs.SelectedTab)
             End Sub)
     End Sub
 
@@ -288,7 +288,7 @@ Public Class VoucherTests
             Sub(h)
                 Dim main = h.LogIn()
                 h.Messages.Clear()
-                Harness.Click(main.ListTabButton)
+                Harness.Click(main.VoucherLayoutTabButton)
                 Dim parts = {"<html>", "<tr>#Money</tr>", "</html>", "<br>" & Date.Now.Ticks}
                 main.HeaderBox.Text = parts(0)
                 main.RowBox.Text = parts(1)
