@@ -91,10 +91,10 @@ Partial Public Class MainForm
 
         ' A failed download only shows its message; the templates and settings above are loaded.
         Try
-            Using compex As WebClient = New WebClient()
+            Using client As WebClient = New WebClient()
                 ' The download is skipped when Windows reports no network connection.
                 If My.Computer.Network.IsAvailable Then
-                    RemoteTextBox.Text = compex.DownloadString(My.Settings.RemoteTextUrl)
+                    RemoteTextBox.Text = client.DownloadString(My.Settings.RemoteTextUrl)
                 End If
             End Using
         Catch ex As Exception

@@ -241,20 +241,20 @@ Partial Public Class MainForm
         lines(1) = TextBox02.Text + ComboBox02.Text
         lines(2) = ComboBox03.Text
 
-        ' The file name is _cachedText followed by the selected name and ".txt". Any existing file
+        ' The file name is _layoutPathPrefix followed by the selected name and ".txt". Any existing file
         ' with that name is overwritten.
-        File.WriteAllLines(_cachedText + ComboBox01.Text + ".txt", lines)
+        File.WriteAllLines(_layoutPathPrefix + ComboBox01.Text + ".txt", lines)
         MessageBox.Show("Voucher UI has been successfully generated!")
     End Sub
 #End Region
 
 #Region "RESTORE DROP DOWN UI"
     Private Sub LoadFormData()
-        Dim templatePath = _cachedText + ColumnCombo.Text + ".txt"
+        Dim templatePath = _layoutPathPrefix + ColumnCombo.Text + ".txt"
         If File.Exists(templatePath) Then
-            LimitBox.Text = File.ReadAllLines(_cachedText + ColumnCombo.Text + ".txt")(0)
-            TextBoxSix.Text = File.ReadAllLines(_cachedText + ColumnCombo.Text + ".txt")(1)
-            SourceBox.Text = File.ReadAllLines(_cachedText + ColumnCombo.Text + ".txt")(2)
+            LimitBox.Text = File.ReadAllLines(_layoutPathPrefix + ColumnCombo.Text + ".txt")(0)
+            TextBoxSix.Text = File.ReadAllLines(_layoutPathPrefix + ColumnCombo.Text + ".txt")(1)
+            SourceBox.Text = File.ReadAllLines(_layoutPathPrefix + ColumnCombo.Text + ".txt")(2)
         Else
             MsgBox("Sorry the selected template file is missing", MsgBoxStyle.Information)
             ' When the template is missing, the combo is emptied and the user is sent back to

@@ -11,8 +11,8 @@ Partial Public Class MainForm
     ''' voucher, then lowers the count in NoteTextBox by one.
     ''' </summary>
     Private Sub GenerateNextVoucher(sender As Object, e As EventArgs) Handles RefreshTimer2.Tick
-        Dim str_Code As String = ""
-        Dim str_CodePassword As String = ""
+        Dim passwordChars As String = ""
+        Dim codeChars As String = ""
         ' The separators are plain "-": "/" and ":" would become the culture's separators, which
         ' can't stand in folder and file names.
         Dim dateNow As String = Date.Now.ToString("dd-MM-yyyy")
@@ -43,30 +43,30 @@ Partial Public Class MainForm
         ' option matches, the set stays empty, and indexing it later throws, which the outer Catch
         ' shows in a message box.
         If FirstOptionCombo.Text = "Uppercase" Then
-            str_CodePassword = _secondSetting
+            codeChars = _upperLetters
         ElseIf FirstOptionCombo.Text = "Lowercase" Then
-            str_CodePassword = _templateText
+            codeChars = _lowerLetters
         ElseIf FirstOptionCombo.Text = "Number" Then
-            str_CodePassword = _firstSetting
+            codeChars = _digits
         ElseIf FirstOptionCombo.Text = "Uppercase + Lowercase" Then
-            str_CodePassword = _templateText + _secondSetting
+            codeChars = _lowerLetters + _upperLetters
         ElseIf FirstOptionCombo.Text = "Uppercase + Numbers" Then
-            str_CodePassword = _firstSetting + _secondSetting
+            codeChars = _digits + _upperLetters
         End If
 
         ' SecondOptionCombo picks the character set for the separate password in
         ' ConnectionPasswordBox. That password is used only in the "Username & password are the
         ' same" mode.
         If SecondOptionCombo.Text = "Uppercase" Then
-            str_Code = _secondSetting
+            passwordChars = _upperLetters
         ElseIf SecondOptionCombo.Text = "Lowercase" Then
-            str_Code = _templateText
+            passwordChars = _lowerLetters
         ElseIf SecondOptionCombo.Text = "Number" Then
-            str_Code = _firstSetting
+            passwordChars = _digits
         ElseIf SecondOptionCombo.Text = "Uppercase + Lowercase" Then
-            str_Code = _templateText + _secondSetting
+            passwordChars = _lowerLetters + _upperLetters
         ElseIf SecondOptionCombo.Text = "Uppercase + Numbers" Then
-            str_Code = _firstSetting + _secondSetting
+            passwordChars = _digits + _upperLetters
         End If
 
         ' Option Compare Text makes every string "=" in this file case-insensitive, so "disabled"
@@ -126,8 +126,8 @@ Partial Public Class MainForm
                     ' A cryptographic generator supplies the character indices, so codes cannot be
                     ' predicted from earlier ones.
                     Using rndNumber As New RNGCryptoServiceProvider()
-                    Dim RandPassword As String = ""
-                    Dim RandCode As String = ""
+                    Dim codeIndex As Integer
+                    Dim passwordIndex As Integer
 
                     ' ModeComboBox holds the number of characters per code, converted implicitly
                     ' from text. For example, "6" runs count 0 through 5 and yields six
@@ -136,22 +136,22 @@ Partial Public Class MainForm
 
                         ' Both indices are drawn on every pass, even in modes that use only one of
                         ' them.
-                        RandPassword = NextSecureIndex(rndNumber, str_CodePassword.Length)
-                        RandCode = NextSecureIndex(rndNumber, str_Code.Length)
+                        codeIndex = NextSecureIndex(rndNumber, codeChars.Length)
+                        passwordIndex = NextSecureIndex(rndNumber, passwordChars.Length)
 
                         ' In this mode two independent codes are built: the username from the
                         ' first set and the password from the second.
                         If CategoryComboBox.Text = "Username & password are the same" Then
                             TextBoxEighteen.Text = TextBoxEighteen.Text +
-                                str_CodePassword.Chars(CInt(RandPassword))
+                                codeChars.Chars(codeIndex)
                             ConnectionPasswordBox.Text = ConnectionPasswordBox.Text +
-                                str_Code.Chars(CInt(RandCode))
+                                passwordChars.Chars(passwordIndex)
                         ElseIf CategoryComboBox.Text = "What is the password only" Then
                             TextBoxEighteen.Text = TextBoxEighteen.Text +
-                                str_CodePassword.Chars(CInt(RandPassword))
+                                codeChars.Chars(codeIndex)
                         ElseIf CategoryComboBox.Text = "What is the username only" Then
                             TextBoxEighteen.Text = TextBoxEighteen.Text +
-                                str_CodePassword.Chars(CInt(RandPassword))
+                                codeChars.Chars(codeIndex)
                             ' This mode never produces a password, and the router add below sends
                             ' no password parameter.
                             ConnectionPasswordBox.Text = ""

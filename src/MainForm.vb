@@ -8,14 +8,14 @@ Partial Public Class MainForm
     ''' the form's whole lifetime, though it is not opened here.
     ''' </summary>
     Private _tikConnection As ITikConnection = ConnectionFactory.CreateConnection(CType(ConnectionTypeProvider.GetValue(12976), TikConnectionType))
-    Private _firstSetting As String = ResourceStrings.GetString(14756)
-    Private _secondSetting As String = ResourceStrings.GetString(14805)
-    Private _templateText As String = ResourceStrings.GetString(14824)
+    Private _digits As String = ResourceStrings.GetString(14756)
+    Private _upperLetters As String = ResourceStrings.GetString(14805)
+    Private _lowerLetters As String = ResourceStrings.GetString(14824)
     ''' <summary>
     ''' StartupPath has no trailing backslash, so the appended text must begin with its own
     ''' separator.
     ''' </summary>
-    Private _cachedText As String = Application.StartupPath & ResourceStrings.GetString(14871)
+    Private _layoutPathPrefix As String = Application.StartupPath & ResourceStrings.GetString(14871)
 
     Public Sub New()
         InitializeComponent()
