@@ -17,7 +17,7 @@ Public Class HotspotUserForm
     ''' The shown text "30 min " is not one of the items. It stays the value until the operator
     ''' picks an entry.
     ''' </summary>
-    Private Sub combotime()
+    Private Sub FillUptimeAmounts()
         UptimeAmountComboBox.Text = "30 min "
         UptimeAmountComboBox.Items.Add("02:00:00")
         UptimeAmountComboBox.Items.Add("03:00:00")
@@ -52,7 +52,7 @@ Public Class HotspotUserForm
         UptimeAmountComboBox.Items.Add("1-11:00:00")
     End Sub
 
-    Private Sub combouptime()
+    Private Sub FillUptimeUnits()
         UptimeUnitComboBox.Text = "30 min "
         UptimeUnitComboBox.Items.Add("02:00:00")
         UptimeUnitComboBox.Items.Add("03:00:00")
@@ -80,7 +80,7 @@ Public Class HotspotUserForm
         UptimeUnitComboBox.Items.Add("1-4:00:00")
     End Sub
 
-    Private Sub comboday()
+    Private Sub FillUptimeScales()
         UptimeScaleComboBox.Text = "30 min "
         UptimeScaleComboBox.Items.Add("02:00:00")
         UptimeScaleComboBox.Items.Add("03:00:00")
@@ -144,14 +144,14 @@ Public Class HotspotUserForm
         UptimeScaleComboBox.Items.Add("1-40:00:00")
     End Sub
 
-    Private Sub menuadduser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HotspotUserForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' "Unlimited" is shown text only and not a list item. If it is left as is, it is what the
         ' submit code reads.
         LimitUnitComboBox.Text = "Unlimited"
         LimitUnitComboBox.Items.Add("00:30:00")
         LimitUnitComboBox.Items.Add("0:30:00")
         LimitUnitComboBox.Items.Add("1:00:00")
-        ' The profile list is emptied before hotspotprofile fills it, so it holds only the names
+        ' The profile list is emptied before LoadProfiles fills it, so it holds only the names
         ' returned by the router.
         ProfileComboBox.Items.Clear()
         ServerComboBox.Text = "all"
@@ -163,14 +163,14 @@ Public Class HotspotUserForm
 
         ' Profiles and servers are loaded before the preset lists. A failed router query shows its
         ' message, but all three uptime lists are still filled.
-        hotspotprofile()
-        hotspot()
-        combotime()
-        combouptime()
-        comboday()
+        LoadProfiles()
+        LoadServers()
+        FillUptimeAmounts()
+        FillUptimeUnits()
+        FillUptimeScales()
     End Sub
 
-    Private Sub hotspot()
+    Private Sub LoadServers()
         Try
             ' CInt throws on a port that is empty or not numeric. That error and any connection
             ' error end up in the message box, and the server list then holds only "all".
@@ -185,7 +185,7 @@ Public Class HotspotUserForm
         End Try
     End Sub
 
-    Private Sub hotspotprofile()
+    Private Sub LoadProfiles()
         Try
             connection.Open(LoginForm.HostTextBox.Text, CInt(LoginForm.PortTextBox.Text), LoginForm.LoginTextBox.Text, LoginForm.PasswordTextBox.Text)
             Dim UserProfiles As IEnumerable(Of tik4net.Objects.Ip.Hotspot.HotspotUserProfile) = connection.LoadList(Of tik4net.Objects.Ip.Hotspot.HotspotUserProfile)()
@@ -256,11 +256,11 @@ Public Class HotspotUserForm
                 ' Choosing "all" leaves the server parameter out of the command.
                 If (ServerComboBox.Text = "all") Then
                     ' shared-users is the limit text alone.
-                    Dim testCmd As ITikCommand = connection.CreateCommandAndParameters("/ip/hotspot/user/add", "comment", UserTextBox.Text, "name", UserTextBox.Text, "password", PasswordTextBox.Text, "profile", ProfileComboBox.Text, "shared-users", LimitTextBox.Text)
-                    Console.WriteLine(testCmd.ExecuteScalar())
+                    Dim command As ITikCommand = connection.CreateCommandAndParameters("/ip/hotspot/user/add", "comment", UserTextBox.Text, "name", UserTextBox.Text, "password", PasswordTextBox.Text, "profile", ProfileComboBox.Text, "shared-users", LimitTextBox.Text)
+                    Console.WriteLine(command.ExecuteScalar())
                 Else
-                    Dim testCmd As ITikCommand = connection.CreateCommandAndParameters("/ip/hotspot/user/add", "comment", UserTextBox.Text, "name", UserTextBox.Text, "password", PasswordTextBox.Text, "profile", ProfileComboBox.Text, "shared-users", LimitTextBox.Text, "server", ServerComboBox.Text)
-                    Console.WriteLine(testCmd.ExecuteScalar())
+                    Dim command As ITikCommand = connection.CreateCommandAndParameters("/ip/hotspot/user/add", "comment", UserTextBox.Text, "name", UserTextBox.Text, "password", PasswordTextBox.Text, "profile", ProfileComboBox.Text, "shared-users", LimitTextBox.Text, "server", ServerComboBox.Text)
+                    Console.WriteLine(command.ExecuteScalar())
                 End If
 
             ElseIf UptimeCheckBox.Checked = True Then
@@ -268,11 +268,11 @@ Public Class HotspotUserForm
                     ' limit-uptime joins the three combo texts with d, h and m. Choosing
                     ' "02:00:00" in all three gives "02:00:00d02:00:00h02:00:00m", and the text is
                     ' sent as built.
-                    Dim testCmd As ITikCommand = connection.CreateCommandAndParameters("/ip/hotspot/user/add", "comment", UserTextBox.Text, "name", UserTextBox.Text, "password", PasswordTextBox.Text, "profile", ProfileComboBox.Text, "limit-uptime", UptimeAmountComboBox.Text & "d" & UptimeUnitComboBox.Text & "h" & UptimeScaleComboBox.Text & "m")
-                    Console.WriteLine(testCmd.ExecuteScalar())
+                    Dim command As ITikCommand = connection.CreateCommandAndParameters("/ip/hotspot/user/add", "comment", UserTextBox.Text, "name", UserTextBox.Text, "password", PasswordTextBox.Text, "profile", ProfileComboBox.Text, "limit-uptime", UptimeAmountComboBox.Text & "d" & UptimeUnitComboBox.Text & "h" & UptimeScaleComboBox.Text & "m")
+                    Console.WriteLine(command.ExecuteScalar())
                 Else
-                    Dim testCmd As ITikCommand = connection.CreateCommandAndParameters("/ip/hotspot/user/add", "comment", UserTextBox.Text, "name", UserTextBox.Text, "password", PasswordTextBox.Text, "profile", ProfileComboBox.Text, "limit-uptime", UptimeAmountComboBox.Text & "d" & UptimeUnitComboBox.Text & "h" & UptimeScaleComboBox.Text & "m", "server", ServerComboBox.Text)
-                    Console.WriteLine(testCmd.ExecuteScalar())
+                    Dim command As ITikCommand = connection.CreateCommandAndParameters("/ip/hotspot/user/add", "comment", UserTextBox.Text, "name", UserTextBox.Text, "password", PasswordTextBox.Text, "profile", ProfileComboBox.Text, "limit-uptime", UptimeAmountComboBox.Text & "d" & UptimeUnitComboBox.Text & "h" & UptimeScaleComboBox.Text & "m", "server", ServerComboBox.Text)
+                    Console.WriteLine(command.ExecuteScalar())
                 End If
 
             Else

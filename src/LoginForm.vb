@@ -10,10 +10,10 @@ Public Class LoginForm
         Dim client = New WebClient
         If My.Computer.Network.IsAvailable = True Then
             Try
-                Dim lv As String = client.DownloadString(My.Settings.VersionUrl)
-                If Not lv = "Versi" + Application.ProductVersion Then
+                Dim latestVersion As String = client.DownloadString(My.Settings.VersionUrl)
+                If Not latestVersion = "Versi" + Application.ProductVersion Then
 
-                    MsgBox("Versi Terbaru :" + lv + "Silahkan Restart Aplikasi")
+                    MsgBox("Versi Terbaru :" + latestVersion + "Silahkan Restart Aplikasi")
 
                 End If
             Catch ex As WebException

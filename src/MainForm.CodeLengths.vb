@@ -57,7 +57,7 @@ Partial Class MainForm
     ''' fixed by the position of its line here. Nothing clears the list first, so a second call adds
     ''' all seven again.
     ''' </summary>
-    Private Sub AddListItems()
+    Private Sub AddCodeLengths()
         ' Entry text comes from StringConstants.GetString, so the displayed wording can change
         ' without moving any index, while reordering these lines changes which index each entry
         ' gets.

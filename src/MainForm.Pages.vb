@@ -94,7 +94,7 @@ Partial Public Class MainForm
             ModeComboBox.Items.Clear()
             LoadProfiles()
             LoadProfileNames()
-            AddListItems()
+            AddCodeLengths()
             LoadSourceItems()
             LoadDirectories()
             FirstOptionCombo.Enabled = True

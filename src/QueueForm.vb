@@ -17,10 +17,10 @@ Public Class QueueForm
         DownComboBox.Text = "Max-Reso"
         DownComboBox.Items.Insert(0, "none")
         DownComboBox.Items.Insert(1, "dhcp2")
-        killedroyal()
+        LoadInterfaces()
     End Sub
 
-    Private Sub getlistprofile()
+    Private Sub LoadParentQueues()
         Try
             ' A non-numeric port makes CInt throw; the Catch then shows why the parent list stays
             ' empty.
@@ -41,7 +41,7 @@ Public Class QueueForm
 
     End Sub
 
-    Private Sub killedroyal()
+    Private Sub LoadInterfaces()
         Try
             cn.Open(LoginForm.HostTextBox.Text, CInt(LoginForm.PortTextBox.Text), LoginForm.LoginTextBox.Text, LoginForm.PasswordTextBox.Text)
 
@@ -58,7 +58,7 @@ Public Class QueueForm
 
     Private Sub ParentCheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles ParentCheckBox.CheckedChanged
         ' Runs on every toggle, checked or unchecked, and reloads the router's queues each time.
-        getlistprofile()
+        LoadParentQueues()
         If ParentCheckBox.Checked Then
             ParentQueueComboBox.Enabled = True
         Else

@@ -17,14 +17,14 @@ Public Class RechargeForm
             connection.Open(My.Forms.LoginForm.HostTextBox.Text, CInt(My.Forms.LoginForm.PortTextBox.Text), My.Forms.LoginForm.LoginTextBox.Text, My.Forms.LoginForm.PasswordTextBox.Text)
             ' If both boxes are ticked, only the add branch runs.
             If (FirstOptionCheckBox.Checked = True) Then
-                Dim add As ITikCommand = connection.CreateCommandAndParameters("/ppp/profile/add", "name", RechargeTextBox.Text, "local-address", "", "remote-address", "")
-                add.ExecuteNonQuery()
+                Dim command As ITikCommand = connection.CreateCommandAndParameters("/ppp/profile/add", "name", RechargeTextBox.Text, "local-address", "", "remote-address", "")
+                command.ExecuteNonQuery()
 
                 MessageBox.Show("Profile Create!")
 
             ElseIf SecondOptionCheckBox.Checked = True Then
-                Dim add As ITikCommand = connection.CreateCommandAndParameters("/ppp/profile/remove", "numbers", RechargeTextBox.Text)
-                add.ExecuteNonQuery()
+                Dim command As ITikCommand = connection.CreateCommandAndParameters("/ppp/profile/remove", "numbers", RechargeTextBox.Text)
+                command.ExecuteNonQuery()
 
                 MessageBox.Show("Profile Deleted!")
             Else

@@ -29,7 +29,7 @@ Public Class UserManagerForm
         DownloadComboBox.Items.Add("k")
         DownloadComboBox.Items.Add("M")
 
-        Grab_parentq()
+        LoadParentQueues()
         ' This is set after the queue names load, so the placeholder is what Create sees when
         ' nothing is picked.
         ParentComboBox.Text = "address-list"
@@ -38,7 +38,7 @@ Public Class UserManagerForm
     ''' <summary>
     ''' A failed connection or query leaves only the names added before the error and shows nothing.
     ''' </summary>
-    Private Sub Grab_parentq()
+    Private Sub LoadParentQueues()
         Try
             APIcon.Open(LoginForm.HostTextBox.Text, CInt(LoginForm.PortTextBox.Text), LoginForm.LoginTextBox.Text, LoginForm.PasswordTextBox.Text)
             Dim comList As IEnumerable(Of ITikReSentence) = APIcon.CreateCommand("/queue/simple/print").ExecuteList()
@@ -103,16 +103,16 @@ Public Class UserManagerForm
                     ' "address-list" is the default set on load, and it and an empty box both send
                     ' no parent-queue. Any other text is sent as the parent-queue.
                     If ParentComboBox.Text = "address-list" Then
-                        Dim AddUser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
-                        Console.WriteLine(AddUser.ExecuteScalar)
+                        Dim command As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Console.WriteLine(command.ExecuteScalar)
                         MainForm.TextBoxTwentyTwo.Clear()
                     ElseIf ParentComboBox.Text = "" Then
-                        Dim Testuser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
-                        Console.WriteLine(Testuser.ExecuteScalar)
+                        Dim command As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Console.WriteLine(command.ExecuteScalar)
                         MainForm.TextBoxTwentyTwo.Clear()
                     Else
-                        Dim AddUser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text), "parent-queue", ParentComboBox.Text)
-                        Console.WriteLine(AddUser.ExecuteScalar)
+                        Dim command As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text), "parent-queue", ParentComboBox.Text)
+                        Console.WriteLine(command.ExecuteScalar)
                         MainForm.TextBoxTwentyTwo.Clear()
                     End If
 
@@ -128,17 +128,17 @@ Public Class UserManagerForm
                     End If
 
                     If ParentComboBox.Text = "address-list" Then
-                        Dim AddUsers As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
-                        Console.WriteLine(AddUsers.ExecuteScalar)
+                        Dim command As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Console.WriteLine(command.ExecuteScalar)
                         MainForm.TextBoxTwentyTwo.Clear()
 
                     ElseIf ParentComboBox.Text = "" Then
-                        Dim Testuser As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
-                        Console.WriteLine(Testuser.ExecuteScalar)
+                        Dim command As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text))
+                        Console.WriteLine(command.ExecuteScalar)
                         MainForm.TextBoxTwentyTwo.Clear()
                     Else
-                        Dim AddUsers As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text), "parent-queue", ParentComboBox.Text)
-                        Console.WriteLine(AddUsers.ExecuteScalar)
+                        Dim command As ITikCommand = APIcon.CreateCommandAndParameters("/ip/hotspot/user/profile/add", "name", ProfileNameTextBox.Text, "on-login", MainForm.TextBoxTwentyTwo.Text, "shared-users", SharedTextBox.Text, "rate-limit", (RateUpTextBox.Text & UploadComboBox.Text & "/" & RateDownTextBox.Text & DownloadComboBox.Text), "parent-queue", ParentComboBox.Text)
+                        Console.WriteLine(command.ExecuteScalar)
                         MainForm.TextBoxTwentyTwo.Clear()
                     End If
 
