@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Reflection
 
-''' <summary>Issue 5, files, dashboard and the window: old vouchers, the profile list, the dashboard, the sidebar and title bar.</summary>
+''' <summary>Files, dashboard and the window: old vouchers, the profile list, the dashboard, the sidebar and title bar.</summary>
 Public Class DashboardTests
     Private Const EmptyCommand As String = "The command text is empty."
 

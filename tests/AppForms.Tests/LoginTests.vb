@@ -1,4 +1,4 @@
-''' <summary>Logging in, opening the main window and closing it (the build and router issues).</summary>
+''' <summary>Logging in, opening the main window and closing it.</summary>
 Public Class LoginTests
 
     <Fact>

@@ -5,7 +5,7 @@ Imports System.Reflection
 Imports System.Text.RegularExpressions
 
 ''' <summary>
-''' The voucher jobs (issue 5): the generator page, Generate and its timer, the check boxes and
+''' The voucher jobs: the generator page, Generate and its timer, the check boxes and
 ''' combos, printing, voucher layouts per profile and the HTML templates.
 ''' </summary>
 Public Class VoucherTests
