@@ -112,21 +112,16 @@ Partial Public Class MainForm
             ' shown as TB. Zero matches no Case and returns an empty string.
             Select Case bytes
                 Case Is >= 1000000000000
-                    _numericSetting = bytes \ 1000000000000UL
-                    Return FormatNumber(_numericSetting, 0) & " TB"
+                    Return FormatNumber(bytes \ 1000000000000UL, 0) & " TB"
                 Case 1000000000 To 1000000000000
-                    _numericSetting = bytes \ 1000000000UL
-                    Return FormatNumber(_numericSetting, 0) & " GB"
+                    Return FormatNumber(bytes \ 1000000000UL, 0) & " GB"
                 Case 1000000 To 999999999
-                    _numericSetting = bytes \ 1000000UL
-                    Return FormatNumber(_numericSetting, 0) & " MB"
+                    Return FormatNumber(bytes \ 1000000UL, 0) & " MB"
                 Case 1025 To 999999
                     ' This branch divides by 1024, not 1000. For example, 50,000 gives 48 KB.
-                    _numericSetting = bytes \ 1024UL
-                    Return FormatNumber(_numericSetting, 0) & " KB"
+                    Return FormatNumber(bytes \ 1024UL, 0) & " KB"
                 Case 1 To 1024
-                    _numericSetting = bytes
-                    Return FormatNumber(_numericSetting, 0) & " Bytes"
+                    Return FormatNumber(bytes, 0) & " Bytes"
                 Case Else
                     Return ""
             End Select
